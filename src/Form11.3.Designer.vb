@@ -1,0 +1,4 @@
+Partial Class Form11
+    Inherits System.Windows.Forms.Form
+
+End Class

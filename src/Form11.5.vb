@@ -1,0 +1,784 @@
+Partial Public Class Form11
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Handles Button3 by converting the loaded timetable into one printable letter page per
+    ''' teacher. It reads the source workbook once to learn which period each column holds. It then
+    ''' writes each teacher's header, lesson grid, signature block and per-class hour table into a
+    ''' new, visible Excel workbook.
+    ''' </summary>
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+
+        ' Chr(13) breaks the wait label into three lines. The last line carries the percentage,
+        ' which goes from 0 to 10 after the header scan and then to 100 as teachers are written.
+        ExcelBekle.Text = "Isleminiz Gerceklestiriliyor." + Chr(13) + "Lutfen Bekleyiniz..." + Chr(13) + "% 0"
+        ExcelBekle.Visible = True
+        ExcelBekle.Refresh()
+
+        Dim hesapKitap, kittanAdi, bilgiTur As String
+
+        ' satir indexes teacher rows in DataGridView1. kullanilanSatir is the source row while
+        ' listing teachers. cikanSatir is the source column being read. ayButonSayisi is the
+        ' running output row cursor in the new sheet, and programSatiri is the first row of the
+        ' current teacher's lesson grid.
+        Dim satir, cikanSatir, kullanilanSatir, ayButonSayisi, topSatir, programSatiri As Integer
+
+        Dim derssaati, udersgunu, udersadi, bilgi, udersadi2 As String
+        Dim sira As Integer
+
+        ' Set when any teacher has a lesson in period 14, 15 or 16 respectively. Columns 15, 16
+        ' and 17 of the output are deleted at the end only if no teacher used those periods.
+        Dim KILIT, ADANMIS, guid, YAZILDI As Boolean
+
+        Dim bransi, kurum, tbdr, tabone, tabdrone As String
+        Dim x, xtoplam As Integer
+        Dim tabones, tabdrones, tabs As String
+        Dim udersadis11() As String
+        Dim adress, brs As String
+        Dim i, satirSayisi, pazartesiSaati, saliSaati, carsambaSaati, persembeSaati, cumaSaati, cumartesiSaati, pazarSaati, kaciSatir As Integer
+
+        ' Declared without a type, so these are Object and Excel is driven late-bound through COM.
+        ' excelDosyam holds the application that has the source file open, and excelUygulamam
+        ' holds the one that builds the output.
+        Dim excelUygulamam, excelDosyam, workshetlerim, sayfalarim
+
+        Dim sinif As String
+
+
+        ' Cells calls on this application object address the active sheet of the workbook opened
+        ' below, so every source read goes to the first visible sheet of guncel.xlsx.
+        excelDosyam = CreateObject("Excel.Application")
+        excelDosyam.Visible = False
+
+        excelDosyam.Workbooks.Open(My.Computer.FileSystem.CurrentDirectory + "\Guncel\guncel.xlsx") 'Dosyaya ulaşıyoruz.
+
+        ' Each day grid holds one row per source column of that day, in column order. The grids
+        ' are emptied so that a second click does not append to the previous scan.
+        PAZARTESI.Rows.Clear()
+        SALI.Rows.Clear()
+        CARSAMBA.Rows.Clear()
+        PERSEMBE.Rows.Clear()
+        CUMA.Rows.Clear()
+        CUMARTESI.Rows.Clear()
+        PAZAR.Rows.Clear()
+        Me.DataGridView1.Rows.Clear()
+
+        ' Teacher names start at row 6, column B. An empty B6 is taken to mean the file is not the
+        ' expected timetable, and Excel is closed before leaving.
+        If Len(Trim(excelDosyam.Cells(6, 2).Value)) = 0 Then
+
+            MsgBox("          Ice Aktarmis Oldugunuz, Ogretmene Gore Carsaf Liste Excel Dosyasi Hatali veya Kasif Programi Tarafindan Olusturulmus Bir Dosya Degil. Lutfen Ana Sayfadaki (Kurum Bilgileri ve Carsaf Listeler) Bolumune Girip, Kasif Programinizdan Aldiginiz En Son ve Guncel Ogretmene Gore Carsaf Liste Excel Dosyanizi, Ice Aktarma Yapiniz.", MsgBoxStyle.OkOnly, "Hata")
+            Me.ExcelBekle.Visible = False
+            excelDosyam.Workbooks.Close() 'Exceli kapatıyoruz.
+            excelDosyam.Quit() 'Exceli yok ediyoruz.
+            Exit Sub
+
+        End If
+
+        ' Column B holds the teacher name and column C the weekly hour total printed later in the
+        ' letter.
+        Me.DataGridView1.Rows.Add(Trim(excelDosyam.Cells(6, 2).Value), Trim(excelDosyam.Cells(6, 3).Value))
+
+
+        satir = 0
+
+        kullanilanSatir = 7
+
+        ' The loop tests the row it just added, so it stops only after adding one empty row. For
+        ' example, with names in rows 6–8, rows 6, 7, 8 and the empty row 9 are added, and the
+        ' check on index 3 ends the loop.
+        Do While Len(Trim(DataGridView1.Rows(satir).Cells(0).Value)) > 0
+
+            satir = satir + 1
+            Me.DataGridView1.Rows.Add(Trim(excelDosyam.Cells(kullanilanSatir, 2).Value), Trim(excelDosyam.Cells(kullanilanSatir, 3).Value))
+            kullanilanSatir = kullanilanSatir + 1
+
+        Loop
+
+        ' Removes that trailing empty row, leaving exactly one grid row per teacher.
+        If Me.DataGridView1.Rows.Count > 0 Then
+            Me.DataGridView1.Rows.RemoveAt(Me.DataGridView1.Rows.Count - 1)
+        End If
+
+        cikanSatir = 4
+
+        ' Scans header columns from D rightwards while either the day row (4) or the period row
+        ' (5) has text. A day name appears only in the first column of its block, so bilgi carries
+        ' it over the following columns.
+        Do While Len(Trim(excelDosyam.Cells(4, cikanSatir).Value)) > 0 Or Len(Trim(excelDosyam.Cells(5, cikanSatir).Value)) > 0
+
+            bilgiTur = Trim(excelDosyam.Cells(4, cikanSatir).Value)
+            If Len(bilgiTur) > 0 Then
+                bilgi = bilgiTur
+            End If
+
+            If Trim(bilgi) = "PAZARTESİ" Then
+
+                derssaati = excelDosyam.Cells(5, cikanSatir).Value
+                ' The first two characters of the row-5 label, trimmed, are the period number. A
+                ' label beginning "10" yields "10". A label shorter than two characters makes
+                ' Substring throw.
+                Me.PAZARTESI.Rows.Add(Trim(derssaati.Substring(0, 2)))
+
+            End If
+
+            If Trim(bilgi) = "SALI" Then
+
+                derssaati = excelDosyam.Cells(5, cikanSatir).Value
+                Me.SALI.Rows.Add(Trim(derssaati.Substring(0, 2)))
+
+            End If
+
+            If Trim(bilgi) = "ÇARŞAMBA" Then
+
+                derssaati = excelDosyam.Cells(5, cikanSatir).Value
+                Me.CARSAMBA.Rows.Add(Trim(derssaati.Substring(0, 2)))
+
+            End If
+
+            If Trim(bilgi) = "PERŞEMBE" Then
+
+                derssaati = excelDosyam.Cells(5, cikanSatir).Value
+                Me.PERSEMBE.Rows.Add(Trim(derssaati.Substring(0, 2)))
+
+            End If
+
+            If Trim(bilgi) = "CUMA" Then
+
+                derssaati = excelDosyam.Cells(5, cikanSatir).Value
+                Me.CUMA.Rows.Add(Trim(derssaati.Substring(0, 2)))
+
+            End If
+
+            If Trim(bilgi) = "CUMARTESİ" Then
+
+                derssaati = excelDosyam.Cells(5, cikanSatir).Value
+                Me.CUMARTESI.Rows.Add(Trim(derssaati.Substring(0, 2)))
+
+            End If
+
+            If Trim(bilgi) = "PAZAR" Then
+
+                derssaati = excelDosyam.Cells(5, cikanSatir).Value
+                Me.PAZAR.Rows.Add(Trim(derssaati.Substring(0, 2)))
+
+            End If
+
+            cikanSatir = cikanSatir + 1
+
+
+        Loop
+
+        ' The column cursor never moved, meaning D4 and D5 were both empty, so no period columns
+        ' exist.
+        If cikanSatir = 4 Then
+            MsgBox("          Excel Tablonuzda Haftanin Gunlerine Ait Ders Bulunamadi.", MsgBoxStyle.OkOnly, "Hata")
+            Me.ExcelBekle.Visible = False
+            excelDosyam.Workbooks.Close() 'Exceli kapatıyoruz.
+            excelDosyam.Quit() 'Exceli yok ediyoruz.
+            Exit Sub
+        End If
+
+        ExcelBekle.Text = "Isleminiz Gerceklestiriliyor." + Chr(13) + "Lutfen Bekleyiniz..." + Chr(13) + "% 10"
+        ExcelBekle.Refresh()
+
+        ' Output row cursor. Every teacher block is written relative to it and it only moves
+        ' forward.
+        ayButonSayisi = 1
+
+        YAZILDI = False
+
+        KILIT = False
+
+        ADANMIS = False
+
+        guid = False
+
+        ' Institution details come from the first row of KurumBilgiDataGridView. Column 0 goes in
+        ' the header, column 5 before " KAYMAKAMLIĞI", and column 6 above the "Okul Müdürü"
+        ' signature.
+        kittanAdi = Trim(KurumBilgiDataGridView.Rows(0).Cells(0).Value)
+        brs = Trim(KurumBilgiDataGridView.Rows(0).Cells(5).Value)
+        adress = Trim(KurumBilgiDataGridView.Rows(0).Cells(6).Value)
+
+        ' A second Excel instance with a fresh workbook receives the output, so the source
+        ' instance can be closed independently at the end.
+        excelUygulamam = CreateObject("Excel.Application")
+        workshetlerim = excelUygulamam.Workbooks.Add()
+
+        sayfalarim = workshetlerim.Worksheets(1)
+
+        sayfalarim.PageSetup.TopMargin = 5
+        sayfalarim.PageSetup.BottomMargin = 5
+        ' Orientation 1 is portrait. The margins are in points.
+        sayfalarim.PageSetup.Orientation = 1
+
+        ' Column A holds day names. B to Q give one narrow column per period 1–16, because period
+        ' n is written to column n+1.
+        excelUygulamam.Columns("A").columnwidth = 9
+        excelUygulamam.Columns("B").columnwidth = 5
+        excelUygulamam.Columns("C").columnwidth = 5
+        excelUygulamam.Columns("D").columnwidth = 5
+        excelUygulamam.Columns("E").columnwidth = 5
+        excelUygulamam.Columns("F").columnwidth = 5
+        excelUygulamam.Columns("G").columnwidth = 5
+        excelUygulamam.Columns("H").columnwidth = 5
+        excelUygulamam.Columns("I").columnwidth = 5
+        excelUygulamam.Columns("J").columnwidth = 5
+        excelUygulamam.Columns("K").columnwidth = 5
+        excelUygulamam.Columns("L").columnwidth = 5
+        excelUygulamam.Columns("M").columnwidth = 5
+        excelUygulamam.Columns("N").columnwidth = 5
+        excelUygulamam.Columns("O").columnwidth = 5
+        excelUygulamam.Columns("P").columnwidth = 5
+        excelUygulamam.Columns("Q").columnwidth = 5
+
+        ' Builds a 10×17 template at AY1:BO10 (columns 51–67), made of a period header, weekday
+        ' times, weekend times and seven day labels. It is pasted into every teacher's letter and
+        ' cleared at the end.
+        excelUygulamam.Cells(1, 51).Value = "Ders"
+        excelUygulamam.Cells(1, 52).Value = "1"
+        excelUygulamam.Cells(1, 53).Value = "2"
+        excelUygulamam.Cells(1, 54).Value = "3"
+        excelUygulamam.Cells(1, 55).Value = "4"
+        excelUygulamam.Cells(1, 56).Value = "5"
+        excelUygulamam.Cells(1, 57).Value = "6"
+        excelUygulamam.Cells(1, 58).Value = "7"
+        excelUygulamam.Cells(1, 59).Value = "8"
+        excelUygulamam.Cells(1, 60).Value = "9"
+        excelUygulamam.Cells(1, 61).Value = "10"
+        excelUygulamam.Cells(1, 62).Value = "11"
+        excelUygulamam.Cells(1, 63).Value = "12"
+        excelUygulamam.Cells(1, 64).Value = "13"
+        excelUygulamam.Cells(1, 65).Value = "14"
+        excelUygulamam.Cells(1, 66).Value = "15"
+        excelUygulamam.Cells(1, 67).Value = "16"
+
+        excelUygulamam.Cells(2, 51).Value = "H.İÇİ"
+
+        For i = 2 To 17
+            ' For period p (i = p+1), the weekday cell joins column 1 of grid rows p-1 and p+15.
+            ' Period 1 uses rows 0 and 16, and period 16 uses rows 15 and 31. When both values are
+            ' only ":", the cell stays blank.
+            tabones = Trim(TABLO_SAATDataGridView.Rows(i - 2).Cells(1).Value) + " " + Trim(TABLO_SAATDataGridView.Rows(i + 14).Cells(1).Value)
+            If Not tabones = ": :" Then
+                excelUygulamam.Cells(2, i + 50).Value = tabones
+            End If
+        Next i
+
+        excelUygulamam.Cells(3, 51).Value = "H.SONU"
+
+        For i = 2 To 17
+            ' The weekend times use rows p+31 and p+47, for example rows 32 and 48 for period 1.
+            ' This means TABLO_SAATDataGridView must have at least 64 rows.
+            tabdrones = Trim(TABLO_SAATDataGridView.Rows(i + 30).Cells(1).Value) + " " + Trim(TABLO_SAATDataGridView.Rows(i + 46).Cells(1).Value)
+            If Not tabdrones = ": :" Then
+                excelUygulamam.Cells(3, i + 50).Value = tabdrones
+            End If
+        Next i
+
+
+        excelUygulamam.Cells(4, 51).Value = "Pazartesi"
+        excelUygulamam.Cells(5, 51).Value = "Salı"
+        excelUygulamam.Cells(6, 51).Value = "Çarşamba"
+        excelUygulamam.Cells(7, 51).Value = "Perşembe"
+        excelUygulamam.Cells(8, 51).Value = "Cuma"
+        excelUygulamam.Cells(9, 51).Value = "Cumartesi"
+        excelUygulamam.Cells(10, 51).Value = "Pazar"
+
+        '' Excel'e yazdirma
+        satirSayisi = DataGridView1.Rows.Count
+        kaciSatir = 1
+
+        ' One pass per teacher. Each pass writes a whole letter starting at ayButonSayisi and ends
+        ' by placing a manual page break after it.
+        For satir = 0 To satirSayisi - 1
+
+            pazartesiSaati = 0
+            saliSaati = 0
+            carsambaSaati = 0
+            persembeSaati = 0
+            cumaSaati = 0
+            cumartesiSaati = 0
+            pazarSaati = 0
+
+            ' Cesitler is emptied here and read after the seven day loops. In between, the only
+            ' calls are to Detay_Icin_Tabloya_Dagit, with each non-empty lesson text and its day
+            ' number 1–7.
+            Cesitler.Rows.Clear()
+
+            kullanilanSatir = ayButonSayisi
+
+            ' Grid index 0 corresponds to source row 6, matching where the teacher list was read
+            ' from.
+            topSatir = satir + 6
+
+
+            hesapKitap = Trim(DataGridView1.Rows(satir).Cells(0).Value)
+
+            ' Fills AsistanDataSet.ogretmen_bilgi for this teacher name.
+            ' Ogretmen_bilgiDataGridView shows the result, and its columns 2, 3 and 6 feed the
+            ' three right-hand lines of the letter.
+            Ogretmen_bilgiTableAdapter.Ogretmen_Bul(Me.AsistanDataSet.ogretmen_bilgi, hesapKitap)
+
+            If Me.Ogretmen_bilgiDataGridView.Rows.Count > 0 Then
+                bransi = Trim(Ogretmen_bilgiDataGridView.Rows(0).Cells(2).Value)
+                kurum = Trim(Ogretmen_bilgiDataGridView.Rows(0).Cells(3).Value)
+                tbdr = Trim(Ogretmen_bilgiDataGridView.Rows(0).Cells(6).Value)
+            Else
+                bransi = ""
+                kurum = ""
+                tbdr = ""
+            End If
+
+            excelUygulamam.Cells(ayButonSayisi, 1).Value = "T.C."
+            excelUygulamam.Cells(ayButonSayisi + 1, 1).Value = UCase(brs) & " KAYMAKAMLIĞI"
+            ' Each of the three title lines is merged across columns A to N so the text is centred
+            ' over the page width.
+            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi, 1), excelUygulamam.Cells(ayButonSayisi, 14)).Merge()
+            excelUygulamam.Cells(ayButonSayisi, 1).horizontalAlignment = 3
+            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi + 1, 1), excelUygulamam.Cells(ayButonSayisi + 1, 14)).Merge()
+            excelUygulamam.Cells(ayButonSayisi + 1, 1).horizontalAlignment = 3
+            excelUygulamam.Cells(ayButonSayisi + 2, 1).Value = UCase(kittanAdi)
+            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi + 2, 1), excelUygulamam.Cells(ayButonSayisi + 2, 14)).Merge()
+            excelUygulamam.Cells(ayButonSayisi + 2, 1).horizontalAlignment = 3
+
+            ayButonSayisi = ayButonSayisi + 3
+            excelUygulamam.Cells(ayButonSayisi, 1).Value = "Sayı : " & Trim(TextBox1.Text)
+            excelUygulamam.Cells(ayButonSayisi, 6).Value = "Sınıf Öğretmenliği : " & bransi
+            excelUygulamam.Cells(ayButonSayisi + 1, 1).Value = "Konu : Haftalık Ders Programı"
+            excelUygulamam.Cells(ayButonSayisi + 1, 6).Value = "Eğitici Kolu (Kulüp) : " & kurum
+            excelUygulamam.Cells(ayButonSayisi + 2, 1).Value = "Sayın " & UCase(hesapKitap)
+            excelUygulamam.Cells(ayButonSayisi + 2, 6).Value = "Nöbeti : " & tbdr
+            ' CDate converts the picker's displayed text back into a date. Concatenating it turns
+            ' the date into text in the current culture's format.
+            excelUygulamam.Cells(ayButonSayisi + 3, 1).Value = CDate(DateTimePicker1.Text) & " Tarihinde Başlayan Ders Programınız Aşağıdaki Gibidir."
+            excelUygulamam.Cells(ayButonSayisi + 3, 12).Value = "Kaşif ders programı"
+
+            ' The header took 3 rows and the subject block 4, so the lesson grid begins 7 rows
+            ' below the block start.
+            ayButonSayisi = ayButonSayisi + 4
+
+            programSatiri = ayButonSayisi
+
+            ' Pastes the template over A:Q, rows programSatiri to programSatiri+9. Sheet Paste
+            ' writes at the current selection, so the Select must come first.
+            excelUygulamam.Range(excelUygulamam.Cells(1, 51), excelUygulamam.Cells(10, 67)).Copy()
+            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi, 1), excelUygulamam.Cells(ayButonSayisi + 9, 17)).Select()
+            sayfalarim.Paste()
+
+            ' Skips the template's period and two time rows, so the cursor now sits on the Monday
+            ' row.
+            ayButonSayisi = ayButonSayisi + 3
+
+            ' The source column cursor restarts at D and runs through all day blocks in fixed
+            ' Monday-to-Sunday order. Source columns must therefore be grouped by day in that
+            ' order for lessons to land on the right day.
+            cikanSatir = 4
+
+            If PAZARTESI.Rows.Count > 0 Then
+
+                For i = 0 To PAZARTESI.Rows.Count - 1
+                    ' The period number chosen at scan time sets the output column. For example,
+                    ' period 3 goes to column D, because column A holds the day label.
+                    sira = PAZARTESI.Rows(i).Cells(0).Value
+                    tabs = Trim(excelDosyam.Cells(topSatir, cikanSatir).Value)
+                    If Len(tabs) > 0 Then
+                        Detay_Icin_Tabloya_Dagit(tabs, 1)
+                        ' The run of 16 spaces separating parts of a lesson text is shortened to
+                        ' one space for the grid cell. Cesitler keys are split on the same run
+                        ' later.
+                        tabs = tabs.Replace("                ", " ")
+                        excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
+                        ' Counts the day's non-empty lesson cells. This becomes the day's figure
+                        ' on the TOPLAM row.
+                        pazartesiSaati = pazartesiSaati + 1
+                        If sira = 14 Then
+                            KILIT = True
+                        End If
+                        If sira = 15 Then
+                            ADANMIS = True
+                        End If
+                        If sira = 16 Then
+                            guid = True
+                        End If
+
+                    End If
+                    ' Advances for every column, empty or not, so the source column stays matched
+                    ' with the next period in the day grid.
+                    cikanSatir = cikanSatir + 1
+                Next i
+
+            End If
+
+            ' The day row advances even when a day has no columns, keeping output rows aligned
+            ' with the pasted day labels.
+            ayButonSayisi = ayButonSayisi + 1
+
+            If SALI.Rows.Count > 0 Then
+
+                For i = 0 To SALI.Rows.Count - 1
+                    sira = SALI.Rows(i).Cells(0).Value
+                    tabs = Trim(excelDosyam.Cells(topSatir, cikanSatir).Value)
+                    If Len(tabs) > 0 Then
+                        Detay_Icin_Tabloya_Dagit(tabs, 2)
+                        tabs = tabs.Replace("                ", " ")
+                        excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
+                        saliSaati = saliSaati + 1
+                        If sira = 14 Then
+                            KILIT = True
+                        End If
+                        If sira = 15 Then
+                            ADANMIS = True
+                        End If
+                        If sira = 16 Then
+                            guid = True
+                        End If
+
+                    End If
+                    cikanSatir = cikanSatir + 1
+                Next i
+
+            End If
+
+            ayButonSayisi = ayButonSayisi + 1
+
+            If CARSAMBA.Rows.Count > 0 Then
+
+                For i = 0 To CARSAMBA.Rows.Count - 1
+                    sira = CARSAMBA.Rows(i).Cells(0).Value
+                    tabs = Trim(excelDosyam.Cells(topSatir, cikanSatir).Value)
+                    If Len(tabs) > 0 Then
+                        Detay_Icin_Tabloya_Dagit(tabs, 3)
+                        tabs = tabs.Replace("                ", " ")
+                        excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
+                        carsambaSaati = carsambaSaati + 1
+                        If sira = 14 Then
+                            KILIT = True
+                        End If
+                        If sira = 15 Then
+                            ADANMIS = True
+                        End If
+                        If sira = 16 Then
+                            guid = True
+                        End If
+
+                    End If
+                    cikanSatir = cikanSatir + 1
+                Next i
+
+            End If
+
+            ayButonSayisi = ayButonSayisi + 1
+
+            If PERSEMBE.Rows.Count > 0 Then
+
+                For i = 0 To PERSEMBE.Rows.Count - 1
+
+                    sira = PERSEMBE.Rows(i).Cells(0).Value
+                    tabs = Trim(excelDosyam.Cells(topSatir, cikanSatir).Value)
+                    If Len(tabs) > 0 Then
+                        Detay_Icin_Tabloya_Dagit(tabs, 4)
+                        tabs = tabs.Replace("                ", " ")
+                        excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
+                        persembeSaati = persembeSaati + 1
+                        If sira = 14 Then
+                            KILIT = True
+                        End If
+                        If sira = 15 Then
+                            ADANMIS = True
+                        End If
+                        If sira = 16 Then
+                            guid = True
+                        End If
+
+                    End If
+                    cikanSatir = cikanSatir + 1
+                Next i
+
+            End If
+
+            ayButonSayisi = ayButonSayisi + 1
+
+            If CUMA.Rows.Count > 0 Then
+
+                For i = 0 To CUMA.Rows.Count - 1
+
+                    sira = CUMA.Rows(i).Cells(0).Value
+                    tabs = Trim(excelDosyam.Cells(topSatir, cikanSatir).Value)
+                    If Len(tabs) > 0 Then
+                        Detay_Icin_Tabloya_Dagit(tabs, 5)
+                        tabs = tabs.Replace("                ", " ")
+                        excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
+                        cumaSaati = cumaSaati + 1
+                        If sira = 14 Then
+                            KILIT = True
+                        End If
+                        If sira = 15 Then
+                            ADANMIS = True
+                        End If
+                        If sira = 16 Then
+                            guid = True
+                        End If
+
+                    End If
+                    cikanSatir = cikanSatir + 1
+                Next i
+
+            End If
+
+            ayButonSayisi = ayButonSayisi + 1
+
+            If CUMARTESI.Rows.Count > 0 Then
+
+                For i = 0 To CUMARTESI.Rows.Count - 1
+
+                    sira = CUMARTESI.Rows(i).Cells(0).Value
+                    tabs = Trim(excelDosyam.Cells(topSatir, cikanSatir).Value)
+                    If Len(tabs) > 0 Then
+                        Detay_Icin_Tabloya_Dagit(tabs, 6)
+                        tabs = tabs.Replace("                ", " ")
+                        excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
+                        cumartesiSaati = cumartesiSaati + 1
+                        If sira = 14 Then
+                            KILIT = True
+                        End If
+                        If sira = 15 Then
+                            ADANMIS = True
+                        End If
+                        If sira = 16 Then
+                            guid = True
+                        End If
+
+                    End If
+                    cikanSatir = cikanSatir + 1
+                Next i
+
+            End If
+
+            ayButonSayisi = ayButonSayisi + 1
+
+            If PAZAR.Rows.Count > 0 Then
+
+                For i = 0 To PAZAR.Rows.Count - 1
+
+                    sira = PAZAR.Rows(i).Cells(0).Value
+                    tabs = Trim(excelDosyam.Cells(topSatir, cikanSatir).Value)
+                    If Len(tabs) > 0 Then
+                        Detay_Icin_Tabloya_Dagit(tabs, 7)
+                        tabs = tabs.Replace("                ", " ")
+                        excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
+                        pazarSaati = pazarSaati + 1
+                        If sira = 14 Then
+                            KILIT = True
+                        End If
+                        If sira = 15 Then
+                            ADANMIS = True
+                        End If
+                        If sira = 16 Then
+                            guid = True
+                        End If
+
+                    End If
+                    cikanSatir = cikanSatir + 1
+                Next i
+
+            End If
+
+            ' After the Sunday row the cursor sits just below the 10-row grid, at
+            ' programSatiri+10.
+            ayButonSayisi = ayButonSayisi + 1
+
+            excelUygulamam.Cells(ayButonSayisi, 1).Value = "Ogretmenin Verdiği Haftalık Ders Saati Sayısı : " & Trim(DataGridView1.Rows(satir).Cells(1).Value)
+            excelUygulamam.Cells(ayButonSayisi + 2, 1).Value = "Aslını Aldım"
+
+            ' Signature labels go in A:D on the left and K:N on the right. These are merged and
+            ' centred through the selection.
+            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi + 2, 1), excelUygulamam.Cells(ayButonSayisi + 2, 4)).Select()
+            excelUygulamam.Selection.Merge()
+            excelUygulamam.Selection.horizontalAlignment = 3
+            excelUygulamam.Cells(ayButonSayisi + 3, 1).Value = "..... / ..... / ....."
+            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi + 3, 1), excelUygulamam.Cells(ayButonSayisi + 3, 4)).Select()
+            excelUygulamam.Selection.Merge()
+            excelUygulamam.Selection.horizontalAlignment = 3
+            excelUygulamam.Cells(ayButonSayisi + 2, 11).Value = adress
+            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi + 2, 11), excelUygulamam.Cells(ayButonSayisi + 2, 14)).Select()
+            excelUygulamam.Selection.Merge()
+            excelUygulamam.Selection.horizontalAlignment = 3
+            excelUygulamam.Cells(ayButonSayisi + 3, 11).Value = "Okul Müdürü"
+            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi + 3, 11), excelUygulamam.Cells(ayButonSayisi + 3, 14)).Select()
+            excelUygulamam.Selection.Merge()
+            excelUygulamam.Selection.horizontalAlignment = 3
+
+            ' Grid formatting: black borders on all 10 rows, height 27 for the seven day rows and
+            ' 26 for the two time rows. The font is 7-point with wrap for lessons and 9-point for
+            ' the times.
+            excelUygulamam.Range(excelUygulamam.Cells(programSatiri, 1), excelUygulamam.Cells(ayButonSayisi - 1, 17)).Borders.Color = 0L
+            excelUygulamam.Range(excelUygulamam.Cells(programSatiri + 3, 2), excelUygulamam.Cells(ayButonSayisi - 1, 17)).rowheight = 27
+            excelUygulamam.Range(excelUygulamam.Cells(programSatiri + 1, 2), excelUygulamam.Cells(programSatiri + 2, 17)).rowheight = 26
+            excelUygulamam.Range(excelUygulamam.Cells(programSatiri + 1, 2), excelUygulamam.Cells(ayButonSayisi - 1, 17)).Select()
+            excelUygulamam.Selection.horizontalAlignment = 3
+            excelUygulamam.Selection.Font.Size = 7
+            excelUygulamam.Selection.WrapText = True
+            excelUygulamam.Range(excelUygulamam.Cells(programSatiri + 1, 2), excelUygulamam.Cells(programSatiri + 2, 17)).Font.Size = 9
+
+            ' Moves past the two signature rows and leaves blank rows before the per-class hour
+            ' table.
+            ayButonSayisi = ayButonSayisi + 6
+
+            ' Summary table header: class, lesson code, lesson name, one column per weekday, and
+            ' HS for the row total.
+            excelUygulamam.Cells(ayButonSayisi, 1).Value = "SINIF"
+            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi, 2), excelUygulamam.Cells(ayButonSayisi, 3)).Merge()
+            excelUygulamam.Cells(ayButonSayisi, 2).Value = "DERS"
+            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi, 4), excelUygulamam.Cells(ayButonSayisi, 6)).Merge()
+            excelUygulamam.Cells(ayButonSayisi, 4).Value = "DERS ADI"
+            excelUygulamam.Cells(ayButonSayisi, 7).Value = "PZT"
+            excelUygulamam.Cells(ayButonSayisi, 8).Value = "SALI"
+            excelUygulamam.Cells(ayButonSayisi, 9).Value = "ÇAR"
+            excelUygulamam.Cells(ayButonSayisi, 10).Value = "PRŞ"
+            excelUygulamam.Cells(ayButonSayisi, 11).Value = "CUMA"
+            excelUygulamam.Cells(ayButonSayisi, 12).Value = "CTESİ"
+            excelUygulamam.Cells(ayButonSayisi, 13).Value = "PZR"
+            excelUygulamam.Cells(ayButonSayisi, 14).Value = "HS"
+
+            If Cesitler.Rows.Count > 0 Then
+
+                ayButonSayisi = ayButonSayisi + 1
+
+                kaciSatir = ayButonSayisi
+                xtoplam = 0
+                For i = 0 To Cesitler.Rows.Count - 1
+                    udersgunu = Cesitler.Rows(i).Cells(1).Value
+                    udersadi2 = Cesitler.Rows(i).Cells(2).Value
+                    udersadi = Cesitler.Rows(i).Cells(3).Value
+                    derssaati = Cesitler.Rows(i).Cells(4).Value
+                    sinif = Cesitler.Rows(i).Cells(5).Value
+                    tabdrone = Cesitler.Rows(i).Cells(6).Value
+                    tabone = Cesitler.Rows(i).Cells(7).Value
+
+                    ' Val reads the leading number of each day cell and returns 0 for empty or
+                    ' non-numeric text. For example, "2", "", "1" and four blanks give x = 3.
+                    ' xtoplam sums x over all rows.
+                    x = Val(udersgunu) + Val(udersadi2) + Val(udersadi) + Val(derssaati) + Val(sinif) + Val(tabdrone) + Val(tabone)
+
+                    xtoplam = xtoplam + x
+
+                    ' Zero counts are turned into blank strings so the table shows empty cells
+                    ' instead of 0. This happens after x has already been computed.
+                    If Val(udersgunu) = 0 Then
+                        udersgunu = ""
+                    End If
+                    If Val(udersadi2) = 0 Then
+                        udersadi2 = ""
+                    End If
+                    If Val(udersadi) = 0 Then
+                        udersadi = ""
+                    End If
+                    If Val(derssaati) = 0 Then
+                        derssaati = ""
+                    End If
+                    If Val(sinif) = 0 Then
+                        sinif = ""
+                    End If
+                    If Val(tabdrone) = 0 Then
+                        tabdrone = ""
+                    End If
+                    If Val(tabone) = 0 Then
+                        tabone = ""
+                    End If
+
+                    ' The key in cell 0 must contain the 16-space separator. Part 0 is printed
+                    ' under DERS and passed to Ders_Adi_Bul for the name, and part 1 is printed
+                    ' under SINIF.
+                    udersadis11 = Split(Trim(Cesitler.Rows(i).Cells(0).Value), "                ")
+                    excelUygulamam.Cells(ayButonSayisi, 1).Value = udersadis11(1)
+                    excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi, 2), excelUygulamam.Cells(ayButonSayisi, 3)).Merge()
+                    excelUygulamam.Cells(ayButonSayisi, 2).Value = udersadis11(0)
+                    excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi, 4), excelUygulamam.Cells(ayButonSayisi, 6)).Merge()
+                    excelUygulamam.Cells(ayButonSayisi, 4).Value = Ders_Adi_Bul(Trim(udersadis11(0)))
+                    excelUygulamam.Cells(ayButonSayisi, 7).Value = udersgunu
+                    excelUygulamam.Cells(ayButonSayisi, 8).Value = udersadi2
+                    excelUygulamam.Cells(ayButonSayisi, 9).Value = udersadi
+                    excelUygulamam.Cells(ayButonSayisi, 10).Value = derssaati
+                    excelUygulamam.Cells(ayButonSayisi, 11).Value = sinif
+                    excelUygulamam.Cells(ayButonSayisi, 12).Value = tabdrone
+                    excelUygulamam.Cells(ayButonSayisi, 13).Value = tabone
+                    excelUygulamam.Cells(ayButonSayisi, 14).Value = x
+
+                    ayButonSayisi = ayButonSayisi + 1
+
+                Next i
+
+                ' Per-day totals on the TOPLAM row come from the lesson-cell counters, while HS
+                ' comes from the Cesitler sums. With no Cesitler rows, only the header row is
+                ' written.
+                excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi, 1), excelUygulamam.Cells(ayButonSayisi, 6)).Merge()
+                excelUygulamam.Cells(ayButonSayisi, 1).Value = "TOPLAM"
+                excelUygulamam.Cells(ayButonSayisi, 7).Value = pazartesiSaati
+                excelUygulamam.Cells(ayButonSayisi, 8).Value = saliSaati
+                excelUygulamam.Cells(ayButonSayisi, 9).Value = carsambaSaati
+                excelUygulamam.Cells(ayButonSayisi, 10).Value = persembeSaati
+                excelUygulamam.Cells(ayButonSayisi, 11).Value = cumaSaati
+                excelUygulamam.Cells(ayButonSayisi, 12).Value = cumartesiSaati
+                excelUygulamam.Cells(ayButonSayisi, 13).Value = pazarSaati
+                excelUygulamam.Cells(ayButonSayisi, 14).Value = xtoplam
+
+                ' Borders and 9-point font cover the rows from the first class row through TOPLAM.
+                ' The header row is outside this range.
+                excelUygulamam.Range(excelUygulamam.Cells(kaciSatir, 1), excelUygulamam.Cells(ayButonSayisi, 14)).Select()
+
+                excelUygulamam.Selection.Borders.Color = 0L
+                excelUygulamam.Selection.Font.Size = 9
+
+            End If
+
+            ' Leaves a gap after the table. The manual page break (-4135) is placed above this
+            ' row, so the next teacher's letter, which starts here, begins on a new page.
+            ayButonSayisi = ayButonSayisi + 2
+
+            sayfalarim.Rows(ayButonSayisi).PageBreak = -4135
+            ' Maps teacher progress onto 10–100%. For example, with 3 teachers, finishing the
+            ' first gives Int(90·1/3 + 10) = 40. An empty teacher list never enters the loop, so
+            ' there is no division by zero.
+            ExcelBekle.Text = "Isleminiz Gerceklestiriliyor." + Chr(13) + "Lutfen Bekleyiniz..." + Chr(13) + "% " + CStr(Int(90 * (satir + 1) / satirSayisi + 10))
+            ExcelBekle.Refresh()
+        Next satir
+
+        ' Unused period columns are deleted from right to left (17, 16, 15). Each deletion then
+        ' leaves the indices of the columns still to be checked unchanged.
+        If Not guid Then
+
+            excelUygulamam.Columns(17).Delete()
+
+        End If
+
+        If Not ADANMIS Then
+
+            excelUygulamam.Columns(16).Delete()
+
+        End If
+
+        If Not KILIT Then
+            excelUygulamam.Columns(15).Delete()
+        End If
+
+        ' Deleting columns shifts the template block left by one column each. With all three
+        ' removed it lies at AV1:BL10, which is the range cleared here.
+        excelUygulamam.Range("AV1:BL10").Clear()
+        excelUygulamam.Range(excelUygulamam.Cells(1, 1), excelUygulamam.Cells(1, 1)).Select()
+        ExcelBekle.Visible = False
+
+        ' The output instance becomes visible and is left open for the user. Only the source
+        ' instance is closed.
+        excelUygulamam.Visible = True
+
+        ' Closes the source workbook and quits its Excel instance. GC.Collect then lets its
+        ' runtime wrappers be finalised.
+        excelDosyam.Workbooks.Close() 'Exceli kapatıyoruz.
+        excelDosyam.Quit() 'Exceli yok ediyoruz.
+        GC.Collect()
+
+    End Sub
+
+End Class
