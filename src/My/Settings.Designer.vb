@@ -60,6 +60,25 @@ Namespace My
                 Return CType(Me("AsistanConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/Tampon/EskiVT.MDB")>  _
+        Public ReadOnly Property EskiVTConnectionString() As String
+            Get
+                Return CType(Me("EskiVTConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8765/lisans.html")>  _
+        Public ReadOnly Property LisansSayfasi() As String
+            Get
+                Return CType(Me("LisansSayfasi"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
