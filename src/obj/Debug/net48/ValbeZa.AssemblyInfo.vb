@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("ValbeZa"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Debug"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+33b8bc03e2fc7daf18f4d7a95309bec935465dc5"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+a28da065913cf9e035c6d901d409ab95d4758e1c"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("ValbeZa"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("ValbeZa"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0")> 
