@@ -286,12 +286,12 @@ Public Class Form1
                 End If
             Next
             ExcelHedef.Range("BX1267:BX1267").Select()
-            ExcelHedef.Selection.Font.Color = System.Drawing.Color.White
+            ExcelHedef.Selection.Font.Color = ColorTranslator.ToOle(System.Drawing.Color.White)
             ' Cells(1267, 76) is the same cell as BX1267, so the white font set just before
             ' applies to this value.
             ExcelHedef.Cells(1267, 76).Value = "KS600"
             ExcelHedef.Range("BX1667:BX1667").Select()
-            ExcelHedef.Selection.Font.Color = System.Drawing.Color.White
+            ExcelHedef.Selection.Font.Color = ColorTranslator.ToOle(System.Drawing.Color.White)
             ExcelHedef.Cells(1667, 76).Value = "KS600"
             ExcelHedef.Range("A1:A1").Select()
 

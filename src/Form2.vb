@@ -320,11 +320,11 @@ Public Class Form2
     End Sub
 
     Private Sub Label24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label24.Click
-        Form35.ShowDialog()
+        Form37.ShowDialog()
     End Sub
 
     Private Sub Label25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label25.Click
-        Form36.ShowDialog()
+        Form38.ShowDialog()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -3,19 +3,19 @@ Partial Public Class Form37
 
     ''' <summary>
     ''' Colour strings in "#RRGGBB" hex form. Load writes indices 0 through 50 without resizing, so
-    ''' the array must already hold at least 51 slots when the form loads.
+    ''' the array is declared with 51 slots.
     ''' </summary>
-    Public Renkler() As String
+    Public Renkler(50) As String
     ''' <summary>
     ''' Period start times in the order they appear in the period grid, filled from index 0. After
     ''' Load, only slots 0 to Ders_Miktari hold collected values.
     ''' </summary>
-    Public Baslangic_Saatleri() As String
+    Public Baslangic_Saatleri(31) As String
     ''' <summary>
     ''' Period end times, filled in step with Baslangic_Saatleri. Load compares the two counts so
     ''' that start n and end n describe the same period.
     ''' </summary>
-    Public Bitis_Saatleri() As String
+    Public Bitis_Saatleri(31) As String
     ''' <summary>
     ''' Index of the last collected start time, which is the start count minus one. It stays at -1
     ''' when the period grid has no rows.
@@ -56,7 +56,7 @@ Partial Public Class Form37
     ''' assignments for weekend days and the last period, then joins teacher rows to assignments to
     ''' fill lessons_dgv and card_dgv. The third pass depends on HAFTASONU_VARMI from the second.
     ''' </summary>
-    Private Sub Form37_Load(sender As Object, e As EventArgs)
+    Private Sub Form37_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If verbak.Text = "Y" Then
             Me.TABLO_SODTableAdapter.Fill(Me.PeryodDataSet.TABLO_SOD)
             Me.TABLO_ATAMATableAdapter.Fill(Me.PeryodDataSet.TABLO_ATAMA)
@@ -164,7 +164,8 @@ Partial Public Class Form37
                 ' the period table.
                 If j <> x Then
                     MsgBox("     Kasif Veritabanindan Alinan Ders Baslangic Saatlerinin Miktari Ile Ders Bitis Saatlerinin Miktari Birbirine Uymuyor. Bu Sebeple Veritabaniniz Disa Aktarilamiyor. Lutfen Kasif Programinizin Ders Saatleri Bölümünü Acin ve Baslangic Saati Olup da Bitisi 00:00 Olan veya Bitis Saati Olup da Baslangic Saati 00:00 Olan Saat Olup Olmadigini Kontrol Edin Varsa Duzeltin")
-                    Me.Dispose()
+                    Me.Close()
+                    Exit Sub
                 End If
                 ' For example, eight usable start rows and eight usable end rows give j = x = 8,
                 ' so Ders_Miktari becomes 7.
@@ -214,7 +215,8 @@ Partial Public Class Form37
                 ' is set.
                 If j <> x Then
                     MsgBox("     Kasif Veritabanindan Alinan Ders Baslangic Saatlerinin Miktari Ile Ders Bitis Saatlerinin Miktari Birbirine Uymuyor. Bu Sebeple Veritabaniniz Disa Aktarilamiyor. Lutfen Kasif Programinizin Ders Saatleri Bölümünü Acin ve Baslangic Saati Olup da Bitisi 00:00 Olan veya Bitis Saati Olup da Baslangic Saati 00:00 Olan Saat Olup Olmadigini Kontrol Edin Varsa Duzeltin")
-                    Me.Dispose()
+                    Me.Close()
+                    Exit Sub
                 End If
                 Ders_Miktari = j - 1                                            'j başlangıç değeri 0 dı o sebeple -1 ekledikki doğru ders mikarını yansıtabilelim
             End If

@@ -450,4 +450,28 @@ Partial Public Class Form37
 
     End Sub
 
+    ''' <summary>
+    ''' Lets the user pick the folder in which Button1 writes the XML file; the chosen folder goes
+    ''' into TextBox2.
+    ''' </summary>
+    Private Sub Label39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label39.Click
+        If FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            TextBox2.Text = FolderBrowserDialog1.SelectedPath
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Gives every lesson row of the class sinif_id (lessons_dgv column 1, Class ID) the id of that
+    ''' class's whole-class group in column 4 (Group ID), which Button1 writes as the lesson's
+    ''' groupids.
+    ''' </summary>
+    Private Sub lessons_dgv_groupid_ata(ByVal sinif_id As String, ByVal grup_id As Integer)
+        Dim i As Integer
+        For i = 0 To lessons_dgv.Rows.Count - 1
+            If Trim(lessons_dgv.Rows(i).Cells(1).Value) = Trim(sinif_id) Then
+                lessons_dgv.Rows(i).Cells(4).Value = grup_id
+            End If
+        Next
+    End Sub
+
 End Class

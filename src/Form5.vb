@@ -200,7 +200,7 @@ Public Class Form5
             adi = Trim(KurumBilgiDataGridView.Rows.Item(0).Cells(0).Value)
         End If
         Me.KurumBilgiTableAdapter.TumunuSil()
-        Me.KurumBilgiTableAdapter.Insert(Trim(adi), Trim(TextBox1.Text), Trim(TextBox3.Text), Trim(TextBox4.Text))
+        Me.KurumBilgiTableAdapter.Insert(Trim(adi), Trim(TextBox1.Text), Trim(TextBox3.Text), Trim(TextBox4.Text), Me.AsistanDataSet.KurumBilgi.Rows(0)("vt_yolu").ToString(), Me.AsistanDataSet.KurumBilgi.Rows(0)("Ilcesi").ToString(), Me.AsistanDataSet.KurumBilgi.Rows(0)("Muduru").ToString())
         MsgBox("          Gonderici Mail Bilgileriniz Basariyla Kaydedilmistir.", MsgBoxStyle.OkOnly, "Kayit Basarili")
     End Sub
 End Class

@@ -35,14 +35,14 @@ Friend Module VeriTabani
 
     ''' <summary>Runs a statement with positional values; returns the number of rows it touched.</summary>
     Function Calistir(ByVal baglanti As Global.Mono.Data.Sqlite.SqliteConnection, ByVal sql As String, ByVal ParamArray degerler() As Object) As Integer
-        Using komut As Global.Mono.Data.Sqlite.SqliteCommand = Komut(baglanti, sql, degerler)
+        Using komut As Global.Mono.Data.Sqlite.SqliteCommand = KomutYap(baglanti, sql, degerler)
             Return komut.ExecuteNonQuery()
         End Using
     End Function
 
     ''' <summary>Runs a query and returns the first column of its first row.</summary>
     Function Skaler(ByVal baglanti As Global.Mono.Data.Sqlite.SqliteConnection, ByVal sql As String, ByVal ParamArray degerler() As Object) As Object
-        Using komut As Global.Mono.Data.Sqlite.SqliteCommand = Komut(baglanti, sql, degerler)
+        Using komut As Global.Mono.Data.Sqlite.SqliteCommand = KomutYap(baglanti, sql, degerler)
             Return komut.ExecuteScalar()
         End Using
     End Function
@@ -50,12 +50,12 @@ Friend Module VeriTabani
     ''' <summary>Fills a table from a query, clearing it first when asked; returns the rows read.</summary>
     Function Doldur(ByVal baglanti As Global.Mono.Data.Sqlite.SqliteConnection, ByVal tablo As DataTable, ByVal temizle As Boolean, ByVal sql As String, ByVal ParamArray degerler() As Object) As Integer
         If temizle Then tablo.Clear()
-        Using adaptor As New Global.Mono.Data.Sqlite.SqliteDataAdapter(Komut(baglanti, sql, degerler))
+        Using adaptor As New Global.Mono.Data.Sqlite.SqliteDataAdapter(KomutYap(baglanti, sql, degerler))
             Return adaptor.Fill(tablo)
         End Using
     End Function
 
-    Private Function Komut(ByVal baglanti As Global.Mono.Data.Sqlite.SqliteConnection, ByVal sql As String, ByVal degerler() As Object) As Global.Mono.Data.Sqlite.SqliteCommand
+    Private Function KomutYap(ByVal baglanti As Global.Mono.Data.Sqlite.SqliteConnection, ByVal sql As String, ByVal degerler() As Object) As Global.Mono.Data.Sqlite.SqliteCommand
         Dim komut As New Global.Mono.Data.Sqlite.SqliteCommand(sql, baglanti)
         For Each deger As Object In degerler
             komut.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter With {.Value = If(deger, DBNull.Value)})

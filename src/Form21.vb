@@ -1,0 +1,5 @@
+Public Class Form21
+    Public Kadi As String
+    Public Sifre As String
+
+End Class

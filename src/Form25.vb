@@ -1,0 +1,5 @@
+Public Class Form25
+    Public Kadi As String
+    Public Sifre As String
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Form39
+
+End Class
