@@ -7,7 +7,7 @@ Public Class BaslangicTestleri
         Dim klasor As String = YeniKlasor()
         Dim uygulama As New ValbeZa.My.MyApplication()
         GetType(ValbeZa.My.MyApplication).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(uygulama, Nothing)
-        Dim menu As ValbeZa.Form2 = uygulama.MainForm
+        Dim menu As ValbeZa.Form2 = GetType(ValbeZa.My.MyApplication).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(uygulama)
         menu.Show()
         Assert.False(String.IsNullOrEmpty(menu.HardDiskNo))
         Assert.Contains("localhost", menu.Sayfa_Adresi)
