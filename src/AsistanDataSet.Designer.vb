@@ -430,9 +430,10 @@ Namespace AsistanDataSetTableAdapters
             End Using
         End Function
 
+        ''' <summary>Counts the clubs of this name. Access's = ignored case, so the name is compared with NOCASE (which folds the ASCII letters only).</summary>
         Public Overridable Function KulupSay(ByVal kulup_adi As String) As Integer
             Using baglanti As Global.Mono.Data.Sqlite.SqliteConnection = VeriTabani.Baglan(Global.ValbeZa.My.MySettings.Default.AsistanConnectionString)
-                Return CInt(VeriTabani.Skaler(baglanti, "SELECT COUNT(*) FROM kulupler WHERE kulup_adi = ?", kulup_adi))
+                Return CInt(VeriTabani.Skaler(baglanti, "SELECT COUNT(*) FROM kulupler WHERE kulup_adi = ? COLLATE NOCASE", kulup_adi))
             End Using
         End Function
     End Class
@@ -467,9 +468,10 @@ Namespace AsistanDataSetTableAdapters
             End Using
         End Function
 
+        ''' <summary>Counts the duty posts of this name. Access's = ignored case, so the name is compared with NOCASE (which folds the ASCII letters only).</summary>
         Public Overridable Function YerSay(ByVal nobet_yeri As String) As Integer
             Using baglanti As Global.Mono.Data.Sqlite.SqliteConnection = VeriTabani.Baglan(Global.ValbeZa.My.MySettings.Default.AsistanConnectionString)
-                Return CInt(VeriTabani.Skaler(baglanti, "SELECT COUNT(*) FROM nobet_yerleri WHERE nobet_yeri = ?", nobet_yeri))
+                Return CInt(VeriTabani.Skaler(baglanti, "SELECT COUNT(*) FROM nobet_yerleri WHERE nobet_yeri = ? COLLATE NOCASE", nobet_yeri))
             End Using
         End Function
     End Class
