@@ -6,8 +6,9 @@
 ''' </summary>
 Public Class Form7
     ''' <summary>
-    ''' Set by Button1: True when a record with the selected teacher's name was found. Button7 uses
-    ''' it to choose between updating that record and inserting a new one.
+    ''' Set by Button1: True when a record with the selected teacher's name was found; Button7 sets it
+    ''' True once it has inserted that record. Button7 uses it to choose between updating that record
+    ''' and inserting a new one.
     ''' </summary>
     Public Ogretmen_Kayit_Durumu As Boolean
     Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -387,6 +388,7 @@ Public Class Form7
                     ' sinif_ogretmenligi, kulubu, nobet_gunu, nobet_yeri, nobet_dagilimi. The two
                     ' nobet fields in the middle are saved empty.
                     Ogretmen_bilgiTableAdapter.Insert(Ogretmen_kah, Trim(Label11.Text), Trim(Label20.Text), Trim(Label21.Text), "", "", Trim(Label22.Text))
+                    Ogretmen_Kayit_Durumu = True
 
                 Else
 

@@ -32,8 +32,8 @@ Public Class Form8
 
         TABLO_SINIFTableAdapter.Fill(PeryodDataSet.TABLO_SINIF)
         If TABLO_SINIFDataGridView.Rows.Count > 0 Then
-            ' Names are read from the first grid column, which is bound to TABLO_SINIF; ComboBox1
-            ' is not cleared here, so a second click appends the names again.
+            ' Names are read from the first grid column, which is bound to TABLO_SINIF.
+            ComboBox1.Items.Clear()
             For i = 0 To TABLO_SINIFDataGridView.Rows.Count - 1
                 ComboBox1.Items.Add(Trim(TABLO_SINIFDataGridView.Rows(i).Cells(0).Value))
             Next
