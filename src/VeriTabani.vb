@@ -7,15 +7,17 @@ Friend Module VeriTabani
 
     ''' <summary>
     ''' Opens a connection from a connection string of App.config. The program's own database
-    ''' (Tampon\Asistan.MDB) is made from the schema shipped in the assembly when it is absent.
+    ''' (Tampon\Asistan.MDB) is made from the schema shipped in the assembly when it is absent; any
+    ''' other database must exist, as with Jet.
     ''' </summary>
     Function Baglan(ByVal baglantiCumlesi As String) As Global.Mono.Data.Sqlite.SqliteConnection
         Dim yol As String = DosyaYolu(baglantiCumlesi)
-        Dim yeni As Boolean = Not IO.File.Exists(yol)
+        Dim asistan As Boolean = baglantiCumlesi = My.Settings.AsistanConnectionString
+        Dim yeni As Boolean = asistan AndAlso Not IO.File.Exists(yol)
         If yeni Then IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(yol))
-        Dim baglanti As New Global.Mono.Data.Sqlite.SqliteConnection("Data Source=" & yol)
+        Dim baglanti As New Global.Mono.Data.Sqlite.SqliteConnection("Data Source=" & yol & If(asistan, "", ";FailIfMissing=True"))
         baglanti.Open()
-        If yeni AndAlso baglantiCumlesi = My.Settings.AsistanConnectionString Then
+        If yeni Then
             Using okuyucu As New IO.StreamReader(GetType(VeriTabani).Assembly.GetManifestResourceStream("ValbeZa.Asistan.sql"))
                 Calistir(baglanti, okuyucu.ReadToEnd())
             End Using
