@@ -1,0 +1,106 @@
+Imports System.Reflection
+Imports ValbeZa.AsistanDataSetTableAdapters
+
+''' <summary>
+''' Form29 ("Eski Versiyonlardan Veri Cekme", menu Label15): an older version's Asistan.mdb, made by the program from
+''' the shipped schema in another folder, is read through EskiVTDataSet and its rows are carried into the new
+''' Tampon\Asistan.MDB.
+''' </summary>
+Public Class EskiVersiyonTestleri
+
+    Private ReadOnly Tablolar As String() = {
+        "SELECT kulup_kodu, kulup_adi FROM kulupler",
+        "SELECT KurumAdi, MailAdresi, MailSifre, SMTPAdi, vt_yolu, Ilcesi, Muduru FROM KurumBilgi",
+        "SELECT nobet_yeri_kodu, nobet_yeri FROM nobet_yerleri",
+        "SELECT sinif_kodu, sinif_adi FROM siniflar",
+        "SELECT kayit_kodu, ogretmen, sinif_ogretmenligi, kulubu, nobet_gunu, nobet_yeri, nobet_dagilimi FROM ogretmen_bilgi"}
+
+    <Fact>
+    Public Sub Eski_veritabaninin_ogretmenleri_listelenir_ve_tum_kayitlari_yeni_versiyona_aktarilir()
+        Dim eski As String = EskiVeritabaniYap()
+        Dim klasor As String = YeniKlasor()
+        ' The new version already holds rows of its own; they give way to the old ones.
+        Call New kuluplerTableAdapter().Insert("K9", "Silinecek Kulup")
+        Call New ogretmen_bilgiTableAdapter().Insert("9", "YENİ ÖĞRETMEN", "", "", "", "", "")
+        Using mesajlar As New Mesajlar()
+            Form29Ac(Sub(f)
+                         f.VeriyoluTextBox.Text = eski
+                         Tikla(f, "Button9_Click")
+                         Assert.Equal({"AYŞE YILMAZ|9-A|Satranc|Pazartesi|Bahce", "MEHMET KARA|10-A|Kizilay|Sali Cuma|Kantin"},
+                                      f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.Value))))
+                         Tikla(f, "Button1_Click")
+                     End Sub)
+            Assert.Contains("Eski Veritabaninizdaki Veriler, Basariyla Alindi", mesajlar.Hepsi)
+        End Using
+        Assert.True(IO.File.Exists(IO.Path.Combine(klasor, "Tampon", "EskiVT.MDB")))
+        For Each sql As String In Tablolar
+            Assert.Equal(Satirlar(eski, sql), Satirlar(IO.Path.Combine(klasor, "Tampon", "Asistan.MDB"), sql))
+        Next
+    End Sub
+
+    ' ---- helpers ----
+
+    ''' <summary>
+    ''' An older version's database: the program makes a fresh Tampon\Asistan.MDB from its schema in a folder of its own,
+    ''' a few rows go in through its adapters, and the file is copied out as Asistan.mdb.
+    ''' </summary>
+    Private Function EskiVeritabaniYap() As String
+        Dim klasor As String = YeniKlasor()
+        Dim kurum As New KurumBilgiTableAdapter()
+        kurum.TumunuSil()
+        kurum.Insert("Eski Lise", "okul@gmail.com", "gizli", "smtp.gmail.com", "C:\Kasif\Data\peryod.mdb", "Merkez", "Ali Veli")
+        Dim kulupler As New kuluplerTableAdapter()
+        kulupler.Insert("K1", "Satranc")
+        kulupler.Insert("K2", "Kizilay")
+        Dim yerler As New nobet_yerleriTableAdapter()
+        yerler.Insert("N1", "Bahce")
+        yerler.Insert("N2", "Kantin")
+        Dim siniflar As New siniflarTableAdapter()
+        siniflar.Insert("S1", "9-A")
+        siniflar.Insert("S2", "10-A")
+        Dim ogretmenler As New ogretmen_bilgiTableAdapter()
+        ogretmenler.Insert("1", "AYŞE YILMAZ", "9-A", "Satranc", "Pazartesi", "Bahce", "Pazartesi (Bahce)")
+        ogretmenler.Insert("2", "MEHMET KARA", "10-A", "Kizilay", "Sali Cuma", "Kantin", "Sali (Kantin) Cuma (Kantin)")
+        Dim yol As String = IO.Path.Combine(klasor, "Eski", "Asistan.mdb")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(yol))
+        IO.File.Copy(IO.Path.Combine(klasor, "Tampon", "Asistan.MDB"), yol)
+        Return yol
+    End Function
+
+    ''' <summary>Rows of a query, each joined by "|".</summary>
+    Private Function Satirlar(ByVal yol As String, ByVal sql As String) As String()
+        Return Sorgu(yol, sql).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Starts the menu as the program does and clicks its Label15 (Form29.ShowDialog); once Form29 is shown, a timer runs
+    ''' the steps on it and closes it unless the steps did (its transfer disposes it). A failure is thrown again afterwards.
+    ''' </summary>
+    Private Sub Form29Ac(ByVal adimlar As Action(Of ValbeZa.Form29))
+        Dim uygulama As New ValbeZa.My.MyApplication()
+        GetType(ValbeZa.My.MyApplication).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(uygulama, Nothing)
+        Dim menu As ValbeZa.Form2 = GetType(ValbeZa.My.MyApplication).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(uygulama)
+        menu.Show()
+        Dim hata As Exception = Nothing
+        Dim zamanlayici As New Timer With {.Interval = 50}
+        AddHandler zamanlayici.Tick, Sub()
+                                         Dim pencere As ValbeZa.Form29 = Application.OpenForms.OfType(Of ValbeZa.Form29)().FirstOrDefault(Function(f) f.Visible)
+                                         If pencere Is Nothing Then Exit Sub
+                                         zamanlayici.Stop()
+                                         Try
+                                             adimlar(pencere)
+                                         Catch ex As Exception
+                                             hata = ex
+                                         End Try
+                                         If Not pencere.IsDisposed Then
+                                             pencere.Close()
+                                             pencere.Dispose()
+                                         End If
+                                     End Sub
+        zamanlayici.Start()
+        Tikla(menu, "Label15_Click")
+        zamanlayici.Dispose()
+        menu.Close()
+        If hata IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(hata).Throw()
+    End Sub
+End Class
