@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports ValbeZa.AsistanDataSetTableAdapters
 
 ''' <summary>
@@ -284,11 +283,6 @@ Public Class AktarimTestleri
     Private ReadOnly Property Mailler As New OgretmenMailBilgiTableAdapter()
     Private ReadOnly Property Kurum As New KurumBilgiTableAdapter()
 
-    ''' <summary>The program's own database in the test folder.</summary>
-    Private Function Asistan(ByVal klasor As String) As String
-        Return IO.Path.Combine(klasor, "Tampon", "Asistan.MDB")
-    End Function
-
     ''' <summary>Runs a statement on a SQLite file (to empty a table of the sample timetable database).</summary>
     Private Sub Calistir(ByVal yol As String, ByVal sql As String)
         Using baglanti As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & yol)
@@ -298,15 +292,6 @@ Public Class AktarimTestleri
             End Using
         End Using
     End Sub
-
-    ''' <summary>Writes a one-sheet workbook filled by doldur.</summary>
-    Private Function KitapYap(ByVal yol As String, ByVal doldur As Action(Of ClosedXML.Excel.IXLWorksheet)) As String
-        Using kitap As New ClosedXML.Excel.XLWorkbook()
-            doldur(kitap.AddWorksheet("Sayfa1"))
-            kitap.SaveAs(yol)
-        End Using
-        Return yol
-    End Function
 
     ''' <summary>The texts of one column of a grid, blank cells as "".</summary>
     Private Function Sutun(ByVal grid As DataGridView, ByVal i As Integer) As String()
@@ -325,11 +310,6 @@ Public Class AktarimTestleri
         Return klasor
     End Function
 
-    ''' <summary>Rows of a query, each joined by "|".</summary>
-    Private Function Satirlar(ByVal yol As String, ByVal sql As String) As String()
-        Return Sorgu(yol, sql).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
-    End Function
-
     ''' <summary>
     ''' Opens Form26 directly (the menu opens it behind the licence check), clicks its "Ders Programi Ayarlari"
     ''' (Form16.ShowDialog) and runs the steps on Form16.
@@ -341,50 +321,11 @@ Public Class AktarimTestleri
 
     ''' <summary>Starts the menu as the program does and clicks its Button4 (Form5.ShowDialog), then runs the steps on Form5.</summary>
     Private Sub Form5Ac(ByVal adimlar As Action(Of ValbeZa.Form5))
-        Dim menu As ValbeZa.Form2 = MenuAc()
-        Ac(Of ValbeZa.Form5)(Sub() Tikla(menu, "Button4_Click"), adimlar)
-        menu.Close()
+        MenudenAc("Button4_Click", adimlar)
     End Sub
 
     ''' <summary>Starts the menu as the program does and clicks its Button1 (Form1.ShowDialog), then runs the steps on Form1.</summary>
     Private Sub Form1Ac(ByVal adimlar As Action(Of ValbeZa.Form1))
-        Dim menu As ValbeZa.Form2 = MenuAc()
-        Ac(Of ValbeZa.Form1)(Sub() Tikla(menu, "Button1_Click"), adimlar)
-        menu.Close()
-    End Sub
-
-    Private Function MenuAc() As ValbeZa.Form2
-        Dim uygulama As New ValbeZa.My.MyApplication()
-        GetType(ValbeZa.My.MyApplication).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(uygulama, Nothing)
-        Dim menu As ValbeZa.Form2 = GetType(ValbeZa.My.MyApplication).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(uygulama)
-        menu.Show()
-        Return menu
-    End Function
-
-    ''' <summary>
-    ''' Runs acan, which shows a T modally; once the T is shown, a timer runs the steps on it, then closes and disposes it
-    ''' (so the next opening gets a fresh default instance). A failure inside the steps is thrown again afterwards.
-    ''' </summary>
-    Private Sub Ac(Of T As Form)(ByVal acan As Action, ByVal adimlar As Action(Of T))
-        Dim hata As Exception = Nothing
-        Dim zamanlayici As New Timer With {.Interval = 50}
-        AddHandler zamanlayici.Tick, Sub()
-                                         Dim pencere As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                                         If pencere Is Nothing Then Exit Sub
-                                         zamanlayici.Stop()
-                                         Try
-                                             adimlar(pencere)
-                                         Catch ex As Exception
-                                             hata = ex
-                                         End Try
-                                         If Not pencere.IsDisposed Then
-                                             pencere.Close()
-                                             pencere.Dispose()
-                                         End If
-                                     End Sub
-        zamanlayici.Start()
-        acan()
-        zamanlayici.Dispose()
-        If hata IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(hata).Throw()
+        MenudenAc("Button1_Click", adimlar)
     End Sub
 End Class

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Xml.Linq
 
 ''' <summary>
@@ -96,48 +95,8 @@ Public Class DisaAktarmaTestleri
         Assert.Equal("", Sorgu(Asistan(klasor), "SELECT vt_yolu FROM KurumBilgi").Rows(0)(0))
     End Sub
 
-    ''' <summary>The program's own database in the test folder.</summary>
-    Private Function Asistan(ByVal klasor As String) As String
-        Return IO.Path.Combine(klasor, "Tampon", "Asistan.MDB")
-    End Function
-
-    ''' <summary>The rows of a query on the sample, each as its values joined by "|".</summary>
-    Private Function Satirlar(ByVal yol As String, ByVal sql As String) As String()
-        Return Sorgu(yol, sql).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
-    End Function
-
     ''' <summary>The elements of one section of the written XML, each as the given attributes joined by "|".</summary>
     Private Function Ogeler(ByVal xml As XElement, ByVal bolum As String, ByVal ParamArray nitelikler() As String) As String()
         Return xml.Element(bolum).Elements().Select(Function(o) String.Join("|", nitelikler.Select(Function(n) o.Attribute(n).Value))).ToArray()
     End Function
-
-    ''' <summary>
-    ''' Starts the menu as the program does and clicks the given label (its ShowDialog); once the screen is shown, a
-    ''' timer runs the steps on it and closes it, then the menu is closed. A failure inside the steps is thrown again
-    ''' afterwards.
-    ''' </summary>
-    Private Sub MenudenAc(Of T As Form)(ByVal isleyici As String, ByVal adimlar As Action(Of T))
-        Dim uygulama As New ValbeZa.My.MyApplication()
-        GetType(ValbeZa.My.MyApplication).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(uygulama, Nothing)
-        Dim menu As ValbeZa.Form2 = GetType(ValbeZa.My.MyApplication).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(uygulama)
-        menu.Show()
-        Dim hata As Exception = Nothing
-        Dim zamanlayici As New Timer With {.Interval = 50}
-        AddHandler zamanlayici.Tick, Sub()
-                                         Dim ekran As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                                         If ekran Is Nothing Then Exit Sub
-                                         zamanlayici.Stop()
-                                         Try
-                                             adimlar(ekran)
-                                         Catch ex As Exception
-                                             hata = ex
-                                         End Try
-                                         ekran.Close()
-                                     End Sub
-        zamanlayici.Start()
-        Tikla(menu, isleyici)
-        zamanlayici.Dispose()
-        menu.Close()
-        If hata IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(hata).Throw()
-    End Sub
 End Class

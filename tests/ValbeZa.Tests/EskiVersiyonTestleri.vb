@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports ValbeZa.AsistanDataSetTableAdapters
 
 ''' <summary>
@@ -34,7 +33,7 @@ Public Class EskiVersiyonTestleri
         End Using
         Assert.True(IO.File.Exists(IO.Path.Combine(klasor, "Tampon", "EskiVT.MDB")))
         For Each sql As String In Tablolar
-            Assert.Equal(Satirlar(eski, sql), Satirlar(IO.Path.Combine(klasor, "Tampon", "Asistan.MDB"), sql))
+            Assert.Equal(Satirlar(eski, sql), Satirlar(Asistan(klasor), sql))
         Next
     End Sub
 
@@ -63,44 +62,15 @@ Public Class EskiVersiyonTestleri
         ogretmenler.Insert("2", "MEHMET KARA", "10-A", "Kizilay", "Sali Cuma", "Kantin", "Sali (Kantin) Cuma (Kantin)")
         Dim yol As String = IO.Path.Combine(klasor, "Eski", "Asistan.mdb")
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(yol))
-        IO.File.Copy(IO.Path.Combine(klasor, "Tampon", "Asistan.MDB"), yol)
+        IO.File.Copy(Asistan(klasor), yol)
         Return yol
     End Function
 
-    ''' <summary>Rows of a query, each joined by "|".</summary>
-    Private Function Satirlar(ByVal yol As String, ByVal sql As String) As String()
-        Return Sorgu(yol, sql).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
-    End Function
-
     ''' <summary>
-    ''' Starts the menu as the program does and clicks its Label15 (Form29.ShowDialog); once Form29 is shown, a timer runs
-    ''' the steps on it and closes it unless the steps did (its transfer disposes it). A failure is thrown again afterwards.
+    ''' Starts the menu as the program does and clicks its Label15 (Form29.ShowDialog), then runs the steps on Form29 and
+    ''' closes it unless the steps did (its transfer disposes it).
     ''' </summary>
     Private Sub Form29Ac(ByVal adimlar As Action(Of ValbeZa.Form29))
-        Dim uygulama As New ValbeZa.My.MyApplication()
-        GetType(ValbeZa.My.MyApplication).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(uygulama, Nothing)
-        Dim menu As ValbeZa.Form2 = GetType(ValbeZa.My.MyApplication).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(uygulama)
-        menu.Show()
-        Dim hata As Exception = Nothing
-        Dim zamanlayici As New Timer With {.Interval = 50}
-        AddHandler zamanlayici.Tick, Sub()
-                                         Dim pencere As ValbeZa.Form29 = Application.OpenForms.OfType(Of ValbeZa.Form29)().FirstOrDefault(Function(f) f.Visible)
-                                         If pencere Is Nothing Then Exit Sub
-                                         zamanlayici.Stop()
-                                         Try
-                                             adimlar(pencere)
-                                         Catch ex As Exception
-                                             hata = ex
-                                         End Try
-                                         If Not pencere.IsDisposed Then
-                                             pencere.Close()
-                                             pencere.Dispose()
-                                         End If
-                                     End Sub
-        zamanlayici.Start()
-        Tikla(menu, "Label15_Click")
-        zamanlayici.Dispose()
-        menu.Close()
-        If hata IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(hata).Throw()
+        MenudenAc("Label15_Click", adimlar)
     End Sub
 End Class

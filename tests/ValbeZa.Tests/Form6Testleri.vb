@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The settings screen (Form6, "Kurum Bilgileri ve Carsaf Listeler"), opened from the menu's Label5 as the user opens
 ''' it, on a Tampon\Asistan.MDB made from the shipped schema and the sample data of stubs/kasif.
@@ -178,11 +176,6 @@ Public Class Form6Testleri
         Assert.False(IO.Directory.Exists(IO.Path.Combine(klasor, "Guncel")))
     End Sub
 
-    ''' <summary>The program's own database in the test folder.</summary>
-    Private Function Asistan(ByVal klasor As String) As String
-        Return IO.Path.Combine(klasor, "Tampon", "Asistan.MDB")
-    End Function
-
     ''' <summary>Types a name into the box and clicks its "Listeye Ekle".</summary>
     Private Sub Ekle(ByVal ayarlar As ValbeZa.Form6, ByVal kutu As TextBox, ByVal isleyici As String, ByVal ad As String)
         kutu.Text = ad
@@ -191,32 +184,8 @@ Public Class Form6Testleri
         Threading.Thread.Sleep(20)
     End Sub
 
-    ''' <summary>
-    ''' Starts the menu as the program does and clicks its Label5 (Form6.ShowDialog); once Form6 is shown, a timer runs
-    ''' the steps on it and closes it, then the menu is closed. A failure inside the steps is thrown again afterwards.
-    ''' </summary>
+    ''' <summary>Starts the menu as the program does and clicks its Label5 (Form6.ShowDialog), then runs the steps on Form6.</summary>
     Private Sub Form6Ac(ByVal adimlar As Action(Of ValbeZa.Form6))
-        Dim uygulama As New ValbeZa.My.MyApplication()
-        GetType(ValbeZa.My.MyApplication).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(uygulama, Nothing)
-        Dim menu As ValbeZa.Form2 = GetType(ValbeZa.My.MyApplication).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(uygulama)
-        menu.Show()
-        Dim hata As Exception = Nothing
-        Dim zamanlayici As New Timer With {.Interval = 50}
-        AddHandler zamanlayici.Tick, Sub()
-                                         Dim ayarlar As ValbeZa.Form6 = Application.OpenForms.OfType(Of ValbeZa.Form6)().FirstOrDefault(Function(f) f.Visible)
-                                         If ayarlar Is Nothing Then Exit Sub
-                                         zamanlayici.Stop()
-                                         Try
-                                             adimlar(ayarlar)
-                                         Catch ex As Exception
-                                             hata = ex
-                                         End Try
-                                         ayarlar.Close()
-                                     End Sub
-        zamanlayici.Start()
-        Tikla(menu, "Label5_Click")
-        zamanlayici.Dispose()
-        menu.Close()
-        If hata IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(hata).Throw()
+        MenudenAc("Label5_Click", adimlar)
     End Sub
 End Class

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports ValbeZa.AsistanDataSetTableAdapters
 
 ''' <summary>
@@ -347,11 +346,6 @@ Public Class NobetTestleri
         Return klasor
     End Function
 
-    ''' <summary>The program's own database in the test folder.</summary>
-    Private Function Asistan(ByVal klasor As String) As String
-        Return IO.Path.Combine(klasor, "Tampon", "Asistan.MDB")
-    End Function
-
     ''' <summary>Clicks the teacher's row in Form7's list.</summary>
     Private Sub Sec(ByVal f As ValbeZa.Form7, ByVal ad As String)
         f.DataGridView1.CurrentCell = f.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(0).Value = ad).Cells(0)
@@ -364,50 +358,11 @@ Public Class NobetTestleri
 
     ''' <summary>Starts the menu as the program does and clicks its Label6 (Form7.ShowDialog), then runs the steps on Form7.</summary>
     Private Sub Form7Ac(ByVal adimlar As Action(Of ValbeZa.Form7))
-        Dim menu As ValbeZa.Form2 = MenuAc()
-        Ac(Of ValbeZa.Form7)(Sub() Tikla(menu, "Label6_Click"), adimlar)
-        menu.Close()
+        MenudenAc("Label6_Click", adimlar)
     End Sub
 
     ''' <summary>Starts the menu as the program does and clicks its Label7 (Form34.ShowDialog), then runs the steps on Form34.</summary>
     Private Sub Form34Ac(ByVal adimlar As Action(Of ValbeZa.Form34))
-        Dim menu As ValbeZa.Form2 = MenuAc()
-        Ac(Of ValbeZa.Form34)(Sub() Tikla(menu, "Label7_Click"), adimlar)
-        menu.Close()
-    End Sub
-
-    Private Function MenuAc() As ValbeZa.Form2
-        Dim uygulama As New ValbeZa.My.MyApplication()
-        GetType(ValbeZa.My.MyApplication).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(uygulama, Nothing)
-        Dim menu As ValbeZa.Form2 = GetType(ValbeZa.My.MyApplication).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(uygulama)
-        menu.Show()
-        Return menu
-    End Function
-
-    ''' <summary>
-    ''' Runs acan, which shows a T modally; once the T is shown, a timer runs the steps on it, then closes and disposes it
-    ''' (so the next opening gets a fresh default instance). A failure inside the steps is thrown again afterwards.
-    ''' </summary>
-    Private Sub Ac(Of T As Form)(ByVal acan As Action, ByVal adimlar As Action(Of T))
-        Dim hata As Exception = Nothing
-        Dim zamanlayici As New Timer With {.Interval = 50}
-        AddHandler zamanlayici.Tick, Sub()
-                                         Dim pencere As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
-                                         If pencere Is Nothing Then Exit Sub
-                                         zamanlayici.Stop()
-                                         Try
-                                             adimlar(pencere)
-                                         Catch ex As Exception
-                                             hata = ex
-                                         End Try
-                                         If Not pencere.IsDisposed Then
-                                             pencere.Close()
-                                             pencere.Dispose()
-                                         End If
-                                     End Sub
-        zamanlayici.Start()
-        acan()
-        zamanlayici.Dispose()
-        If hata IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(hata).Throw()
+        MenudenAc("Label7_Click", adimlar)
     End Sub
 End Class

@@ -47,6 +47,72 @@ Public Module Ortam
     Public Sub Tikla(ByVal form As Object, ByVal isleyici As String)
         form.GetType().GetMethod(isleyici, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(form, New Object() {form, EventArgs.Empty})
     End Sub
+
+    ''' <summary>The program's own database in the test folder.</summary>
+    Public Function Asistan(ByVal klasor As String) As String
+        Return IO.Path.Combine(klasor, "Tampon", "Asistan.MDB")
+    End Function
+
+    ''' <summary>The rows of a query on a SQLite file, each as its values joined by "|".</summary>
+    Public Function Satirlar(ByVal yol As String, ByVal sql As String) As String()
+        Return Sorgu(yol, sql).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
+    End Function
+
+    ''' <summary>Writes a one-sheet workbook filled by doldur.</summary>
+    Public Function KitapYap(ByVal yol As String, ByVal doldur As Action(Of ClosedXML.Excel.IXLWorksheet)) As String
+        Using kitap As New ClosedXML.Excel.XLWorkbook()
+            doldur(kitap.AddWorksheet("Sayfa1"))
+            kitap.SaveAs(yol)
+        End Using
+        Return yol
+    End Function
+
+    ''' <summary>The menu as the start makes it (Form2 with the computer code and the licence page set), shown.</summary>
+    Public Function MenuAc() As ValbeZa.Form2
+        Dim uygulama As New ValbeZa.My.MyApplication()
+        GetType(ValbeZa.My.MyApplication).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(uygulama, Nothing)
+        Dim menu As ValbeZa.Form2 = GetType(ValbeZa.My.MyApplication).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(uygulama)
+        menu.Show()
+        Return menu
+    End Function
+
+    ''' <summary>Starts the menu as the program does, clicks the given handler of it (T.ShowDialog), runs the steps on the T (see Ac) and closes the menu.</summary>
+    Public Sub MenudenAc(Of T As Form)(ByVal isleyici As String, ByVal adimlar As Action(Of T))
+        Dim menu As ValbeZa.Form2 = MenuAc()
+        Ac(Of T)(Sub() Tikla(menu, isleyici), adimlar)
+        menu.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Runs acan, which shows a T modally; once the T is shown, a timer runs the steps (if any) on it, then closes and
+    ''' disposes it unless the steps did (so the next opening gets a fresh default instance). Returns its title (Nothing
+    ''' if none opened); a failure inside the steps is thrown again afterwards.
+    ''' </summary>
+    Public Function Ac(Of T As Form)(ByVal acan As Action, Optional ByVal adimlar As Action(Of T) = Nothing) As String
+        Dim baslik As String = Nothing
+        Dim hata As Exception = Nothing
+        Dim zamanlayici As New Timer With {.Interval = 50}
+        AddHandler zamanlayici.Tick, Sub()
+                                         Dim pencere As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                         If pencere Is Nothing Then Exit Sub
+                                         zamanlayici.Stop()
+                                         baslik = pencere.Text
+                                         Try
+                                             If adimlar IsNot Nothing Then adimlar(pencere)
+                                         Catch ex As Exception
+                                             hata = ex
+                                         End Try
+                                         If Not pencere.IsDisposed Then
+                                             pencere.Close()
+                                             pencere.Dispose()
+                                         End If
+                                     End Sub
+        zamanlayici.Start()
+        acan()
+        zamanlayici.Dispose()
+        If hata IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(hata).Throw()
+        Return baslik
+    End Function
 End Module
 
 ''' <summary>
