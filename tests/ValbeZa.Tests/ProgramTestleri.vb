@@ -248,15 +248,6 @@ Public Class ProgramTestleri
         Return adresler.Select(Function(a) sayfa.Cell(a).GetString()).ToArray()
     End Function
 
-    ''' <summary>The menu as the start makes it (Form2 with the computer code and the licence page set).</summary>
-    Private Function MenuAc() As ValbeZa.Form2
-        Dim uygulama As New ValbeZa.My.MyApplication()
-        GetType(ValbeZa.My.MyApplication).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(uygulama, Nothing)
-        Dim menu As ValbeZa.Form2 = GetType(ValbeZa.My.MyApplication).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(uygulama)
-        menu.Show()
-        Return menu
-    End Function
-
     ''' <summary>Clicks a menu label; the licence page never loads under Mono, so a timer marks it loaded, and the
     ''' licence check then fails on the missing document before the screen behind it opens.</summary>
     Private Sub LisanstaDurur(ByVal menu As ValbeZa.Form2, ByVal etiket As String)
