@@ -130,7 +130,8 @@ Public Class Form10
         ' "Bahce" with the other days on "Yok" give "Pazartesi (Kantin) Carsamba (Bahce)". If
         ' every day is "Yok", the result is an empty string.
         Form7.Label22.Text = Trim(sorgu_str_giris)
-        ' The dialog is disposed only after the result has been written to Form7.
+        ' The dialog is closed and disposed only after the result has been written to Form7.
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

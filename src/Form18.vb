@@ -167,12 +167,13 @@ X:      Return (1)
     End Sub
 
     ''' <summary>
-    ''' Blanks both browsers, hides the ExcelBekle label on Form16, then disposes this form.
+    ''' Blanks both browsers, hides the ExcelBekle label on Form16, then closes and disposes this form.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.WebBrowser1.Navigate("about:blank")
         Me.WebBrowser2.Navigate("about:blank")
         Form16.ExcelBekle.Visible = False
+        Me.Close()
         Me.Dispose()
     End Sub
 

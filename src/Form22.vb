@@ -130,12 +130,13 @@ Public Class Form22
     End Sub
 
     ''' <summary>
-    ''' Blanks both browsers and hides Form16's wait label before disposing of this form.
+    ''' Blanks both browsers and hides Form16's wait label before closing and disposing of this form.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         WebBrowser1.Navigate("about:blank")
         WebBrowser2.Navigate("about:blank")
         Form16.ExcelBekle.Visible = False
+        Me.Close()
         Me.Dispose()
     End Sub
     ''' <summary>

@@ -100,6 +100,7 @@ Public Class Form23
         WebBrowser1.Navigate("about:blank")
         WebBrowser2.Navigate("about:blank")
         Form16.ExcelBekle.Visible = False
+        Me.Close()
         Me.Dispose()
     End Sub
     Private Sub WebBrowser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted

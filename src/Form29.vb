@@ -198,7 +198,8 @@ Public Class Form29
     ExcelBekle.Visible = False
 
     MsgBox("          Eski Veritabaninizdaki Veriler, Basariyla Alindi.!", MsgBoxStyle.OkOnly, "Islem Basarili")
-    ' Disposing closes the form, which drops the loaded old data with it.
+    ' Closing and disposing the form drops the loaded old data with it.
+    Me.Close()
     Me.Dispose()
 
   End Sub

@@ -44,13 +44,14 @@ Public Class Form8
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim SinifAdi As String
         ' With no classes loaded, an empty name is sent to Form7.Label20 and the dialog is then
-        ' disposed.
+        ' closed and disposed.
         If ComboBox1.Items.Count = 0 Then
             SinifAdi = ""
         Else
             SinifAdi = Trim(ComboBox1.Text)
         End If
         Form7.Label20.Text = SinifAdi
+        Close()
         Dispose()
     End Sub
 End Class

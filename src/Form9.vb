@@ -17,6 +17,7 @@ Public Class Form9
             KulupAdi = Trim(KuluplerComboBox.Text)
         End If
         Form7.Label21.Text = KulupAdi
+        Close()
         Dispose()
     End Sub
 End Class

@@ -68,9 +68,12 @@ Public Class EskiVersiyonTestleri
 
     ''' <summary>
     ''' Starts the menu as the program does and clicks its Label15 (Form29.ShowDialog), then runs the steps on Form29 and
-    ''' closes it unless the steps did (its transfer disposes it).
+    ''' closes it unless the steps did (its transfer closes it); the menu must then take input again.
     ''' </summary>
     Private Sub Form29Ac(ByVal adimlar As Action(Of ValbeZa.Form29))
-        MenudenAc("Label15_Click", adimlar)
+        Dim menu As ValbeZa.Form2 = MenuAc()
+        Ac(Of ValbeZa.Form29)(Sub() Tikla(menu, "Label15_Click"), adimlar)
+        Assert.True(menu.Enabled)
+        menu.Close()
     End Sub
 End Class

@@ -54,23 +54,30 @@ Public Class NobetTestleri
     End Sub
 
     <Fact>
-    Public Sub Sinif_Kasif_veritabaninin_kopyasindan_secilir()
+    Public Sub Sinif_Kasif_veritabaninin_kopyasindan_secilir_ve_kaydedilir()
         Dim klasor As String = Hazirla()
         Dim peryod As String = PeryodYap(IO.Path.Combine(klasor, "Kasif", "Data", "peryod.mdb"))
         Kurum.YolGuncelle(peryod)
-        Form7Ac(Sub(f)
-                    Tikla(f, "Button2_Click")
-                    Sec(f, "AYŞE YILMAZ")
-                    Tikla(f, "Button1_Click")
-                    Ac(Of ValbeZa.Form8)(Sub() Tikla(f, "Button6_Click"),
-                                         Sub(s)
-                                             Tikla(s, "Button1_Click")
-                                             Assert.Equal({"9-A", "9-B", "10-A"}, s.ComboBox1.Items.Cast(Of String)())
-                                             s.ComboBox1.SelectedIndex = 2
-                                             Tikla(s, "Button2_Click")
-                                         End Sub)
-                    Assert.Equal("10-A", f.Label20.Text)
-                End Sub)
+        Using mesajlar As New Mesajlar()
+            Form7Ac(Sub(f)
+                        Tikla(f, "Button2_Click")
+                        Sec(f, "AYŞE YILMAZ")
+                        Tikla(f, "Button1_Click")
+                        Ac(Of ValbeZa.Form8)(Sub() Tikla(f, "Button6_Click"),
+                                             Sub(s)
+                                                 Tikla(s, "Button1_Click")
+                                                 Assert.Equal({"9-A", "9-B", "10-A"}, s.ComboBox1.Items.Cast(Of String)())
+                                                 s.ComboBox1.SelectedIndex = 2
+                                                 Tikla(s, "Button2_Click")
+                                             End Sub)
+                        Assert.Equal("10-A", f.Label20.Text)
+                        ' The closed dialog gives Form7 back to the user, whose KAYDET stores the choice.
+                        Assert.True(f.Enabled)
+                        Tikla(f, "Button7_Click")
+                    End Sub)
+            Assert.Contains("Bilgiler Basariyla Guncellendi", mesajlar.Hepsi)
+        End Using
+        Assert.Equal({"AYŞE YILMAZ|10-A"}, Satirlar(Asistan(klasor), "SELECT ogretmen, sinif_ogretmenligi FROM ogretmen_bilgi"))
         Assert.Equal(IO.File.ReadAllBytes(peryod), IO.File.ReadAllBytes(IO.Path.Combine(klasor, "Tampon", "peryod.mdb")))
         Assert.Equal(IO.File.ReadAllBytes(peryod), IO.File.ReadAllBytes(IO.Path.Combine(klasor, "Kurtarma", "peryod.mdb")))
     End Sub
@@ -118,6 +125,7 @@ Public Class NobetTestleri
                                                  k.KuluplerComboBox.SelectedIndex = 1
                                                  Tikla(k, "Button2_Click")
                                              End Sub)
+                        Assert.True(f.Enabled)
                         Tikla(f, "Button7_Click")
                         Ac(Of ValbeZa.Form10)(Sub() Tikla(f, "Button4_Click"),
                                               Sub(n)
@@ -126,6 +134,7 @@ Public Class NobetTestleri
                                                   Tikla(n, "Button2_Click")
                                               End Sub)
                         Assert.Equal("Pazartesi (Kantin) Carsamba (Bahce)", f.Label22.Text)
+                        Assert.True(f.Enabled)
                         Tikla(f, "Button7_Click")
                     End Sub)
             Assert.Equal(2, mesajlar.Metinler.FindAll(Function(m) m.Contains("Bilgiler Basariyla Guncellendi")).Count)
