@@ -430,10 +430,10 @@ Namespace AsistanDataSetTableAdapters
             End Using
         End Function
 
-        ''' <summary>Counts the clubs of this name. Access's = ignored case, so the name is compared with NOCASE (which folds the ASCII letters only).</summary>
+        ''' <summary>Counts the clubs of this name, ignoring case in every letter, Turkish ones included, as Access's = did.</summary>
         Public Overridable Function KulupSay(ByVal kulup_adi As String) As Integer
             Using baglanti As Global.Mono.Data.Sqlite.SqliteConnection = VeriTabani.Baglan(Global.ValbeZa.My.MySettings.Default.AsistanConnectionString)
-                Return CInt(VeriTabani.Skaler(baglanti, "SELECT COUNT(*) FROM kulupler WHERE kulup_adi = ? COLLATE NOCASE", kulup_adi))
+                Return VeriTabani.AyniAdSay(baglanti, "SELECT kulup_adi FROM kulupler", kulup_adi)
             End Using
         End Function
     End Class
@@ -468,10 +468,10 @@ Namespace AsistanDataSetTableAdapters
             End Using
         End Function
 
-        ''' <summary>Counts the duty posts of this name. Access's = ignored case, so the name is compared with NOCASE (which folds the ASCII letters only).</summary>
+        ''' <summary>Counts the duty posts of this name, ignoring case in every letter, Turkish ones included, as Access's = did.</summary>
         Public Overridable Function YerSay(ByVal nobet_yeri As String) As Integer
             Using baglanti As Global.Mono.Data.Sqlite.SqliteConnection = VeriTabani.Baglan(Global.ValbeZa.My.MySettings.Default.AsistanConnectionString)
-                Return CInt(VeriTabani.Skaler(baglanti, "SELECT COUNT(*) FROM nobet_yerleri WHERE nobet_yeri = ? COLLATE NOCASE", nobet_yeri))
+                Return VeriTabani.AyniAdSay(baglanti, "SELECT nobet_yeri FROM nobet_yerleri", nobet_yeri)
             End Using
         End Function
     End Class

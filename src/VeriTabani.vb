@@ -57,6 +57,17 @@ Friend Module VeriTabani
         End Using
     End Function
 
+    ''' <summary>
+    ''' Counts the names of a one-column query equal to ad, ignoring case in every letter as Access's = did. The names
+    ''' are Turkish, so they are compared in Turkish capitals (I/ı and İ/i are case pairs); SQLite's NOCASE folds A-Z only.
+    ''' </summary>
+    Function AyniAdSay(ByVal baglanti As Global.Mono.Data.Sqlite.SqliteConnection, ByVal sql As String, ByVal ad As String) As Integer
+        Dim turkce As Globalization.CultureInfo = Globalization.CultureInfo.GetCultureInfo("tr-TR")
+        Dim tablo As New DataTable()
+        Doldur(baglanti, tablo, False, sql)
+        Return tablo.Rows.Cast(Of DataRow)().Count(Function(satir) satir(0).ToString().ToUpper(turkce) = ad.ToUpper(turkce))
+    End Function
+
     Private Function KomutYap(ByVal baglanti As Global.Mono.Data.Sqlite.SqliteConnection, ByVal sql As String, ByVal degerler() As Object) As Global.Mono.Data.Sqlite.SqliteCommand
         Dim komut As New Global.Mono.Data.Sqlite.SqliteCommand(sql, baglanti)
         For Each deger As Object In degerler

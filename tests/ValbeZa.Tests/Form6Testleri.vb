@@ -70,14 +70,24 @@ Public Class Form6Testleri
             Form6Ac(Sub(ayarlar)
                                   Ekle(ayarlar, ayarlar.TextBox2, "Button1_Click", "Bahce")
                                   Ekle(ayarlar, ayarlar.TextBox2, "Button1_Click", "BAHCE")
+                                  ' Turkish letters in other case too: I/ı and İ/i are the case pairs.
+                                  Ekle(ayarlar, ayarlar.TextBox2, "Button1_Click", "Bahçe Önü")
+                                  Ekle(ayarlar, ayarlar.TextBox2, "Button1_Click", "BAHÇE ÖNÜ")
                                   Ekle(ayarlar, ayarlar.TextBox3, "Button5_Click", "Satranc")
                                   Ekle(ayarlar, ayarlar.TextBox3, "Button5_Click", "satranc")
+                                  Ekle(ayarlar, ayarlar.TextBox3, "Button5_Click", "Işık Kulübü")
+                                  Ekle(ayarlar, ayarlar.TextBox3, "Button5_Click", "IŞIK KULÜBÜ")
+                                  Ekle(ayarlar, ayarlar.TextBox3, "Button5_Click", "İzcilik")
+                                  Ekle(ayarlar, ayarlar.TextBox3, "Button5_Click", "izcilik")
                               End Sub)
             Assert.Contains("BAHCE Adli Nobet Yerini Daha Once Kaydetmissiniz", mesajlar.Hepsi)
+            Assert.Contains("BAHÇE ÖNÜ Adli Nobet Yerini Daha Once Kaydetmissiniz", mesajlar.Hepsi)
             Assert.Contains("satranc Adli Kulubu Daha Once Kaydetmissiniz", mesajlar.Hepsi)
+            Assert.Contains("IŞIK KULÜBÜ Adli Kulubu Daha Once Kaydetmissiniz", mesajlar.Hepsi)
+            Assert.Contains("izcilik Adli Kulubu Daha Once Kaydetmissiniz", mesajlar.Hepsi)
         End Using
-        Assert.Equal(1, Sorgu(Asistan(klasor), "SELECT * FROM nobet_yerleri").Rows.Count)
-        Assert.Equal(1, Sorgu(Asistan(klasor), "SELECT * FROM kulupler").Rows.Count)
+        Assert.Equal(2, Sorgu(Asistan(klasor), "SELECT * FROM nobet_yerleri").Rows.Count)
+        Assert.Equal(3, Sorgu(Asistan(klasor), "SELECT * FROM kulupler").Rows.Count)
     End Sub
 
     <Fact>
