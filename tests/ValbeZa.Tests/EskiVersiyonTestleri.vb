@@ -71,9 +71,6 @@ Public Class EskiVersiyonTestleri
     ''' closes it unless the steps did (its transfer closes it); the menu must then take input again.
     ''' </summary>
     Private Sub Form29Ac(ByVal adimlar As Action(Of ValbeZa.Form29))
-        Dim menu As ValbeZa.Form2 = MenuAc()
-        Ac(Of ValbeZa.Form29)(Sub() Tikla(menu, "Label15_Click"), adimlar)
-        Assert.True(menu.Enabled)
-        menu.Close()
+        MenudenAc("Label15_Click", adimlar)
     End Sub
 End Class

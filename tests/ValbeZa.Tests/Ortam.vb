@@ -76,10 +76,14 @@ Public Module Ortam
         Return menu
     End Function
 
-    ''' <summary>Starts the menu as the program does, clicks the given handler of it (T.ShowDialog), runs the steps on the T (see Ac) and closes the menu.</summary>
+    ''' <summary>
+    ''' Starts the menu as the program does, clicks the given handler of it (T.ShowDialog), runs the steps on the T (see Ac),
+    ''' checks that the menu takes input again once the T is gone, and closes the menu.
+    ''' </summary>
     Public Sub MenudenAc(Of T As Form)(ByVal isleyici As String, ByVal adimlar As Action(Of T))
         Dim menu As ValbeZa.Form2 = MenuAc()
         Ac(Of T)(Sub() Tikla(menu, isleyici), adimlar)
+        Assert.True(menu.Enabled)
         menu.Close()
     End Sub
 
