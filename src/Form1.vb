@@ -90,6 +90,7 @@ Public Class Form1
         End If
 
         Excel = CreateObject("Excel.Application")
+        Try
         Excel.Visible = False
         Excel.Workbooks.Open(Trim(TextBox1.Text))
         ' Refresh paints the label now, because the UI thread stays blocked until the Excel work
@@ -238,6 +239,12 @@ Public Class Form1
 
         Loop
 
+        Catch
+            Excel.Workbooks.Close()
+            Excel.Quit()
+            Throw
+        End Try
+
         ' Source Excel is closed here, so the branch below does not close it again.
         Excel.Workbooks.Close()
         Excel.Quit()
@@ -252,6 +259,7 @@ Public Class Form1
             ExcelBekle.Text = "Sinif Ders Programinizin Donusumu" & vbCr & "YAZILIYOR!" & vbCr & "Lutfen Bekleyiniz..." : ExcelBekle.Refresh()
 
             ExcelHedef = CreateObject("Excel.Application")
+            Try
             Kitap = ExcelHedef.Workbooks.Add
             Sayfa = Kitap.Worksheets(1)
 
@@ -307,6 +315,11 @@ Public Class Form1
             Loop
 
             ExcelHedef.ActiveWorkbook.SaveAs(TextBox2.Text & KaydetAdi)
+            Catch
+                If Kitap IsNot Nothing Then Kitap.Close(False)
+                ExcelHedef.Quit()
+                Throw
+            End Try
 
             ExcelHedef.Quit()
             MsgBox("          Ders Programiniz Belirlediginiz Hedefe '" & KaydetAdi & "' Adiyla Basarili Bir Sekilde Aktarildi", MsgBoxStyle.OkOnly, "Islem Basarili")
