@@ -39,6 +39,7 @@ Partial Public Class Form11
         ' A separate hidden Excel instance is used only to read the source, and ACEXCELS.Cells
         ' below addresses the active sheet of the workbook opened next.
         ACEXCELS = CreateObject("Excel.Application")
+        Try
         ACEXCELS.Visible = False
         ' The path is built from the process's current directory, so guncel.xlsx must be in a
         ' Guncel folder beneath the working directory.
@@ -611,8 +612,8 @@ Partial Public Class Form11
         End If
 
         ' Each deleted column shifts the template block one column left from its original AY to BO
-        ' position.
-        ACEXCEL.Range("AV1:BL10").Clear()
+        ' position, so AV1:BO10 holds it however many were deleted.
+        ACEXCEL.Range("AV1:BO10").Clear()
 
         ' Selecting A1 leaves the view at the top of the first letter when the workbook is shown.
         ACEXCEL.Range(ACEXCEL.Cells(1, 1), ACEXCEL.Cells(1, 1)).Select()
@@ -621,6 +622,11 @@ Partial Public Class Form11
 
         ' The output workbook is shown unsaved, and saving or printing is left to the user.
         ACEXCEL.Visible = True
+        Catch ex As Exception
+            ACEXCELS.Workbooks.Close()
+            ACEXCELS.Quit()
+            Throw
+        End Try
 
         ' Closing and quitting the hidden source instance keeps it from staying open after the
         ' output is shown.
