@@ -48,6 +48,7 @@ Partial Public Class Form11
         ' Cells calls on this application object address the active sheet of the workbook opened
         ' below, so every source read goes to the first visible sheet of guncel.xlsx.
         excelDosyam = CreateObject("Excel.Application")
+        Try
         excelDosyam.Visible = False
 
         excelDosyam.Workbooks.Open(My.Computer.FileSystem.CurrentDirectory + "\Guncel\guncel.xlsx") 'Dosyaya ulaşıyoruz.
@@ -763,15 +764,20 @@ Partial Public Class Form11
             excelUygulamam.Columns(15).Delete()
         End If
 
-        ' Deleting columns shifts the template block left by one column each. With all three
-        ' removed it lies at AV1:BL10, which is the range cleared here.
-        excelUygulamam.Range("AV1:BL10").Clear()
+        ' Deleting columns shifts the template block left by one column each. It lies between
+        ' AV1:BL10 (all three removed) and AY1:BO10 (none removed), so AV1:BO10 is cleared here.
+        excelUygulamam.Range("AV1:BO10").Clear()
         excelUygulamam.Range(excelUygulamam.Cells(1, 1), excelUygulamam.Cells(1, 1)).Select()
         ExcelBekle.Visible = False
 
         ' The output instance becomes visible and is left open for the user. Only the source
         ' instance is closed.
         excelUygulamam.Visible = True
+        Catch ex As Exception
+            excelDosyam.Workbooks.Close()
+            excelDosyam.Quit()
+            Throw
+        End Try
 
         ' Closes the source workbook and quits its Excel instance. GC.Collect then lets its
         ' runtime wrappers be finalised.
