@@ -37,6 +37,7 @@ Partial Public Class Form11
         ' A separate hidden instance reads the source, so the output instance created later is the
         ' only one the user sees.
         oExcel = CreateObject("Excel.Application")
+        Try
         oExcel.Visible = False
         oExcel.Workbooks.Open(My.Computer.FileSystem.CurrentDirectory + "\Guncel\guncel.xlsx")
 
@@ -637,9 +638,9 @@ Partial Public Class Form11
             oExcel2.Columns(15).Delete()
         End If
 
-        ' AV1:BL10 is columns 48–64. When all three hour columns are deleted, the template block
-        ' that began at 51–67 has shifted to exactly this range.
-        oExcel2.Range("AV1:BL10").Clear()
+        ' AV1:BO10 is columns 48–67. However many hour columns were deleted, the template block
+        ' that began at 51–67 lies within this range.
+        oExcel2.Range("AV1:BO10").Clear()
 
         oExcel2.Range(oExcel2.Cells(1, 1), oExcel2.Cells(1, 1)).Select
 
@@ -651,6 +652,12 @@ Partial Public Class Form11
         oExcel.Workbooks.Close()
         oExcel.Quit()
         GC.Collect()
+        Catch ex As Exception
+            ExcelBekle.Visible = False
+            oExcel.Workbooks.Close()
+            oExcel.Quit()
+            Throw
+        End Try
 
     End Sub
 End Class
