@@ -28,6 +28,8 @@ Partial Public Class Form12
         ' goes to its active sheet. The sheet must exist under the Guncel folder of the current
         ' directory, or Open fails before any check runs.
         Dim Excel As Object = CreateObject("Excel.Application") : Excel.Visible = False : Excel.Workbooks.Open(My.Computer.FileSystem.CurrentDirectory & "\Guncel\guncels.xlsx")
+        Dim oApp As Object = Nothing
+        Try
 
         ' The day grids and class list are cleared first, so pressing the button again does not
         ' stack rows from an earlier run.
@@ -95,7 +97,7 @@ Partial Public Class Form12
 
         ' A second Excel instance holds the output, separate from the hidden source instance,
         ' which is quit at the end.
-        Dim oApp As Object = CreateObject("Excel.Application")
+        oApp = CreateObject("Excel.Application")
         Dim oWB As Object = oApp.Workbooks.Add
         Dim oSheet As Object = oWB.Worksheets(1)
         oSheet.PageSetup.TopMargin = 5
@@ -414,7 +416,7 @@ Partial Public Class Form12
                     Next
                     ' The trailing " - " is removed. Example: codes 12 and 7, where only 12 has
                     ' name N, give "N - 7 - ", which becomes "N - 7". An empty list stays empty.
-                    If Len(Trim(ogretmen)) > 3 Then ogretmen = ogretmen.Substring(0, ogretmen.Length - 3)
+                    If Len(ogretmen) >= 3 Then ogretmen = ogretmen.Substring(0, ogretmen.Length - 3)
 
                     oApp.Range(oApp.Cells(artis1, 9), oApp.Cells(artis1, 14)).Merge()
                     oApp.Cells(artis1, 9).Value = ogretmen
@@ -449,9 +451,9 @@ Partial Public Class Form12
         If Not uzman_farki3 Then oApp.Columns(17).Delete()
         If Not uzman_farki2 Then oApp.Columns(16).Delete()
         If Not uzman_farki1 Then oApp.Columns(15).Delete()
-        ' AV1:BL10 is columns 48–64, which is the template's columns 51–67 shifted left by three,
-        ' as happens after all three period columns are deleted.
-        oApp.Range("AV1:BL10").Clear()
+        ' AV1:BO10 is columns 48–67, which covers the template's columns 51–67 however many of
+        ' the three period columns were deleted.
+        oApp.Range("AV1:BO10").Clear()
         oApp.Range(oApp.Cells(1, 1), oApp.Cells(1, 1)).Select()
         ExcelBekle.Visible = False
         ' The output workbook is shown to the user unsaved. Only the source instance is closed and
@@ -462,6 +464,13 @@ Partial Public Class Form12
 
         ' A full garbage collection runs once all the COM work is done.
         GC.Collect()
+        Catch
+            Excel.DisplayAlerts = False
+            Excel.Workbooks.Close()
+            Excel.Quit()
+            If oApp IsNot Nothing Then oApp.DisplayAlerts = False : oApp.Quit()
+            Throw
+        End Try
     End Sub
 
 
