@@ -33,7 +33,7 @@ Public Class Form13
         For i = 0 To Ogretmen_bilgiDataGridView.Rows.Count - 1
             ' Cell 2 is bound to nobet_dagilimi and cell 1 to ogretmen; IndexOf is case-sensitive,
             ' so the key's spelling must match the stored text exactly.
-            If Trim(Ogretmen_bilgiDataGridView.Rows(i).Cells(2).Value).IndexOf(Aranacak_Kelime) <> -1 Then
+            If Trim(Convert.ToString(Ogretmen_bilgiDataGridView.Rows(i).Cells(2).Value)).IndexOf(Aranacak_Kelime) <> -1 Then
                 If Nobetcileri_Bul = "" Then
                     Nobetcileri_Bul = Trim(Ogretmen_bilgiDataGridView.Rows(i).Cells(1).Value)
                 Else
