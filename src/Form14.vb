@@ -20,7 +20,7 @@ Public Class Form14
         Dim workbook, excelApp, sheet As Object
         Try
             ' A failure here is swallowed; the label is shown again below.
-            My.Computer.FileSystem.DeleteDirectory(My.Computer.FileSystem.CurrentDirectory + "\Tampon\guncel.xlsx", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.CurrentDirectory + "\Tampon\guncel.xlsx")
         Catch ex As Exception
             ExcelBekle.Visible = False
         End Try
@@ -36,6 +36,7 @@ Public Class Form14
         End Try
         excelApp = CreateObject("Excel.Application")
         excelApp.Visible = False
+        Try
         workbook = excelApp.Workbooks.Open(My.Computer.FileSystem.CurrentDirectory + "\Tampon\guncel.xlsx")
         sheet = workbook.Worksheets(1)
         ' Orientation 2 is landscape; margins are in points.
@@ -53,6 +54,12 @@ Public Class Form14
         End If
 
         sheet.Columns("B").AutoFit()
+        Catch
+            excelApp.DisplayAlerts = False
+            excelApp.Quit()
+            ExcelBekle.Visible = False
+            Throw
+        End Try
         ExcelBekle.Visible = False
         excelApp.Visible = True
         GC.Collect()
