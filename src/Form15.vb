@@ -19,7 +19,7 @@ Public Class Form15
         Dim workbook, excelApp, sheet As Object
         Try
             ' A failure here is swallowed; the label is shown again below.
-            My.Computer.FileSystem.DeleteDirectory(My.Computer.FileSystem.CurrentDirectory + "\Tampon\guncels.xlsx", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.CurrentDirectory + "\Tampon\guncels.xlsx")
         Catch ex As Exception
             ExcelBekle.Visible = False
         End Try
@@ -35,6 +35,7 @@ Public Class Form15
         End Try
         excelApp = CreateObject("Excel.Application")
         excelApp.Visible = False
+        Try
         workbook = excelApp.Workbooks.Open(My.Computer.FileSystem.CurrentDirectory + "\Tampon\guncels.xlsx")
         sheet = workbook.Worksheets(1)
         ' Margins are in points; this landscape setting is replaced below.
@@ -55,6 +56,12 @@ Public Class Form15
         End If
 
         sheet.Columns("C").AutoFit()
+        Catch ex As Exception
+            excelApp.DisplayAlerts = False
+            excelApp.Quit()
+            ExcelBekle.Visible = False
+            Throw
+        End Try
         ExcelBekle.Visible = False
         excelApp.Visible = True
         GC.Collect()
