@@ -34,14 +34,14 @@ Public Class Form18
 
     ''' <summary>
     ''' Pumps messages until WebBrowser1_DocumentCompleted changes Tag from "Loading" to "Loaded",
-    ''' so a navigation or click must already be under way when this is called; the loop exits only
-    ''' after such an event arrives.
+    ''' so a navigation or click must already be under way when this is called; the loop exits
+    ''' after such an event arrives or once the form has been disposed.
     ''' </summary>
     Function BEKLE()
         WebBrowser1.Tag = "Loading"
         Do
             Application.DoEvents()
-        Loop While WebBrowser1.Tag IsNot "Loaded"
+        Loop While WebBrowser1.Tag IsNot "Loaded" AndAlso Not Me.IsDisposed
         ' Clearing Tag means later DocumentCompleted events leave it alone until the next call
         ' sets "Loading" again.
         WebBrowser1.Tag = ""
@@ -56,6 +56,10 @@ Public Class Form18
         WebBrowser1.Navigate("https://e-okul.meb.gov.tr/logineokul.aspx")
         WebBrowser2.Navigate(My.Computer.FileSystem.CurrentDirectory & "\Tampon\bos.html")
         BEKLE()
+        If Me.IsDisposed Then Return (0)
+        Do While WebBrowser2.ReadyState <> WebBrowserReadyState.Complete
+            Application.DoEvents()
+        Loop
 
         Dim imgpath As String
         ' The image source only exists once the login page has loaded, so this read must follow
@@ -226,16 +230,25 @@ X:      Return (1)
         WebBrowser1.Document.GetElementById("guvenlikKontrol").SetAttribute("value", Trim(TextBox1.Text))
         WebBrowser1.Document.All("btnEokulGiris").InvokeMember("click")
         BEKLE()
+        If Me.IsDisposed Then Exit Sub
 
         ' The module button differs by level, and its page must load before the attendance entry
         ' can be found.
+        Dim modul As HtmlElement
         If RadioButton1.Checked Then
-            WebBrowser1.Document.All("mdlOOK").InvokeMember("click")
+            modul = WebBrowser1.Document.All("mdlOOK")
         Else
-            WebBrowser1.Document.All("mdlIOK").InvokeMember("click")
+            modul = WebBrowser1.Document.All("mdlIOK")
         End If
+        If modul Is Nothing Then
+            MsgBox("          Giris Yapilamadi. Lutfen Yeni Guvenlik Kodunu Kutucuga Yazin.", , "UYARI")
+            EOkulAc()
+            Exit Sub
+        End If
+        modul.InvokeMember("click")
 
         BEKLE()
+        If Me.IsDisposed Then Exit Sub
 
         ' The high school page reaches attendance through link text, the other level through a
         ' titled table cell.
@@ -246,6 +259,7 @@ X:      Return (1)
         End If
 
         BEKLE()
+        If Me.IsDisposed Then Exit Sub
 
         ' Hiding the level choice keeps Button3 saving to the same table the list was read for.
         Panel3.Visible = False
