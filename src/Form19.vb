@@ -27,13 +27,14 @@ Public Class Form19
 
     ''' <summary>
     ''' Blocks the caller without freezing the UI: it marks the tag "Loading" and pumps messages
-    ''' until the DocumentCompleted handler changes it, then clears the tag for the next wait.
+    ''' until the DocumentCompleted handler changes it or the form has been disposed, then clears
+    ''' the tag for the next wait.
     ''' </summary>
     Public Function BEKLE() As Object
         WebBrowser1.Tag = "Loading"
         Do
             Application.DoEvents()
-        Loop Until WebBrowser1.Tag Is "Loaded"
+        Loop Until WebBrowser1.Tag Is "Loaded" OrElse Me.IsDisposed
         WebBrowser1.Tag = ""
         Return 1
     End Function
@@ -41,10 +42,14 @@ Public Class Form19
     Public Function EOkulAc() As Object
 
         WebBrowser1.Navigate("https://e-okul.meb.gov.tr/logineokul.aspx")
-        ' The local page only has to supply an element with id "resim"; only WebBrowser1 is waited
-        ' on below.
+        ' The local page only has to supply an element with id "resim"; WebBrowser1 is waited on
+        ' through BEKLE, then WebBrowser2 until its ReadyState is Complete.
         WebBrowser2.Navigate(My.Computer.FileSystem.CurrentDirectory + "\Tampon\bos.html")
         BEKLE()
+        If Me.IsDisposed Then Return 0
+        Do While WebBrowser2.ReadyState <> WebBrowserReadyState.Complete
+            Application.DoEvents()
+        Loop
         ' WebBrowser1 sits at x=761 on a 707-wide client area, so it is off screen; the captcha is
         ' shown to the user by putting the same image source into WebBrowser2.
         Dim image_path As String = WebBrowser1.Document.GetElementById("image1").GetAttribute("src")
@@ -221,18 +226,29 @@ Public Class Form19
         ' Each step needs the page the one before it loaded.
         WebBrowser1.Document.All("btnEokulGiris").InvokeMember("click")
         BEKLE()
+        If Me.IsDisposed Then Exit Sub
+        Dim modul As HtmlElement
         If RadioButton1.Checked = True Then
-            WebBrowser1.Document.All("mdlOOK").InvokeMember("click")
+            modul = WebBrowser1.Document.All("mdlOOK")
         Else
-            WebBrowser1.Document.All("mdlIOK").InvokeMember("click")
+            modul = WebBrowser1.Document.All("mdlIOK")
         End If
+        If modul Is Nothing Then
+            ExcelBekle.Visible = False
+            MsgBox("          Giris Yapilamadi. Lutfen Guvenlik Kodunu Kontrol Edip Tekrar Deneyin.", MsgBoxStyle.OkOnly, "UYARI")
+            EOkulAc()
+            Exit Sub
+        End If
+        modul.InvokeMember("click")
         BEKLE()
+        If Me.IsDisposed Then Exit Sub
         If RadioButton1.Checked = True Then
             LinkeTikla("Ders Programı")
         Else
             YandakiButonlaraTikla("Ders Programı")
         End If
         BEKLE()
+        If Me.IsDisposed Then Exit Sub
         Panel3.Visible = False
         listeyial_sinif()
         Dim i As Integer
@@ -262,6 +278,7 @@ Public Class Form19
             Next
             gonderButonu.InvokeMember("click")
             BEKLE()
+            If Me.IsDisposed Then Exit Sub
             listeyial_ders()
         Next
         DataGridView3.Rows.Clear()
