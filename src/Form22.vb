@@ -18,19 +18,20 @@ Public Class Form22
     ''' Blocks until WebBrowser1 finishes its current navigation by pumping messages until the
     ''' DocumentCompleted handler switches Tag from "Loading" to "Loaded". Navigate is asynchronous
     ''' and its completion event is only raised while messages are pumped, so calling this right
-    ''' after Navigate or a click still catches that completion. Tag is cleared afterwards so the
-    ''' next wait starts fresh.
+    ''' after Navigate or a click still catches that completion. The wait also ends once the form
+    ''' has been disposed. Tag is cleared afterwards so the next wait starts fresh.
     ''' </summary>
     Public Function BEKLE()
         Me.WebBrowser1.Tag = "Loading"
         Do
             Application.DoEvents()
-        Loop Until Me.WebBrowser1.Tag Is "Loaded"
+        Loop Until Me.WebBrowser1.Tag Is "Loaded" OrElse Me.IsDisposed
         Me.WebBrowser1.Tag = ""
         Return 1
     End Function
     ''' <summary>
-    ''' Only WebBrowser1 is waited on; WebBrowser2 loads a local page whose "resim" element then
+    ''' WebBrowser1 is waited on through BEKLE, then WebBrowser2 until its ReadyState is Complete;
+    ''' WebBrowser2 loads a local page whose "resim" element then
     ''' receives an img tag that points at the security code image's source. The stored login is
     ''' then written into the site's form.
     ''' </summary>
@@ -38,6 +39,10 @@ Public Class Form22
         WebBrowser1.Navigate("https://e-okul.meb.gov.tr/logineokul.aspx")
         WebBrowser2.Navigate(My.Computer.FileSystem.CurrentDirectory + "\Tampon\bos.html")
         Call BEKLE()
+        If Me.IsDisposed Then Return 0
+        Do While WebBrowser2.ReadyState <> WebBrowserReadyState.Complete
+            Application.DoEvents()
+        Loop
         Dim sonuc As String
         Dim resimyolu As String
         Dim resimprint As String
@@ -181,10 +186,19 @@ Public Class Form22
         ' present after the previous page has loaded.
         WebBrowser1.Document.All("btnEokulGiris").InvokeMember("click")
         Call BEKLE()
-        WebBrowser1.Document.All("mdlIOK").InvokeMember("click")
+        If Me.IsDisposed Then Exit Sub
+        Dim modul As HtmlElement = WebBrowser1.Document.All("mdlIOK")
+        If modul Is Nothing Then
+            MsgBox("          Giris Yapilamadi. Lutfen Yeni Guvenlik Kodunu Kutucuga Yazin.", vbOKOnly, "UYARI")
+            Call EOkulAc()
+            Exit Sub
+        End If
+        modul.InvokeMember("click")
         Call BEKLE()
+        If Me.IsDisposed Then Exit Sub
         Call YandakiButonlaraTikla("Günlük Devamsızlık Girişi")
         Call BEKLE()
+        If Me.IsDisposed Then Exit Sub
         Panel3.Visible = False
 
         Call listeyial()
