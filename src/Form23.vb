@@ -13,8 +13,8 @@ Public Class Form23
 
     ''' <summary>
     ''' Sets Tag to "Loading" and keeps the message loop running until WebBrowser1_DocumentCompleted
-    ''' sets it to "Loaded". Callers must start the navigation or click first, then call this to
-    ''' wait for the page.
+    ''' sets it to "Loaded" or the form has been disposed. Callers must start the navigation or
+    ''' click first, then call this to wait for the page.
     ''' </summary>
     Public Function BEKLE()
 
@@ -22,7 +22,7 @@ Public Class Form23
 
         Do
             Application.DoEvents()
-        Loop Until WebBrowser1.Tag Is "Loaded"
+        Loop Until WebBrowser1.Tag Is "Loaded" OrElse Me.IsDisposed
         WebBrowser1.Tag = ""
         Return 1
 
@@ -30,10 +30,14 @@ Public Class Form23
 
     Public Function EOkulAc()
         WebBrowser1.Navigate("https://e-okul.meb.gov.tr/logineokul.aspx")
-        ' BEKLE waits only on WebBrowser1. The local page in WebBrowser2 must still provide an
-        ' element with id "resim" for the captcha copy below.
+        ' BEKLE waits only on WebBrowser1, so WebBrowser2 is then waited on until its local page,
+        ' which provides the element with id "resim" for the captcha copy below, is Complete.
         WebBrowser2.Navigate(My.Computer.FileSystem.CurrentDirectory & "\Tampon\bos.html")
         BEKLE()
+        If Me.IsDisposed Then Return 0
+        Do While WebBrowser2.ReadyState <> WebBrowserReadyState.Complete
+            Application.DoEvents()
+        Loop
         Dim Resimyolu As String = WebBrowser1.Document.GetElementById("image1").GetAttribute("src")
         Dim deger As String = "<img src='" & Resimyolu & " '> "
         WebBrowser2.Document.GetElementById("resim").InnerHtml = deger
@@ -174,12 +178,22 @@ Public Class Form23
         WebBrowser1.Document.GetElementById("guvenlikKontrol").SetAttribute("value", Trim(TextBox1.Text))
         WebBrowser1.Document.All("btnEokulGiris").InvokeMember("click")
         BEKLE()
+        If Me.IsDisposed Then Exit Sub
 
-        WebBrowser1.Document.All("mdlIOK").InvokeMember("click")
+        Dim mdlIOK As HtmlElement = WebBrowser1.Document.All("mdlIOK")
+        If mdlIOK Is Nothing Then
+            MsgBox("          Giris Yapilamadi. Guvenlik Kodu Hatali Olabilir. Lutfen Yeni Guvenlik Kodunu Girin.", MsgBoxStyle.OkOnly, "UYARI")
+            TextBox1.Text = ""
+            EOkulAc()
+            Exit Sub
+        End If
+        mdlIOK.InvokeMember("click")
         BEKLE()
+        If Me.IsDisposed Then Exit Sub
 
         YandakiButonlaraTikla("Ders Programı")
         BEKLE()
+        If Me.IsDisposed Then Exit Sub
 
         Panel3.Visible = False
 
@@ -209,6 +223,7 @@ Public Class Form23
             ' from the new document.
             Sinif_Sec_Butonu.InvokeMember("click")
             BEKLE()
+            If Me.IsDisposed Then Exit Sub
 
             listeyial_ders()
 
