@@ -58,10 +58,12 @@ Public Class Form29
     Catch ex As Exception
     End Try
     Try
-      ' Errors from the copy are also swallowed. The only error the user sees comes from the fills
-      ' below.
+      ' If the copy fails, the user is told and the earlier copy is not read.
       My.Computer.FileSystem.CopyFile(EskiVTDosyaYolu, DosyaAdi, True)
     Catch ex As Exception
+      MsgBox("          Sectiginiz Veritabani Hatali, Lutfen Eski Versiyonunuza Ait Bir Veritabani Sectiginizden Emin Olun.", MsgBoxStyle.OkOnly, "Okuma Hatasi")
+      ExcelBekle.Visible = False
+      Exit Sub
     End Try
     ' ****************************************************************************************
 
@@ -88,11 +90,11 @@ Public Class Form29
       ' (nobet_dagilimi) are not listed. Because AllowUserToAddRows is False, Rows.Count counts
       ' only data rows.
       For i = 0 To Ogretmen_bilgiDataGridView1.Rows.Count - 1
-        DataGridView1.Rows.Add(Trim(Ogretmen_bilgiDataGridView1.Rows.Item(i).Cells(1).Value),
-                               Trim(Ogretmen_bilgiDataGridView1.Rows.Item(i).Cells(2).Value),
-                               Trim(Ogretmen_bilgiDataGridView1.Rows.Item(i).Cells(3).Value),
-                               Trim(Ogretmen_bilgiDataGridView1.Rows.Item(i).Cells(4).Value),
-                               Trim(Ogretmen_bilgiDataGridView1.Rows.Item(i).Cells(5).Value))
+        DataGridView1.Rows.Add(Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(i).Cells(1).Value)),
+                               Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(i).Cells(2).Value)),
+                               Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(i).Cells(3).Value)),
+                               Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(i).Cells(4).Value)),
+                               Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(i).Cells(5).Value)))
       Next i
     Else
       MsgBox("          Eski Veritabaninizda Kayitli Hicbir Ogretmen Bulunamadi", MsgBoxStyle.OkOnly, "Veri Yok")
@@ -184,13 +186,13 @@ Public Class Form29
       For j = 0 To Ogretmen_bilgiDataGridView1.Rows.Count - 1
         ' All seven cells are inserted, including kayit_kodu and nobet_dagilimi, which the list
         ' never showed. Reordering columns in DataGridView1 has no effect on what is written.
-        Ogretmen_bilgiTableAdapter.Insert(Trim(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(0).Value),
-                                          Trim(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(1).Value),
-                                          Trim(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(2).Value),
-                                          Trim(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(3).Value),
-                                          Trim(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(4).Value),
-                                          Trim(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(5).Value),
-                                          Trim(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(6).Value))
+        Ogretmen_bilgiTableAdapter.Insert(Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(0).Value)),
+                                          Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(1).Value)),
+                                          Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(2).Value)),
+                                          Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(3).Value)),
+                                          Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(4).Value)),
+                                          Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(5).Value)),
+                                          Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(6).Value)))
       Next j
     End If
     '------------------------------------
