@@ -431,7 +431,13 @@ Partial Public Class Form37
         'Dosyaya kaydet
 
 
-        newDoc.Save(TextBox2.Text & "/" & Trim(TextBox1.Text) & ".xml")
+        Try
+            newDoc.Save(TextBox2.Text & "/" & Trim(TextBox1.Text) & ".xml")
+        Catch ex As Exception When TypeOf ex Is System.IO.IOException OrElse TypeOf ex Is UnauthorizedAccessException
+            ExcelBekle.Visible = False
+            MsgBox(ex.Message, , "Dosya Kaydedilemedi")
+            Exit Sub
+        End Try
 
 
         ' Hidden only once the document has been saved.
