@@ -237,7 +237,13 @@ Public Class Form6
         ' Visible = False keeps its window hidden.
         Dim xlApp As Object = CreateObject("Excel.Application")
         xlApp.Visible = False
-        xlApp.Workbooks.Open(Trim(TextBox1.Text))
+        Try
+            xlApp.Workbooks.Open(Trim(TextBox1.Text))
+        Catch
+            ExcelBekle.Visible = False
+            xlApp.Quit()
+            Throw
+        End Try
 
         ' Cell A1 of the active sheet must hold this exact title after trimming; any other text or
         ' an empty cell rejects the file.
@@ -262,7 +268,7 @@ Public Class Form6
         ' program was started from.
         Dim MyDoc As String = My.Computer.FileSystem.CurrentDirectory & "\"
         Try
-            My.Computer.FileSystem.DeleteDirectory(MyDoc & "Guncel\guncel.xlsx", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteFile(MyDoc & "Guncel\guncel.xlsx")
         Catch ex As Exception
             ExcelBekle.Visible = False
         End Try
@@ -320,7 +326,13 @@ Public Class Form6
 
         Dim xlApp As Object = CreateObject("Excel.Application")
         xlApp.Visible = False
-        xlApp.Workbooks.Open(Trim(TextBox4.Text))
+        Try
+            xlApp.Workbooks.Open(Trim(TextBox4.Text))
+        Catch
+            ExcelBekle.Visible = False
+            xlApp.Quit()
+            Throw
+        End Try
 
         ' The class export is told apart from the teacher export only by this A1 title.
         If Trim(CStr(xlApp.Cells(1, 1).Value)) <> "SINIFLAR ICIN GENEL DERS PROGRAMI" Then
@@ -340,7 +352,7 @@ Public Class Form6
 
         Dim MyDoc As String = My.Computer.FileSystem.CurrentDirectory & "\"
         Try
-            My.Computer.FileSystem.DeleteDirectory(MyDoc & "Guncel\guncels.xlsx", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteFile(MyDoc & "Guncel\guncels.xlsx")
         Catch ex As Exception
             ExcelBekle.Visible = False
         End Try
