@@ -163,7 +163,7 @@ Public Class Form2
         Try
             ' Removes any previous working copy; its exceptions are swallowed so that a missing
             ' target does not stop the refresh.
-            My.Computer.FileSystem.DeleteDirectory(Ptah & "Tampon\peryod.mdb", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteFile(Ptah & "Tampon\peryod.mdb")
         Catch ex As Exception
         End Try
         Try
@@ -221,7 +221,7 @@ Public Class Form2
         Kasif_Yol = Trim(KurumBilgiDataGridView.Rows(0).Cells(4).Value)
         Ptah = My.Computer.FileSystem.CurrentDirectory & "\"
         Try
-            My.Computer.FileSystem.DeleteDirectory(Ptah & "Tampon\peryod.mdb", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteFile(Ptah & "Tampon\peryod.mdb")
         Catch ex As Exception
         End Try
         Try
@@ -249,7 +249,7 @@ Public Class Form2
         Kasif_Yol = Trim(KurumBilgiDataGridView.Rows(0).Cells(4).Value)
         Ptah = My.Computer.FileSystem.CurrentDirectory & "\"
         Try
-            My.Computer.FileSystem.DeleteDirectory(Ptah & "Tampon\peryod.mdb", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteFile(Ptah & "Tampon\peryod.mdb")
         Catch ex As Exception
         End Try
         Try

@@ -89,7 +89,7 @@ Public Class Form5
 
 
         Try
-            My.Computer.FileSystem.DeleteDirectory(ProgramYolu & "Tampon\peryod.mdb", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteFile(ProgramYolu & "Tampon\peryod.mdb")
         Catch ex As Exception
         End Try
 

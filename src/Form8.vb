@@ -17,7 +17,7 @@ Public Class Form8
         Dim uygulamayolu As String, i As Integer
         uygulamayolu = My.Computer.FileSystem.CurrentDirectory + "\"
         Try
-            My.Computer.FileSystem.DeleteDirectory(uygulamayolu + "Tampon\peryod.mdb", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteFile(uygulamayolu + "Tampon\peryod.mdb")
         Catch ex As Exception
         End Try
         Try
