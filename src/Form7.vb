@@ -53,6 +53,7 @@ Public Class Form7
             ' the active sheet of the workbook just opened.
             Dim exApp1
             exApp1 = CreateObject("Excel.Application")
+            Try
             exApp1.Visible = False
             exApp1.Workbooks.Open(My.Computer.FileSystem.CurrentDirectory & "\Guncel\guncel.xlsx")
 
@@ -203,6 +204,11 @@ Public Class Form7
                 End If
 
             End If
+            Catch ex As Exception
+                exApp1.Workbooks.Close()
+                exApp1.Quit()
+                Throw
+            End Try
         End If
 
     End Sub
