@@ -19,6 +19,10 @@ Public Class Application
     End Property
 
     Public ReadOnly Property Workbooks As New Workbooks(Me)
+
+    ''' <summary>Excel asks before closing an unsaved workbook unless this is False; the stand-in never asks.</summary>
+    Public Property DisplayAlerts As Boolean = True
+
     Friend Secim As Range
     Friend Pano As Range
 

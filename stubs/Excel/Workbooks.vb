@@ -1,5 +1,6 @@
 ' Stand-in for Excel's automation object: the Workbooks collection and a Workbook, written from
-' the calls the forms make on them (Open, Add, Close; Worksheets(n), SaveAs). Backed by ClosedXML.
+' the calls the forms make on them (Open, Add, Close; Worksheets(n), SaveAs, Close). Backed by
+' ClosedXML.
 Imports System.IO
 Imports ClosedXML.Excel
 
@@ -58,6 +59,12 @@ Public Class Workbook
             Return New Worksheet(Uygulama, If(Kitap.Worksheets.FirstOrDefault(Function(s) s.TabActive), Kitap.Worksheet(1)))
         End Get
     End Property
+
+    ''' <summary>Closes this workbook; the forms close it unsaved (SaveChanges False) only.</summary>
+    Public Sub Close(SaveChanges As Boolean)
+        Uygulama.Workbooks.Liste.Remove(Me)
+        Kitap.Dispose()
+    End Sub
 
     ''' <summary>Saves in Excel's default format (.xlsx content), whatever the name ends with.</summary>
     Public Sub SaveAs(Filename As String)
