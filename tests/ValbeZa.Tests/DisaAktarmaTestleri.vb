@@ -52,7 +52,7 @@ Public Class DisaAktarmaTestleri
     End Sub
 
     <Fact>
-    Public Sub Disa_aktarma_isimsiz_dosya_yazmaz()
+    Public Sub Disa_aktarma_isimsiz_ya_da_klasor_yoksa_dosya_yazmaz()
         Dim klasor As String = YeniKlasor()
         PeryodYap(IO.Path.Combine(klasor, "Tampon", "peryod.mdb"))
         Dim cikti As String = IO.Directory.CreateDirectory(IO.Path.Combine(klasor, "Cikti")).FullName
@@ -61,9 +61,15 @@ Public Class DisaAktarmaTestleri
                                                                ekran.TextBox2.Text = cikti
                                                                ekran.TextBox1.Text = "  "
                                                                Tikla(ekran, "Button1_Click")
+                                                               ' A folder that is not there: the user is told and the screen stays.
+                                                               ekran.TextBox2.Text = IO.Path.Combine(cikti, "Yok")
+                                                               ekran.TextBox1.Text = "Program"
+                                                               Tikla(ekran, "Button1_Click")
+                                                               Assert.False(ekran.ExcelBekle.Visible)
                                                            End Sub)
-            Assert.Equal(1, mesajlar.Metinler.Count)
-            Assert.Contains("Olusturulacak Dosya Icin Lutfen Bir Isim Belirleyiniz", mesajlar.Hepsi)
+            Assert.Equal(2, mesajlar.Metinler.Count)
+            Assert.Contains("Olusturulacak Dosya Icin Lutfen Bir Isim Belirleyiniz", mesajlar.Metinler(0))
+            Assert.Contains("Program.xml", mesajlar.Metinler(1))
         End Using
         Assert.Empty(IO.Directory.GetFiles(cikti))
     End Sub

@@ -25,7 +25,7 @@ Public Class EskiVersiyonTestleri
             Form29Ac(Sub(f)
                          f.VeriyoluTextBox.Text = eski
                          Tikla(f, "Button9_Click")
-                         Assert.Equal({"AYŞE YILMAZ|9-A|Satranc|Pazartesi|Bahce", "MEHMET KARA|10-A|Kizilay|Sali Cuma|Kantin"},
+                         Assert.Equal({"AYŞE YILMAZ|9-A|Satranc|Pazartesi|Bahce", "MEHMET KARA|10-A|Kizilay|Sali Cuma|Kantin", "FATMA DEMİR||||"},
                                       f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.Value))))
                          Tikla(f, "Button1_Click")
                      End Sub)
@@ -60,6 +60,8 @@ Public Class EskiVersiyonTestleri
         Dim ogretmenler As New ogretmen_bilgiTableAdapter()
         ogretmenler.Insert("1", "AYŞE YILMAZ", "9-A", "Satranc", "Pazartesi", "Bahce", "Pazartesi (Bahce)")
         ogretmenler.Insert("2", "MEHMET KARA", "10-A", "Kizilay", "Sali Cuma", "Kantin", "Sali (Kantin) Cuma (Kantin)")
+        ' No class, club or duty: the older version left such fields empty (NULL).
+        ogretmenler.Insert("3", "FATMA DEMİR", Nothing, Nothing, Nothing, Nothing, Nothing)
         Dim yol As String = IO.Path.Combine(klasor, "Eski", "Asistan.mdb")
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(yol))
         IO.File.Copy(Asistan(klasor), yol)

@@ -236,6 +236,8 @@ Public Class NobetTestleri
         Yerler.Insert("2", "Kantin")
         Ogretmenler.Insert("1", "AYŞE YILMAZ", "", "", "", "", "Pazartesi (Bahce) Cuma (Kantin)")
         Ogretmenler.Insert("2", "MEHMET KARA", "", "", "", "", "Pazartesi (Bahce) Sali (Kantin)")
+        ' A teacher whose duties were never set.
+        Ogretmenler.Insert("3", "FATMA DEMİR", "", "", "", "", Nothing)
         Dim gosterilen As Integer = Excel.Application.ShownFiles.Count
         Ac(Of ValbeZa.Form13)(Sub() Call New ValbeZa.Form13().ShowDialog(),
                               Sub(c)

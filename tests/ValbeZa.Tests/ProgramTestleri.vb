@@ -83,6 +83,34 @@ Public Class ProgramTestleri
     End Sub
 
     <Fact>
+    Public Sub Form11_ve_Form12_14_saatte_ders_varken_sablonu_birakmaz()
+        ' Only periods 15 and 16 go, so the template block (AY:BO at first) lies one column further right than
+        ' with all three gone.
+        For Each dugme As String In {"Button1_Click", "Button2_Click", "Button3_Click"}
+            Dim mektup As IXLWorksheet = Gosterilen(Sub()
+                                                        OndorduncuSaatEkle()
+                                                        Dim f As New ValbeZa.Form11()
+                                                        f.Show()
+                                                        Tikla(f, dugme)
+                                                        f.Close()
+                                                    End Sub)
+            Assert.Equal("MAT 9-A", mektup.Cell("O11").GetString())
+            Assert.Equal(15, mektup.CellsUsed().Max(Function(h) h.Address.ColumnNumber))
+        Next
+        Dim sayfa As IXLWorksheet = Gosterilen(Sub()
+                                                   OndorduncuSaatEkle()
+                                                   Dim program As New ValbeZa.Form12()
+                                                   program.Show()
+                                                   Tikla(program, "Button3_Click")
+                                                   program.Close()
+                                               End Sub)
+        Assert.Equal("X ING", sayfa.Cell("O8").GetString())
+        Assert.Equal(15, sayfa.CellsUsed().Max(Function(h) h.Address.ColumnNumber))
+        ' A one-letter teacher code with no name in TABLO_OGRETMEN stands alone in the course list.
+        Assert.Contains("X", sayfa.Column(9).CellsUsed().Select(Function(h) h.GetString()))
+    End Sub
+
+    <Fact>
     Public Sub Form11_ve_Form12_bos_veya_gunsuz_listeyi_reddeder()
         Dim klasor As String = Hazirla()
         Dim gosterilen As Integer = Excel.Application.ShownFiles.Count
@@ -228,6 +256,21 @@ Public Class ProgramTestleri
                     sayfa.Cell("C6").Value = ad
                 End If
                 kitap.SaveAs(IO.Path.Combine(klasor, "Guncel", dosya))
+            End Using
+        Next
+    End Sub
+
+    ''' <summary>Adds a period 14 after Monday's periods to both imported lists: MAT 9-A for AYŞE YILMAZ, and ING for 9-A
+    ''' by a teacher coded X.</summary>
+    Private Sub OndorduncuSaatEkle()
+        For Each liste In {({"guncel.xlsx", "9", "MAT" & Space(16) & "9-A"}), ({"guncels.xlsx", "10", "X" & Space(9) & "ING"})}
+            Dim yol As String = IO.Path.Combine(IO.Directory.GetCurrentDirectory(), "Guncel", liste(0))
+            Using kitap As New XLWorkbook(yol)
+                Dim sayfa As IXLWorksheet = kitap.Worksheet(1)
+                sayfa.Column(CInt(liste(1))).InsertColumnsAfter(1)
+                sayfa.Cell(5, CInt(liste(1)) + 1).Value = "14 15:00"
+                sayfa.Cell(6, CInt(liste(1)) + 1).Value = liste(2)
+                kitap.Save()
             End Using
         Next
     End Sub
