@@ -1,5 +1,5 @@
 ''' <summary>
-''' The timetable database on SQLite (issue 4): the forms that fill peryodDataSet's tables fill them from a peryod.mdb
+''' The timetable database on SQLite: the forms that fill peryodDataSet's tables fill them from a peryod.mdb
 ''' made from the sample of stubs/kasif.
 ''' </summary>
 Public Class PeryodTestleri

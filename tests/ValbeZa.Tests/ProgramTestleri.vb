@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports ClosedXML.Excel
 
 ''' <summary>
-''' The weekly programme letters and lists (issue 10): Form11 (a letter per teacher), Form12 (a page per class), Form14 and
+''' The weekly programme letters and lists: Form11 (a letter per teacher), Form12 (a page per class), Form14 and
 ''' Form15 (the imported lists with their page setup), opened directly as the menu opens them behind the licence check,
 ''' on the sample of stubs/kasif imported into Guncel\, and the menu's own checks before them (Label9, 10, 12, 13).
 ''' </summary>
