@@ -155,22 +155,22 @@ Public Class Form2
         Me.KurumBilgiTableAdapter.Fill(Me.AsistanDataSet.KurumBilgi)
         Dim Kadi As String
         Dim Sifre As String
-        Dim Ptah, Kasif_Yol As String
+        Dim ProgramYolu, Kasif_Yol As String
         ' Needs at least one KurumBilgi row. Index 4 is the vt_yolu column, so reordering the grid
         ' columns would change which value is read here.
         Kasif_Yol = Trim(KurumBilgiDataGridView.Rows(0).Cells(4).Value)
-        Ptah = My.Computer.FileSystem.CurrentDirectory & "\"
+        ProgramYolu = My.Computer.FileSystem.CurrentDirectory & "\"
         Try
             ' Removes any previous working copy; its exceptions are swallowed so that a missing
             ' target does not stop the refresh.
-            My.Computer.FileSystem.DeleteFile(Ptah & "Tampon\peryod.mdb")
+            My.Computer.FileSystem.DeleteFile(ProgramYolu & "Tampon\peryod.mdb")
         Catch ex As Exception
         End Try
         Try
             ' Copies the same source to Tampon and to Kurtarma, overwriting both. A missing folder
             ' or an unreadable source lands in the Catch, and the form is not opened.
-            My.Computer.FileSystem.CopyFile(Kasif_Yol, Ptah & "Tampon\peryod.mdb", True)
-            My.Computer.FileSystem.CopyFile(Kasif_Yol, Ptah & "Kurtarma\peryod.mdb", True)
+            My.Computer.FileSystem.CopyFile(Kasif_Yol, ProgramYolu & "Tampon\peryod.mdb", True)
+            My.Computer.FileSystem.CopyFile(Kasif_Yol, ProgramYolu & "Kurtarma\peryod.mdb", True)
         Catch ex As Exception
             MsgBox("          Sectiginiz Kasif Veritabani Dosyasi Ile Baglanti Kurulamadi. Yanlis Bir Veritabani Dosyasi Secmis Olabilirsiniz veya Veritabaniniz Okumaya veya Yazmaya Kapali Bir Klasor Icinde Bulunuyor Olabilir", vbOKOnly, "Okuma Hatasi")
             ExcelBekle.Visible = False
@@ -216,17 +216,17 @@ Public Class Form2
             MsgBox("          Lutfen Oncelikle Ana Sayfadaki (Kurum Bilgileri ve Carsaf Listeler) Bolumune Girip, Kasif Programindan Alacaginiz Ogretmene Gore Carsaf Liste Excel Dosyanizi Bulup Ice Aktarma Islemini Yapiniz.", vbOKOnly, "UYARI")
             Exit Sub
         End If
-        Dim Ptah, Kasif_Yol As String
+        Dim ProgramYolu, Kasif_Yol As String
         Me.KurumBilgiTableAdapter.Fill(Me.AsistanDataSet.KurumBilgi)
         Kasif_Yol = Trim(KurumBilgiDataGridView.Rows(0).Cells(4).Value)
-        Ptah = My.Computer.FileSystem.CurrentDirectory & "\"
+        ProgramYolu = My.Computer.FileSystem.CurrentDirectory & "\"
         Try
-            My.Computer.FileSystem.DeleteFile(Ptah & "Tampon\peryod.mdb")
+            My.Computer.FileSystem.DeleteFile(ProgramYolu & "Tampon\peryod.mdb")
         Catch ex As Exception
         End Try
         Try
-            My.Computer.FileSystem.CopyFile(Kasif_Yol, Ptah & "Tampon\peryod.mdb", True)
-            My.Computer.FileSystem.CopyFile(Kasif_Yol, Ptah & "Kurtarma\peryod.mdb", True)
+            My.Computer.FileSystem.CopyFile(Kasif_Yol, ProgramYolu & "Tampon\peryod.mdb", True)
+            My.Computer.FileSystem.CopyFile(Kasif_Yol, ProgramYolu & "Kurtarma\peryod.mdb", True)
         Catch ex As Exception
             MsgBox("          Sectiginiz Kasif Veritabani Dosyasi Ile Baglanti Kurulamadi. Yanlis Bir Veritabani Dosyasi Secmis Olabilirsiniz veya Veritabaniniz Okumaya veya Yazmaya Kapali Bir Klasor Icinde Bulunuyor Olabilir", vbOKOnly, "Okuma Hatasi")
             Exit Sub
@@ -244,17 +244,17 @@ Public Class Form2
             MsgBox("          Lutfen Oncelikle Ana Sayfadaki (Kurum Bilgileri ve Carsaf Listeler) Bolumune Girip, Kasif Programindan Alacaginiz Sinifa Gore Carsaf Liste Excel Dosyanizi Bulup Ice Aktarma Islemini Yapiniz.", vbOKOnly, "UYARI")
             Exit Sub
         End If
-        Dim Ptah, Kasif_Yol As String
+        Dim ProgramYolu, Kasif_Yol As String
         Me.KurumBilgiTableAdapter.Fill(Me.AsistanDataSet.KurumBilgi)
         Kasif_Yol = Trim(KurumBilgiDataGridView.Rows(0).Cells(4).Value)
-        Ptah = My.Computer.FileSystem.CurrentDirectory & "\"
+        ProgramYolu = My.Computer.FileSystem.CurrentDirectory & "\"
         Try
-            My.Computer.FileSystem.DeleteFile(Ptah & "Tampon\peryod.mdb")
+            My.Computer.FileSystem.DeleteFile(ProgramYolu & "Tampon\peryod.mdb")
         Catch ex As Exception
         End Try
         Try
-            My.Computer.FileSystem.CopyFile(Kasif_Yol, Ptah & "Tampon\peryod.mdb", True)
-            My.Computer.FileSystem.CopyFile(Kasif_Yol, Ptah & "Kurtarma\peryod.mdb", True)
+            My.Computer.FileSystem.CopyFile(Kasif_Yol, ProgramYolu & "Tampon\peryod.mdb", True)
+            My.Computer.FileSystem.CopyFile(Kasif_Yol, ProgramYolu & "Kurtarma\peryod.mdb", True)
         Catch ex As Exception
             MsgBox("          Sectiginiz Kasif Veritabani Dosyasi Ile Baglanti Kurulamadi. Yanlis Bir Veritabani Dosyasi Secmis Olabilirsiniz veya Veritabaniniz Okumaya veya Yazmaya Kapali Bir Klasor Icinde Bulunuyor Olabilir", vbOKOnly, "Okuma Hatasi")
             Exit Sub
