@@ -15,8 +15,8 @@ Public Class Form1
     ''' and the row is later left out of the output file.
     ''' </summary>
     Function KodBul(ByVal Kod As String)
-        Dim VeriBir, VeriIki As Boolean
-        Dim Harf, CizgiMi As String
+        Dim VeriBir As Boolean
+        Dim Harf As String
         Dim i, Bosluk As Integer
 
         OgretmenKod = "" : DersKod = ""
@@ -75,10 +75,9 @@ Public Class Form1
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Dim Excel, ExcelHedef, Kitap, Sayfa As Object
-        Dim Satir, SonSatir, SinifDegeri, i, j As Integer
-        Dim SatirDegeri, SinifDurum, AktardiMi, OgretmenDurum As Boolean
+        Dim Satir, SonSatir, i, j As Integer
+        Dim SatirDegeri As Boolean
         Dim CellValue, HucreDegeri, Sinifi, SinifAdi, KaydetAdi As String
-        Dim SinifSayisi, TarihSayisi, DersSayisi, OgretmenSayisi As Integer
 
         If Len(TextBox1.Text) = 0 Then
             MsgBox("          Sinif Programlarinin Kayitli Oldugu Kasif Programi Excel Dosyasini Secmemissiniz. Lutfen Once Yukaridaki 'Excel Dosyasini Bul' Butonuna Basarak Excel Dosyanizi Bulun.", MsgBoxStyle.OkOnly, "Dosya Secilmemis")

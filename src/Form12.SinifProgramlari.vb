@@ -1,5 +1,3 @@
-Imports iTextSharp.text
-Imports iTextSharp.text.pdf
 Partial Public Class Form12
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,4 @@
 Imports System.Data.OleDb
-Imports iTextSharp.text
-Imports iTextSharp.text.pdf
 
 Public Class Form14
 

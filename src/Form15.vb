@@ -1,6 +1,4 @@
 Imports System.Data.OleDb
-Imports iTextSharp.text
-Imports iTextSharp.text.pdf
 Public Class Form15
 
     Private Sub Form15_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load

@@ -79,8 +79,8 @@ Public Class Form33
         ' equals the table's row count.
         Ogretmen_bilgiTableAdapter.Fill(AsistanDataSet.ogretmen_bilgi)
         If Ogretmen_bilgiDataGridView.Rows.Count > 0 Then
-            Dim i, j As Integer
-            Dim ncms, ogrtkodu, ogrtad, nobeti, nobetyeri As String
+            Dim i As Integer
+            Dim ncms, ogrtkodu, nobeti, nobetyeri As String
             For i = 0 To Ogretmen_bilgiDataGridView.Rows.Count - 1
                 ' Cells 0, 1 and 6 are kayit_kodu, ogretmen and nobet_dagilimi. nobetyeri holds
                 ' the teacher name, which fills the OGRETMEN column.
