@@ -24,9 +24,9 @@ Partial Public Class Form11
         ' and ARISSS is the first row of the current letter's pasted table.
         Dim DIKEYSAAT, SATIRSS, ARISSS, OGRSAYISI As Integer
         Dim ACEXCELS, ACEXCEL, ACKADEM, EXCELS As Object
-        ' CARLOK, PERLOK and CUMLOK are shared across all teachers and record whether any teacher
-        ' has a lesson in period 14, 15 or 16.
-        Dim SALOK, CARLOK, PERLOK, CUMLOK As Boolean
+        ' Saat14DersiVar, Saat15DersiVar and Saat16DersiVar are shared across all teachers and
+        ' record whether any teacher has a lesson in period 14, 15 or 16.
+        Dim SALOK, Saat14DersiVar, Saat15DersiVar, Saat16DersiVar As Boolean
 
         ' Chr(13) splits the label into three lines, and the last line shows the percentage, which
         ' stays at 0 until the source header has been read.
@@ -150,9 +150,9 @@ Partial Public Class Form11
         ' Output starts at row 1. Each teacher then uses 42 rows: two copies of 21 rows each.
         SATIRSS = 1
         SALOK = False
-        CARLOK = False
-        PERLOK = False
-        CUMLOK = False
+        Saat14DersiVar = False
+        Saat15DersiVar = False
+        Saat16DersiVar = False
 
         ' Institution values come from the first row of KurumBilgiDataGridView, so it must have at
         ' least one row. Cell 0 becomes the third heading line, cell 5 is printed before "
@@ -354,13 +354,13 @@ Partial Public Class Form11
                         ' Periods 14, 15 and 16 sit in columns O, P and Q. A lesson in any of them
                         ' keeps that column from being deleted at the end.
                         If (DIKEYSAAT = 14) Then
-                            CARLOK = True
+                            Saat14DersiVar = True
                         End If
                         If (DIKEYSAAT = 15) Then
-                            PERLOK = True
+                            Saat15DersiVar = True
                         End If
                         If (DIKEYSAAT = 16) Then
-                            CUMLOK = True
+                            Saat16DersiVar = True
                         End If
                     End If
                     ACMSTM = ACMSTM + 1
@@ -382,13 +382,13 @@ Partial Public Class Form11
                         ACEXCEL.Cells(SATIRSS, DIKEYSAAT + 1).Value = ARISAK
                         ACEXCEL.Cells(SATIRSS + 21, DIKEYSAAT + 1).Value = ARISAK
                         If (DIKEYSAAT = 14) Then
-                            CARLOK = True
+                            Saat14DersiVar = True
                         End If
                         If (DIKEYSAAT = 15) Then
-                            PERLOK = True
+                            Saat15DersiVar = True
                         End If
                         If (DIKEYSAAT = 16) Then
-                            CUMLOK = True
+                            Saat16DersiVar = True
                         End If
                     End If
                     ACMSTM = ACMSTM + 1
@@ -406,13 +406,13 @@ Partial Public Class Form11
                         ACEXCEL.Cells(SATIRSS, DIKEYSAAT + 1).Value = ARISAK
                         ACEXCEL.Cells(SATIRSS + 21, DIKEYSAAT + 1).Value = ARISAK
                         If (DIKEYSAAT = 14) Then
-                            CARLOK = True
+                            Saat14DersiVar = True
                         End If
                         If (DIKEYSAAT = 15) Then
-                            PERLOK = True
+                            Saat15DersiVar = True
                         End If
                         If (DIKEYSAAT = 16) Then
-                            CUMLOK = True
+                            Saat16DersiVar = True
                         End If
                     End If
                     ACMSTM = ACMSTM + 1
@@ -430,13 +430,13 @@ Partial Public Class Form11
                         ACEXCEL.Cells(SATIRSS, DIKEYSAAT + 1).Value = ARISAK
                         ACEXCEL.Cells(SATIRSS + 21, DIKEYSAAT + 1).Value = ARISAK
                         If (DIKEYSAAT = 14) Then
-                            CARLOK = True
+                            Saat14DersiVar = True
                         End If
                         If (DIKEYSAAT = 15) Then
-                            PERLOK = True
+                            Saat15DersiVar = True
                         End If
                         If (DIKEYSAAT = 16) Then
-                            CUMLOK = True
+                            Saat16DersiVar = True
                         End If
                     End If
                     ACMSTM = ACMSTM + 1
@@ -454,13 +454,13 @@ Partial Public Class Form11
                         ACEXCEL.Cells(SATIRSS, DIKEYSAAT + 1).Value = ARISAK
                         ACEXCEL.Cells(SATIRSS + 21, DIKEYSAAT + 1).Value = ARISAK
                         If (DIKEYSAAT = 14) Then
-                            CARLOK = True
+                            Saat14DersiVar = True
                         End If
                         If (DIKEYSAAT = 15) Then
-                            PERLOK = True
+                            Saat15DersiVar = True
                         End If
                         If (DIKEYSAAT = 16) Then
-                            CUMLOK = True
+                            Saat16DersiVar = True
                         End If
                     End If
                     ACMSTM = ACMSTM + 1
@@ -478,13 +478,13 @@ Partial Public Class Form11
                         ACEXCEL.Cells(SATIRSS, DIKEYSAAT + 1).Value = ARISAK
                         ACEXCEL.Cells(SATIRSS + 21, DIKEYSAAT + 1).Value = ARISAK
                         If (DIKEYSAAT = 14) Then
-                            CARLOK = True
+                            Saat14DersiVar = True
                         End If
                         If (DIKEYSAAT = 15) Then
-                            PERLOK = True
+                            Saat15DersiVar = True
                         End If
                         If (DIKEYSAAT = 16) Then
-                            CUMLOK = True
+                            Saat16DersiVar = True
                         End If
                     End If
                     ACMSTM = ACMSTM + 1
@@ -502,13 +502,13 @@ Partial Public Class Form11
                         ACEXCEL.Cells(SATIRSS, DIKEYSAAT + 1).Value = ARISAK
                         ACEXCEL.Cells(SATIRSS + 21, DIKEYSAAT + 1).Value = ARISAK
                         If (DIKEYSAAT = 14) Then
-                            CARLOK = True
+                            Saat14DersiVar = True
                         End If
                         If (DIKEYSAAT = 15) Then
-                            PERLOK = True
+                            Saat15DersiVar = True
                         End If
                         If (DIKEYSAAT = 16) Then
-                            CUMLOK = True
+                            Saat16DersiVar = True
                         End If
                     End If
                     ACMSTM = ACMSTM + 1
@@ -599,15 +599,15 @@ Partial Public Class Form11
         ' Columns are deleted from the right (Q, then P, then O) so that each index still names
         ' the intended column. A column is removed only if no teacher had a lesson in that period,
         ' and each deletion applies to every letter on the sheet.
-        If (CUMLOK = False) Then
+        If (Saat16DersiVar = False) Then
             ACEXCEL.Columns(17).Delete()
         End If
 
-        If (PERLOK = False) Then
+        If (Saat15DersiVar = False) Then
             ACEXCEL.Columns(16).Delete()
         End If
 
-        If (CARLOK = False) Then
+        If (Saat14DersiVar = False) Then
             ACEXCEL.Columns(15).Delete()
         End If
 

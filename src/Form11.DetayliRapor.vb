@@ -28,7 +28,7 @@ Partial Public Class Form11
 
         ' Set when any teacher has a lesson in period 14, 15 or 16 respectively. Columns 15, 16
         ' and 17 of the output are deleted at the end only if no teacher used those periods.
-        Dim KILIT, ADANMIS, guid, YAZILDI As Boolean
+        Dim Saat14DersiVar, Saat15DersiVar, Saat16DersiVar, YAZILDI As Boolean
 
         Dim bransi, kurum, tbdr, tabone, tabdrone As String
         Dim x, xtoplam As Integer
@@ -189,11 +189,11 @@ Partial Public Class Form11
 
         YAZILDI = False
 
-        KILIT = False
+        Saat14DersiVar = False
 
-        ADANMIS = False
+        Saat15DersiVar = False
 
-        guid = False
+        Saat16DersiVar = False
 
         ' Institution details come from the first row of KurumBilgiDataGridView. Column 0 goes in
         ' the header, column 5 before " KAYMAKAMLIĞI", and column 6 above the "Okul Müdürü"
@@ -395,13 +395,13 @@ Partial Public Class Form11
                         ' on the TOPLAM row.
                         pazartesiSaati = pazartesiSaati + 1
                         If sira = 14 Then
-                            KILIT = True
+                            Saat14DersiVar = True
                         End If
                         If sira = 15 Then
-                            ADANMIS = True
+                            Saat15DersiVar = True
                         End If
                         If sira = 16 Then
-                            guid = True
+                            Saat16DersiVar = True
                         End If
 
                     End If
@@ -427,13 +427,13 @@ Partial Public Class Form11
                         excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
                         saliSaati = saliSaati + 1
                         If sira = 14 Then
-                            KILIT = True
+                            Saat14DersiVar = True
                         End If
                         If sira = 15 Then
-                            ADANMIS = True
+                            Saat15DersiVar = True
                         End If
                         If sira = 16 Then
-                            guid = True
+                            Saat16DersiVar = True
                         End If
 
                     End If
@@ -455,13 +455,13 @@ Partial Public Class Form11
                         excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
                         carsambaSaati = carsambaSaati + 1
                         If sira = 14 Then
-                            KILIT = True
+                            Saat14DersiVar = True
                         End If
                         If sira = 15 Then
-                            ADANMIS = True
+                            Saat15DersiVar = True
                         End If
                         If sira = 16 Then
-                            guid = True
+                            Saat16DersiVar = True
                         End If
 
                     End If
@@ -484,13 +484,13 @@ Partial Public Class Form11
                         excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
                         persembeSaati = persembeSaati + 1
                         If sira = 14 Then
-                            KILIT = True
+                            Saat14DersiVar = True
                         End If
                         If sira = 15 Then
-                            ADANMIS = True
+                            Saat15DersiVar = True
                         End If
                         If sira = 16 Then
-                            guid = True
+                            Saat16DersiVar = True
                         End If
 
                     End If
@@ -513,13 +513,13 @@ Partial Public Class Form11
                         excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
                         cumaSaati = cumaSaati + 1
                         If sira = 14 Then
-                            KILIT = True
+                            Saat14DersiVar = True
                         End If
                         If sira = 15 Then
-                            ADANMIS = True
+                            Saat15DersiVar = True
                         End If
                         If sira = 16 Then
-                            guid = True
+                            Saat16DersiVar = True
                         End If
 
                     End If
@@ -542,13 +542,13 @@ Partial Public Class Form11
                         excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
                         cumartesiSaati = cumartesiSaati + 1
                         If sira = 14 Then
-                            KILIT = True
+                            Saat14DersiVar = True
                         End If
                         If sira = 15 Then
-                            ADANMIS = True
+                            Saat15DersiVar = True
                         End If
                         If sira = 16 Then
-                            guid = True
+                            Saat16DersiVar = True
                         End If
 
                     End If
@@ -571,13 +571,13 @@ Partial Public Class Form11
                         excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
                         pazarSaati = pazarSaati + 1
                         If sira = 14 Then
-                            KILIT = True
+                            Saat14DersiVar = True
                         End If
                         If sira = 15 Then
-                            ADANMIS = True
+                            Saat15DersiVar = True
                         End If
                         If sira = 16 Then
-                            guid = True
+                            Saat16DersiVar = True
                         End If
 
                     End If
@@ -748,19 +748,19 @@ Partial Public Class Form11
 
         ' Unused period columns are deleted from right to left (17, 16, 15). Each deletion then
         ' leaves the indices of the columns still to be checked unchanged.
-        If Not guid Then
+        If Not Saat16DersiVar Then
 
             excelUygulamam.Columns(17).Delete()
 
         End If
 
-        If Not ADANMIS Then
+        If Not Saat15DersiVar Then
 
             excelUygulamam.Columns(16).Delete()
 
         End If
 
-        If Not KILIT Then
+        If Not Saat14DersiVar Then
             excelUygulamam.Columns(15).Delete()
         End If
 

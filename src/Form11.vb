@@ -158,11 +158,11 @@ Partial Public Class Form11
         bas_sat = 1
         oneZ = False
 
-        Dim PazarteseOlanDerslerVar, SaliyeOlanDerslerVar, CarsambayaOlanDerslerVar As Boolean
+        Dim Saat14DersiVar, Saat15DersiVar, Saat16DersiVar As Boolean
 
-        PazarteseOlanDerslerVar = False
-        SaliyeOlanDerslerVar = False
-        CarsambayaOlanDerslerVar = False
+        Saat14DersiVar = False
+        Saat15DersiVar = False
+        Saat16DersiVar = False
 
         ' Only row 0 of the institution grid is used; its cells 0, 5 and 6 feed the letter header
         ' and the signature block.
@@ -334,15 +334,15 @@ Partial Public Class Form11
                         ' teachers and all days. A column is kept if any teacher has any lesson in
                         ' that hour.
                         If col = 14 Then
-                            PazarteseOlanDerslerVar = True
+                            Saat14DersiVar = True
                         End If
 
                         If col = 15 Then
-                            SaliyeOlanDerslerVar = True
+                            Saat15DersiVar = True
                         End If
 
                         If col = 16 Then
-                            CarsambayaOlanDerslerVar = True
+                            Saat16DersiVar = True
                         End If
 
                     End If
@@ -373,15 +373,15 @@ Partial Public Class Form11
                         oExcel2.Cells(bas_sat, col + 1).Value() = dersadi
 
                         If col = 14 Then
-                            PazarteseOlanDerslerVar = True
+                            Saat14DersiVar = True
                         End If
 
                         If col = 15 Then
-                            SaliyeOlanDerslerVar = True
+                            Saat15DersiVar = True
                         End If
 
                         If col = 16 Then
-                            CarsambayaOlanDerslerVar = True
+                            Saat16DersiVar = True
                         End If
 
                     End If
@@ -408,15 +408,15 @@ Partial Public Class Form11
                         oExcel2.Cells(bas_sat, col + 1).Value() = dersadi
 
                         If col = 14 Then
-                            PazarteseOlanDerslerVar = True
+                            Saat14DersiVar = True
                         End If
 
                         If col = 15 Then
-                            SaliyeOlanDerslerVar = True
+                            Saat15DersiVar = True
                         End If
 
                         If col = 16 Then
-                            CarsambayaOlanDerslerVar = True
+                            Saat16DersiVar = True
                         End If
 
                     End If
@@ -443,15 +443,15 @@ Partial Public Class Form11
                         oExcel2.Cells(bas_sat, col + 1).Value() = dersadi
 
                         If col = 14 Then
-                            PazarteseOlanDerslerVar = True
+                            Saat14DersiVar = True
                         End If
 
                         If col = 15 Then
-                            SaliyeOlanDerslerVar = True
+                            Saat15DersiVar = True
                         End If
 
                         If col = 16 Then
-                            CarsambayaOlanDerslerVar = True
+                            Saat16DersiVar = True
                         End If
 
                     End If
@@ -478,15 +478,15 @@ Partial Public Class Form11
                         oExcel2.Cells(bas_sat, col + 1).Value() = dersadi
 
                         If col = 14 Then
-                            PazarteseOlanDerslerVar = True
+                            Saat14DersiVar = True
                         End If
 
                         If col = 15 Then
-                            SaliyeOlanDerslerVar = True
+                            Saat15DersiVar = True
                         End If
 
                         If col = 16 Then
-                            CarsambayaOlanDerslerVar = True
+                            Saat16DersiVar = True
                         End If
 
                     End If
@@ -513,15 +513,15 @@ Partial Public Class Form11
                         oExcel2.Cells(bas_sat, col + 1).Value() = dersadi
 
                         If col = 14 Then
-                            PazarteseOlanDerslerVar = True
+                            Saat14DersiVar = True
                         End If
 
                         If col = 15 Then
-                            SaliyeOlanDerslerVar = True
+                            Saat15DersiVar = True
                         End If
 
                         If col = 16 Then
-                            CarsambayaOlanDerslerVar = True
+                            Saat16DersiVar = True
                         End If
 
                     End If
@@ -548,15 +548,15 @@ Partial Public Class Form11
                         oExcel2.Cells(bas_sat, col + 1).Value() = dersadi
 
                         If col = 14 Then
-                            PazarteseOlanDerslerVar = True
+                            Saat14DersiVar = True
                         End If
 
                         If col = 15 Then
-                            SaliyeOlanDerslerVar = True
+                            Saat15DersiVar = True
                         End If
 
                         If col = 16 Then
-                            CarsambayaOlanDerslerVar = True
+                            Saat16DersiVar = True
                         End If
 
                     End If
@@ -626,15 +626,15 @@ Partial Public Class Form11
         ' Columns are deleted from the right (17, then 16, then 15) so each deletion leaves the
         ' indexes of the others unchanged. Deleting a whole column removes it from every letter on
         ' the sheet.
-        If CarsambayaOlanDerslerVar = False Then
+        If Saat16DersiVar = False Then
             oExcel2.Columns(17).Delete()
         End If
 
-        If SaliyeOlanDerslerVar = False Then
+        If Saat15DersiVar = False Then
             oExcel2.Columns(16).Delete()
         End If
 
-        If PazarteseOlanDerslerVar = False Then
+        If Saat14DersiVar = False Then
             oExcel2.Columns(15).Delete()
         End If
 

@@ -21,7 +21,7 @@ Partial Public Class Form12
         Dim ogretmen_say, son_idari_mudur, DEGER, ayraci As Integer
         Dim Cells4, gun, saat As String
         Dim dizi_ogretmenleri(), dizi1() As String
-        Dim uzman_farki1, uzman_farki2, uzman_farki3, uzman_farki4 As Boolean
+        Dim Saat14DersiVar, Saat15DersiVar, Saat16DersiVar, uzman_farki4 As Boolean
         ' The source workbook opens in a hidden Excel instance, and every later Excel.Cells read
         ' goes to its active sheet. The sheet must exist under the Guncel folder of the current
         ' directory, or Open fails before any check runs.
@@ -83,9 +83,9 @@ Partial Public Class Form12
         'DIZI SAATLERI
         artis1 = 1
         ReDim dizi_ogretmenleri(200)
-        uzman_farki1 = False
-        uzman_farki2 = False
-        uzman_farki3 = False
+        Saat14DersiVar = False
+        Saat15DersiVar = False
+        Saat16DersiVar = False
         uzman_farki4 = False
         dizi_ogretmenleri(0) = "-"
 
@@ -232,9 +232,9 @@ Partial Public Class Form12
                         ' Periods 14, 15 and 16 fall in columns O, P and Q. Once any class uses
                         ' one of them, its flag stays set for the whole run and that column is
                         ' kept.
-                        If sira7 = 14 Then uzman_farki1 = True
-                        If sira7 = 15 Then uzman_farki2 = True
-                        If sira7 = 16 Then uzman_farki3 = True
+                        If sira7 = 14 Then Saat14DersiVar = True
+                        If sira7 = 15 Then Saat15DersiVar = True
+                        If sira7 = 16 Then Saat16DersiVar = True
                     End If
                     ayraci = ayraci + 1
                 Next
@@ -251,9 +251,9 @@ Partial Public Class Form12
                         Detay_Icin_Tabloya_Dagit(Kod)
                         Kod = Kod.Replace("         ", " ")
                         oApp.Cells(artis1, sira7 + 1).Value = Kod
-                        If sira7 = 14 Then uzman_farki1 = True
-                        If sira7 = 15 Then uzman_farki2 = True
-                        If sira7 = 16 Then uzman_farki3 = True
+                        If sira7 = 14 Then Saat14DersiVar = True
+                        If sira7 = 15 Then Saat15DersiVar = True
+                        If sira7 = 16 Then Saat16DersiVar = True
                     End If
                     ayraci = ayraci + 1
                 Next
@@ -268,9 +268,9 @@ Partial Public Class Form12
                         Detay_Icin_Tabloya_Dagit(Kod)
                         Kod = Kod.Replace("         ", " ")
                         oApp.Cells(artis1, sira7 + 1).Value = Kod
-                        If sira7 = 14 Then uzman_farki1 = True
-                        If sira7 = 15 Then uzman_farki2 = True
-                        If sira7 = 16 Then uzman_farki3 = True
+                        If sira7 = 14 Then Saat14DersiVar = True
+                        If sira7 = 15 Then Saat15DersiVar = True
+                        If sira7 = 16 Then Saat16DersiVar = True
                     End If
                     ayraci = ayraci + 1
                 Next
@@ -285,9 +285,9 @@ Partial Public Class Form12
                         Detay_Icin_Tabloya_Dagit(Kod)
                         Kod = Kod.Replace("         ", " ")
                         oApp.Cells(artis1, sira7 + 1).Value = Kod
-                        If sira7 = 14 Then uzman_farki1 = True
-                        If sira7 = 15 Then uzman_farki2 = True
-                        If sira7 = 16 Then uzman_farki3 = True
+                        If sira7 = 14 Then Saat14DersiVar = True
+                        If sira7 = 15 Then Saat15DersiVar = True
+                        If sira7 = 16 Then Saat16DersiVar = True
                     End If
                     ayraci = ayraci + 1
                 Next
@@ -302,9 +302,9 @@ Partial Public Class Form12
                         Detay_Icin_Tabloya_Dagit(Kod)
                         Kod = Kod.Replace("         ", " ")
                         oApp.Cells(artis1, sira7 + 1).Value = Kod
-                        If sira7 = 14 Then uzman_farki1 = True
-                        If sira7 = 15 Then uzman_farki2 = True
-                        If sira7 = 16 Then uzman_farki3 = True
+                        If sira7 = 14 Then Saat14DersiVar = True
+                        If sira7 = 15 Then Saat15DersiVar = True
+                        If sira7 = 16 Then Saat16DersiVar = True
                     End If
                     ayraci = ayraci + 1
                 Next
@@ -319,9 +319,9 @@ Partial Public Class Form12
                         Detay_Icin_Tabloya_Dagit(Kod)
                         Kod = Kod.Replace("         ", " ")
                         oApp.Cells(artis1, sira7 + 1).Value = Kod
-                        If sira7 = 14 Then uzman_farki1 = True
-                        If sira7 = 15 Then uzman_farki2 = True
-                        If sira7 = 16 Then uzman_farki3 = True
+                        If sira7 = 14 Then Saat14DersiVar = True
+                        If sira7 = 15 Then Saat15DersiVar = True
+                        If sira7 = 16 Then Saat16DersiVar = True
                     End If
                     ayraci = ayraci + 1
                 Next
@@ -336,9 +336,9 @@ Partial Public Class Form12
                         Detay_Icin_Tabloya_Dagit(Kod)
                         Kod = Kod.Replace("         ", " ")
                         oApp.Cells(artis1, sira7 + 1).Value = Kod
-                        If sira7 = 14 Then uzman_farki1 = True
-                        If sira7 = 15 Then uzman_farki2 = True
-                        If sira7 = 16 Then uzman_farki3 = True
+                        If sira7 = 14 Then Saat14DersiVar = True
+                        If sira7 = 15 Then Saat15DersiVar = True
+                        If sira7 = 16 Then Saat16DersiVar = True
                     End If
                     ayraci = ayraci + 1
                 Next
@@ -446,9 +446,9 @@ Partial Public Class Form12
         Next
         ' The columns are deleted from highest to lowest, so deleting Q does not shift P or O
         ' before their own checks run.
-        If Not uzman_farki3 Then oApp.Columns(17).Delete()
-        If Not uzman_farki2 Then oApp.Columns(16).Delete()
-        If Not uzman_farki1 Then oApp.Columns(15).Delete()
+        If Not Saat16DersiVar Then oApp.Columns(17).Delete()
+        If Not Saat15DersiVar Then oApp.Columns(16).Delete()
+        If Not Saat14DersiVar Then oApp.Columns(15).Delete()
         ' AV1:BO10 is columns 48–67, which covers the template's columns 51–67 however many of
         ' the three period columns were deleted.
         oApp.Range("AV1:BO10").Clear()
