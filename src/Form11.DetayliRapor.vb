@@ -15,34 +15,34 @@ Partial Public Class Form11
         ExcelBekle.Visible = True
         ExcelBekle.Refresh()
 
-        Dim hesapKitap, kittanAdi, bilgiTur As String
+        Dim ogretmenAdi, kurumAdi, gunHucresi As String
 
-        ' satir indexes teacher rows in DataGridView1. kullanilanSatir is the source row while
-        ' listing teachers. cikanSatir is the source column being read. ayButonSayisi is the
+        ' satir indexes teacher rows in DataGridView1. okunanSatir is the source row while
+        ' listing teachers. kaynakSutun is the source column being read. ciktiSatiri is the
         ' running output row cursor in the new sheet, and programSatiri is the first row of the
         ' current teacher's lesson grid.
-        Dim satir, cikanSatir, kullanilanSatir, ayButonSayisi, topSatir, programSatiri As Integer
+        Dim satir, kaynakSutun, okunanSatir, ciktiSatiri, kaynakSatir, programSatiri As Integer
 
-        Dim derssaati, udersgunu, udersadi, bilgi, udersadi2 As String
+        Dim derssaati, satirPzt, satirCar, gunAdi, satirSali As String
         Dim sira As Integer
 
         ' Set when any teacher has a lesson in period 14, 15 or 16 respectively. Columns 15, 16
         ' and 17 of the output are deleted at the end only if no teacher used those periods.
         Dim Saat14DersiVar, Saat15DersiVar, Saat16DersiVar, YAZILDI As Boolean
 
-        Dim bransi, kurum, tbdr, tabone, tabdrone As String
+        Dim sinifOgretmenligi, kulubu, nobeti, satirPzr, satirCtesi As String
         Dim x, xtoplam As Integer
-        Dim tabones, tabdrones, tabs As String
-        Dim udersadis11() As String
-        Dim adress, brs As String
-        Dim i, satirSayisi, pazartesiSaati, saliSaati, carsambaSaati, persembeSaati, cumaSaati, cumartesiSaati, pazarSaati, kaciSatir As Integer
+        Dim haftaIciSaati, haftaSonuSaati, dersHucresi As String
+        Dim dersVeSinif() As String
+        Dim mudur, ilce As String
+        Dim i, satirSayisi, pazartesiSaati, saliSaati, carsambaSaati, persembeSaati, cumaSaati, cumartesiSaati, pazarSaati, tabloIlkSatiri As Integer
 
         ' Declared without a type, so these are Object and Excel is driven late-bound through COM.
         ' excelDosyam holds the application that has the source file open, and excelUygulamam
         ' holds the one that builds the output.
-        Dim excelUygulamam, excelDosyam, workshetlerim, sayfalarim
+        Dim excelUygulamam, excelDosyam, ciktiKitabi, ciktiSayfasi
 
-        Dim sinif As String
+        Dim satirCuma As String
 
 
         ' Cells calls on this application object address the active sheet of the workbook opened
@@ -83,7 +83,7 @@ Partial Public Class Form11
 
         satir = 0
 
-        kullanilanSatir = 7
+        okunanSatir = 7
 
         ' The loop tests the row it just added, so it stops only after adding one empty row. For
         ' example, with names in rows 6–8, rows 6, 7, 8 and the empty row 9 are added, and the
@@ -91,8 +91,8 @@ Partial Public Class Form11
         Do While Len(Trim(DataGridView1.Rows(satir).Cells(0).Value)) > 0
 
             satir = satir + 1
-            Me.DataGridView1.Rows.Add(Trim(excelDosyam.Cells(kullanilanSatir, 2).Value), Trim(excelDosyam.Cells(kullanilanSatir, 3).Value))
-            kullanilanSatir = kullanilanSatir + 1
+            Me.DataGridView1.Rows.Add(Trim(excelDosyam.Cells(okunanSatir, 2).Value), Trim(excelDosyam.Cells(okunanSatir, 3).Value))
+            okunanSatir = okunanSatir + 1
 
         Loop
 
@@ -101,21 +101,21 @@ Partial Public Class Form11
             Me.DataGridView1.Rows.RemoveAt(Me.DataGridView1.Rows.Count - 1)
         End If
 
-        cikanSatir = 4
+        kaynakSutun = 4
 
         ' Scans header columns from D rightwards while either the day row (4) or the period row
-        ' (5) has text. A day name appears only in the first column of its block, so bilgi carries
+        ' (5) has text. A day name appears only in the first column of its block, so gunAdi carries
         ' it over the following columns.
-        Do While Len(Trim(excelDosyam.Cells(4, cikanSatir).Value)) > 0 Or Len(Trim(excelDosyam.Cells(5, cikanSatir).Value)) > 0
+        Do While Len(Trim(excelDosyam.Cells(4, kaynakSutun).Value)) > 0 Or Len(Trim(excelDosyam.Cells(5, kaynakSutun).Value)) > 0
 
-            bilgiTur = Trim(excelDosyam.Cells(4, cikanSatir).Value)
-            If Len(bilgiTur) > 0 Then
-                bilgi = bilgiTur
+            gunHucresi = Trim(excelDosyam.Cells(4, kaynakSutun).Value)
+            If Len(gunHucresi) > 0 Then
+                gunAdi = gunHucresi
             End If
 
-            If Trim(bilgi) = "PAZARTESİ" Then
+            If Trim(gunAdi) = "PAZARTESİ" Then
 
-                derssaati = excelDosyam.Cells(5, cikanSatir).Value
+                derssaati = excelDosyam.Cells(5, kaynakSutun).Value
                 ' The first two characters of the row-5 label, trimmed, are the period number. A
                 ' label beginning "10" yields "10". A label shorter than two characters makes
                 ' Substring throw.
@@ -123,56 +123,56 @@ Partial Public Class Form11
 
             End If
 
-            If Trim(bilgi) = "SALI" Then
+            If Trim(gunAdi) = "SALI" Then
 
-                derssaati = excelDosyam.Cells(5, cikanSatir).Value
+                derssaati = excelDosyam.Cells(5, kaynakSutun).Value
                 Me.SALI.Rows.Add(Trim(derssaati.Substring(0, 2)))
 
             End If
 
-            If Trim(bilgi) = "ÇARŞAMBA" Then
+            If Trim(gunAdi) = "ÇARŞAMBA" Then
 
-                derssaati = excelDosyam.Cells(5, cikanSatir).Value
+                derssaati = excelDosyam.Cells(5, kaynakSutun).Value
                 Me.CARSAMBA.Rows.Add(Trim(derssaati.Substring(0, 2)))
 
             End If
 
-            If Trim(bilgi) = "PERŞEMBE" Then
+            If Trim(gunAdi) = "PERŞEMBE" Then
 
-                derssaati = excelDosyam.Cells(5, cikanSatir).Value
+                derssaati = excelDosyam.Cells(5, kaynakSutun).Value
                 Me.PERSEMBE.Rows.Add(Trim(derssaati.Substring(0, 2)))
 
             End If
 
-            If Trim(bilgi) = "CUMA" Then
+            If Trim(gunAdi) = "CUMA" Then
 
-                derssaati = excelDosyam.Cells(5, cikanSatir).Value
+                derssaati = excelDosyam.Cells(5, kaynakSutun).Value
                 Me.CUMA.Rows.Add(Trim(derssaati.Substring(0, 2)))
 
             End If
 
-            If Trim(bilgi) = "CUMARTESİ" Then
+            If Trim(gunAdi) = "CUMARTESİ" Then
 
-                derssaati = excelDosyam.Cells(5, cikanSatir).Value
+                derssaati = excelDosyam.Cells(5, kaynakSutun).Value
                 Me.CUMARTESI.Rows.Add(Trim(derssaati.Substring(0, 2)))
 
             End If
 
-            If Trim(bilgi) = "PAZAR" Then
+            If Trim(gunAdi) = "PAZAR" Then
 
-                derssaati = excelDosyam.Cells(5, cikanSatir).Value
+                derssaati = excelDosyam.Cells(5, kaynakSutun).Value
                 Me.PAZAR.Rows.Add(Trim(derssaati.Substring(0, 2)))
 
             End If
 
-            cikanSatir = cikanSatir + 1
+            kaynakSutun = kaynakSutun + 1
 
 
         Loop
 
         ' The column cursor never moved, meaning D4 and D5 were both empty, so no period columns
         ' exist.
-        If cikanSatir = 4 Then
+        If kaynakSutun = 4 Then
             MsgBox("          Excel Tablonuzda Haftanin Gunlerine Ait Ders Bulunamadi.", MsgBoxStyle.OkOnly, "Hata")
             Me.ExcelBekle.Visible = False
             excelDosyam.Workbooks.Close() 'Exceli kapatıyoruz.
@@ -185,7 +185,7 @@ Partial Public Class Form11
 
         ' Output row cursor. Every teacher block is written relative to it and it only moves
         ' forward.
-        ayButonSayisi = 1
+        ciktiSatiri = 1
 
         YAZILDI = False
 
@@ -198,21 +198,21 @@ Partial Public Class Form11
         ' Institution details come from the first row of KurumBilgiDataGridView. Column 0 goes in
         ' the header, column 5 before " KAYMAKAMLIĞI", and column 6 above the "Okul Müdürü"
         ' signature.
-        kittanAdi = Trim(KurumBilgiDataGridView.Rows(0).Cells(0).Value)
-        brs = Trim(KurumBilgiDataGridView.Rows(0).Cells(5).Value)
-        adress = Trim(KurumBilgiDataGridView.Rows(0).Cells(6).Value)
+        kurumAdi = Trim(KurumBilgiDataGridView.Rows(0).Cells(0).Value)
+        ilce = Trim(KurumBilgiDataGridView.Rows(0).Cells(5).Value)
+        mudur = Trim(KurumBilgiDataGridView.Rows(0).Cells(6).Value)
 
         ' A second Excel instance with a fresh workbook receives the output, so the source
         ' instance can be closed independently at the end.
         excelUygulamam = CreateObject("Excel.Application")
-        workshetlerim = excelUygulamam.Workbooks.Add()
+        ciktiKitabi = excelUygulamam.Workbooks.Add()
 
-        sayfalarim = workshetlerim.Worksheets(1)
+        ciktiSayfasi = ciktiKitabi.Worksheets(1)
 
-        sayfalarim.PageSetup.TopMargin = 5
-        sayfalarim.PageSetup.BottomMargin = 5
+        ciktiSayfasi.PageSetup.TopMargin = 5
+        ciktiSayfasi.PageSetup.BottomMargin = 5
         ' Orientation 1 is portrait. The margins are in points.
-        sayfalarim.PageSetup.Orientation = 1
+        ciktiSayfasi.PageSetup.Orientation = 1
 
         ' Column A holds day names. B to Q give one narrow column per period 1–16, because period
         ' n is written to column n+1.
@@ -261,9 +261,9 @@ Partial Public Class Form11
             ' For period p (i = p+1), the weekday cell joins column 1 of grid rows p-1 and p+15.
             ' Period 1 uses rows 0 and 16, and period 16 uses rows 15 and 31. When both values are
             ' only ":", the cell stays blank.
-            tabones = Trim(TABLO_SAATDataGridView.Rows(i - 2).Cells(1).Value) + " " + Trim(TABLO_SAATDataGridView.Rows(i + 14).Cells(1).Value)
-            If Not tabones = ": :" Then
-                excelUygulamam.Cells(2, i + 50).Value = tabones
+            haftaIciSaati = Trim(TABLO_SAATDataGridView.Rows(i - 2).Cells(1).Value) + " " + Trim(TABLO_SAATDataGridView.Rows(i + 14).Cells(1).Value)
+            If Not haftaIciSaati = ": :" Then
+                excelUygulamam.Cells(2, i + 50).Value = haftaIciSaati
             End If
         Next i
 
@@ -272,9 +272,9 @@ Partial Public Class Form11
         For i = 2 To 17
             ' The weekend times use rows p+31 and p+47, for example rows 32 and 48 for period 1.
             ' This means TABLO_SAATDataGridView must have at least 64 rows.
-            tabdrones = Trim(TABLO_SAATDataGridView.Rows(i + 30).Cells(1).Value) + " " + Trim(TABLO_SAATDataGridView.Rows(i + 46).Cells(1).Value)
-            If Not tabdrones = ": :" Then
-                excelUygulamam.Cells(3, i + 50).Value = tabdrones
+            haftaSonuSaati = Trim(TABLO_SAATDataGridView.Rows(i + 30).Cells(1).Value) + " " + Trim(TABLO_SAATDataGridView.Rows(i + 46).Cells(1).Value)
+            If Not haftaSonuSaati = ": :" Then
+                excelUygulamam.Cells(3, i + 50).Value = haftaSonuSaati
             End If
         Next i
 
@@ -289,9 +289,9 @@ Partial Public Class Form11
 
         '' Excel'e yazdirma
         satirSayisi = DataGridView1.Rows.Count
-        kaciSatir = 1
+        tabloIlkSatiri = 1
 
-        ' One pass per teacher. Each pass writes a whole letter starting at ayButonSayisi and ends
+        ' One pass per teacher. Each pass writes a whole letter starting at ciktiSatiri and ends
         ' by placing a manual page break after it.
         For satir = 0 To satirSayisi - 1
 
@@ -308,74 +308,74 @@ Partial Public Class Form11
             ' number 1–7.
             Cesitler.Rows.Clear()
 
-            kullanilanSatir = ayButonSayisi
+            okunanSatir = ciktiSatiri
 
             ' Grid index 0 corresponds to source row 6, matching where the teacher list was read
             ' from.
-            topSatir = satir + 6
+            kaynakSatir = satir + 6
 
 
-            hesapKitap = Trim(DataGridView1.Rows(satir).Cells(0).Value)
+            ogretmenAdi = Trim(DataGridView1.Rows(satir).Cells(0).Value)
 
             ' Fills AsistanDataSet.ogretmen_bilgi for this teacher name.
             ' Ogretmen_bilgiDataGridView shows the result, and its columns 2, 3 and 6 feed the
             ' three right-hand lines of the letter.
-            Ogretmen_bilgiTableAdapter.Ogretmen_Bul(Me.AsistanDataSet.ogretmen_bilgi, hesapKitap)
+            Ogretmen_bilgiTableAdapter.Ogretmen_Bul(Me.AsistanDataSet.ogretmen_bilgi, ogretmenAdi)
 
             If Me.Ogretmen_bilgiDataGridView.Rows.Count > 0 Then
-                bransi = Trim(Ogretmen_bilgiDataGridView.Rows(0).Cells(2).Value)
-                kurum = Trim(Ogretmen_bilgiDataGridView.Rows(0).Cells(3).Value)
-                tbdr = Trim(Ogretmen_bilgiDataGridView.Rows(0).Cells(6).Value)
+                sinifOgretmenligi = Trim(Ogretmen_bilgiDataGridView.Rows(0).Cells(2).Value)
+                kulubu = Trim(Ogretmen_bilgiDataGridView.Rows(0).Cells(3).Value)
+                nobeti = Trim(Ogretmen_bilgiDataGridView.Rows(0).Cells(6).Value)
             Else
-                bransi = ""
-                kurum = ""
-                tbdr = ""
+                sinifOgretmenligi = ""
+                kulubu = ""
+                nobeti = ""
             End If
 
-            excelUygulamam.Cells(ayButonSayisi, 1).Value = "T.C."
-            excelUygulamam.Cells(ayButonSayisi + 1, 1).Value = UCase(brs) & " KAYMAKAMLIĞI"
+            excelUygulamam.Cells(ciktiSatiri, 1).Value = "T.C."
+            excelUygulamam.Cells(ciktiSatiri + 1, 1).Value = UCase(ilce) & " KAYMAKAMLIĞI"
             ' Each of the three title lines is merged across columns A to N so the text is centred
             ' over the page width.
-            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi, 1), excelUygulamam.Cells(ayButonSayisi, 14)).Merge()
-            excelUygulamam.Cells(ayButonSayisi, 1).horizontalAlignment = 3
-            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi + 1, 1), excelUygulamam.Cells(ayButonSayisi + 1, 14)).Merge()
-            excelUygulamam.Cells(ayButonSayisi + 1, 1).horizontalAlignment = 3
-            excelUygulamam.Cells(ayButonSayisi + 2, 1).Value = UCase(kittanAdi)
-            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi + 2, 1), excelUygulamam.Cells(ayButonSayisi + 2, 14)).Merge()
-            excelUygulamam.Cells(ayButonSayisi + 2, 1).horizontalAlignment = 3
+            excelUygulamam.Range(excelUygulamam.Cells(ciktiSatiri, 1), excelUygulamam.Cells(ciktiSatiri, 14)).Merge()
+            excelUygulamam.Cells(ciktiSatiri, 1).horizontalAlignment = 3
+            excelUygulamam.Range(excelUygulamam.Cells(ciktiSatiri + 1, 1), excelUygulamam.Cells(ciktiSatiri + 1, 14)).Merge()
+            excelUygulamam.Cells(ciktiSatiri + 1, 1).horizontalAlignment = 3
+            excelUygulamam.Cells(ciktiSatiri + 2, 1).Value = UCase(kurumAdi)
+            excelUygulamam.Range(excelUygulamam.Cells(ciktiSatiri + 2, 1), excelUygulamam.Cells(ciktiSatiri + 2, 14)).Merge()
+            excelUygulamam.Cells(ciktiSatiri + 2, 1).horizontalAlignment = 3
 
-            ayButonSayisi = ayButonSayisi + 3
-            excelUygulamam.Cells(ayButonSayisi, 1).Value = "Sayı : " & Trim(TextBox1.Text)
-            excelUygulamam.Cells(ayButonSayisi, 6).Value = "Sınıf Öğretmenliği : " & bransi
-            excelUygulamam.Cells(ayButonSayisi + 1, 1).Value = "Konu : Haftalık Ders Programı"
-            excelUygulamam.Cells(ayButonSayisi + 1, 6).Value = "Eğitici Kolu (Kulüp) : " & kurum
-            excelUygulamam.Cells(ayButonSayisi + 2, 1).Value = "Sayın " & UCase(hesapKitap)
-            excelUygulamam.Cells(ayButonSayisi + 2, 6).Value = "Nöbeti : " & tbdr
+            ciktiSatiri = ciktiSatiri + 3
+            excelUygulamam.Cells(ciktiSatiri, 1).Value = "Sayı : " & Trim(TextBox1.Text)
+            excelUygulamam.Cells(ciktiSatiri, 6).Value = "Sınıf Öğretmenliği : " & sinifOgretmenligi
+            excelUygulamam.Cells(ciktiSatiri + 1, 1).Value = "Konu : Haftalık Ders Programı"
+            excelUygulamam.Cells(ciktiSatiri + 1, 6).Value = "Eğitici Kolu (Kulüp) : " & kulubu
+            excelUygulamam.Cells(ciktiSatiri + 2, 1).Value = "Sayın " & UCase(ogretmenAdi)
+            excelUygulamam.Cells(ciktiSatiri + 2, 6).Value = "Nöbeti : " & nobeti
             ' CDate converts the picker's displayed text back into a date. Concatenating it turns
             ' the date into text in the current culture's format.
-            excelUygulamam.Cells(ayButonSayisi + 3, 1).Value = CDate(DateTimePicker1.Text) & " Tarihinde Başlayan Ders Programınız Aşağıdaki Gibidir."
-            excelUygulamam.Cells(ayButonSayisi + 3, 12).Value = "Kaşif ders programı"
+            excelUygulamam.Cells(ciktiSatiri + 3, 1).Value = CDate(DateTimePicker1.Text) & " Tarihinde Başlayan Ders Programınız Aşağıdaki Gibidir."
+            excelUygulamam.Cells(ciktiSatiri + 3, 12).Value = "Kaşif ders programı"
 
             ' The header took 3 rows and the subject block 4, so the lesson grid begins 7 rows
             ' below the block start.
-            ayButonSayisi = ayButonSayisi + 4
+            ciktiSatiri = ciktiSatiri + 4
 
-            programSatiri = ayButonSayisi
+            programSatiri = ciktiSatiri
 
             ' Pastes the template over A:Q, rows programSatiri to programSatiri+9. Sheet Paste
             ' writes at the current selection, so the Select must come first.
             excelUygulamam.Range(excelUygulamam.Cells(1, 51), excelUygulamam.Cells(10, 67)).Copy()
-            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi, 1), excelUygulamam.Cells(ayButonSayisi + 9, 17)).Select()
-            sayfalarim.Paste()
+            excelUygulamam.Range(excelUygulamam.Cells(ciktiSatiri, 1), excelUygulamam.Cells(ciktiSatiri + 9, 17)).Select()
+            ciktiSayfasi.Paste()
 
             ' Skips the template's period and two time rows, so the cursor now sits on the Monday
             ' row.
-            ayButonSayisi = ayButonSayisi + 3
+            ciktiSatiri = ciktiSatiri + 3
 
             ' The source column cursor restarts at D and runs through all day blocks in fixed
             ' Monday-to-Sunday order. Source columns must therefore be grouped by day in that
             ' order for lessons to land on the right day.
-            cikanSatir = 4
+            kaynakSutun = 4
 
             If PAZARTESI.Rows.Count > 0 Then
 
@@ -383,14 +383,14 @@ Partial Public Class Form11
                     ' The period number chosen at scan time sets the output column. For example,
                     ' period 3 goes to column D, because column A holds the day label.
                     sira = PAZARTESI.Rows(i).Cells(0).Value
-                    tabs = Trim(excelDosyam.Cells(topSatir, cikanSatir).Value)
-                    If Len(tabs) > 0 Then
-                        Detay_Icin_Tabloya_Dagit(tabs, 1)
+                    dersHucresi = Trim(excelDosyam.Cells(kaynakSatir, kaynakSutun).Value)
+                    If Len(dersHucresi) > 0 Then
+                        Detay_Icin_Tabloya_Dagit(dersHucresi, 1)
                         ' The run of 16 spaces separating parts of a lesson text is shortened to
                         ' one space for the grid cell. Cesitler keys are split on the same run
                         ' later.
-                        tabs = tabs.Replace("                ", " ")
-                        excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
+                        dersHucresi = dersHucresi.Replace("                ", " ")
+                        excelUygulamam.Cells(ciktiSatiri, sira + 1).Value = dersHucresi
                         ' Counts the day's non-empty lesson cells. This becomes the day's figure
                         ' on the TOPLAM row.
                         pazartesiSaati = pazartesiSaati + 1
@@ -407,24 +407,24 @@ Partial Public Class Form11
                     End If
                     ' Advances for every column, empty or not, so the source column stays matched
                     ' with the next period in the day grid.
-                    cikanSatir = cikanSatir + 1
+                    kaynakSutun = kaynakSutun + 1
                 Next i
 
             End If
 
             ' The day row advances even when a day has no columns, keeping output rows aligned
             ' with the pasted day labels.
-            ayButonSayisi = ayButonSayisi + 1
+            ciktiSatiri = ciktiSatiri + 1
 
             If SALI.Rows.Count > 0 Then
 
                 For i = 0 To SALI.Rows.Count - 1
                     sira = SALI.Rows(i).Cells(0).Value
-                    tabs = Trim(excelDosyam.Cells(topSatir, cikanSatir).Value)
-                    If Len(tabs) > 0 Then
-                        Detay_Icin_Tabloya_Dagit(tabs, 2)
-                        tabs = tabs.Replace("                ", " ")
-                        excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
+                    dersHucresi = Trim(excelDosyam.Cells(kaynakSatir, kaynakSutun).Value)
+                    If Len(dersHucresi) > 0 Then
+                        Detay_Icin_Tabloya_Dagit(dersHucresi, 2)
+                        dersHucresi = dersHucresi.Replace("                ", " ")
+                        excelUygulamam.Cells(ciktiSatiri, sira + 1).Value = dersHucresi
                         saliSaati = saliSaati + 1
                         If sira = 14 Then
                             Saat14DersiVar = True
@@ -437,22 +437,22 @@ Partial Public Class Form11
                         End If
 
                     End If
-                    cikanSatir = cikanSatir + 1
+                    kaynakSutun = kaynakSutun + 1
                 Next i
 
             End If
 
-            ayButonSayisi = ayButonSayisi + 1
+            ciktiSatiri = ciktiSatiri + 1
 
             If CARSAMBA.Rows.Count > 0 Then
 
                 For i = 0 To CARSAMBA.Rows.Count - 1
                     sira = CARSAMBA.Rows(i).Cells(0).Value
-                    tabs = Trim(excelDosyam.Cells(topSatir, cikanSatir).Value)
-                    If Len(tabs) > 0 Then
-                        Detay_Icin_Tabloya_Dagit(tabs, 3)
-                        tabs = tabs.Replace("                ", " ")
-                        excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
+                    dersHucresi = Trim(excelDosyam.Cells(kaynakSatir, kaynakSutun).Value)
+                    If Len(dersHucresi) > 0 Then
+                        Detay_Icin_Tabloya_Dagit(dersHucresi, 3)
+                        dersHucresi = dersHucresi.Replace("                ", " ")
+                        excelUygulamam.Cells(ciktiSatiri, sira + 1).Value = dersHucresi
                         carsambaSaati = carsambaSaati + 1
                         If sira = 14 Then
                             Saat14DersiVar = True
@@ -465,23 +465,23 @@ Partial Public Class Form11
                         End If
 
                     End If
-                    cikanSatir = cikanSatir + 1
+                    kaynakSutun = kaynakSutun + 1
                 Next i
 
             End If
 
-            ayButonSayisi = ayButonSayisi + 1
+            ciktiSatiri = ciktiSatiri + 1
 
             If PERSEMBE.Rows.Count > 0 Then
 
                 For i = 0 To PERSEMBE.Rows.Count - 1
 
                     sira = PERSEMBE.Rows(i).Cells(0).Value
-                    tabs = Trim(excelDosyam.Cells(topSatir, cikanSatir).Value)
-                    If Len(tabs) > 0 Then
-                        Detay_Icin_Tabloya_Dagit(tabs, 4)
-                        tabs = tabs.Replace("                ", " ")
-                        excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
+                    dersHucresi = Trim(excelDosyam.Cells(kaynakSatir, kaynakSutun).Value)
+                    If Len(dersHucresi) > 0 Then
+                        Detay_Icin_Tabloya_Dagit(dersHucresi, 4)
+                        dersHucresi = dersHucresi.Replace("                ", " ")
+                        excelUygulamam.Cells(ciktiSatiri, sira + 1).Value = dersHucresi
                         persembeSaati = persembeSaati + 1
                         If sira = 14 Then
                             Saat14DersiVar = True
@@ -494,23 +494,23 @@ Partial Public Class Form11
                         End If
 
                     End If
-                    cikanSatir = cikanSatir + 1
+                    kaynakSutun = kaynakSutun + 1
                 Next i
 
             End If
 
-            ayButonSayisi = ayButonSayisi + 1
+            ciktiSatiri = ciktiSatiri + 1
 
             If CUMA.Rows.Count > 0 Then
 
                 For i = 0 To CUMA.Rows.Count - 1
 
                     sira = CUMA.Rows(i).Cells(0).Value
-                    tabs = Trim(excelDosyam.Cells(topSatir, cikanSatir).Value)
-                    If Len(tabs) > 0 Then
-                        Detay_Icin_Tabloya_Dagit(tabs, 5)
-                        tabs = tabs.Replace("                ", " ")
-                        excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
+                    dersHucresi = Trim(excelDosyam.Cells(kaynakSatir, kaynakSutun).Value)
+                    If Len(dersHucresi) > 0 Then
+                        Detay_Icin_Tabloya_Dagit(dersHucresi, 5)
+                        dersHucresi = dersHucresi.Replace("                ", " ")
+                        excelUygulamam.Cells(ciktiSatiri, sira + 1).Value = dersHucresi
                         cumaSaati = cumaSaati + 1
                         If sira = 14 Then
                             Saat14DersiVar = True
@@ -523,23 +523,23 @@ Partial Public Class Form11
                         End If
 
                     End If
-                    cikanSatir = cikanSatir + 1
+                    kaynakSutun = kaynakSutun + 1
                 Next i
 
             End If
 
-            ayButonSayisi = ayButonSayisi + 1
+            ciktiSatiri = ciktiSatiri + 1
 
             If CUMARTESI.Rows.Count > 0 Then
 
                 For i = 0 To CUMARTESI.Rows.Count - 1
 
                     sira = CUMARTESI.Rows(i).Cells(0).Value
-                    tabs = Trim(excelDosyam.Cells(topSatir, cikanSatir).Value)
-                    If Len(tabs) > 0 Then
-                        Detay_Icin_Tabloya_Dagit(tabs, 6)
-                        tabs = tabs.Replace("                ", " ")
-                        excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
+                    dersHucresi = Trim(excelDosyam.Cells(kaynakSatir, kaynakSutun).Value)
+                    If Len(dersHucresi) > 0 Then
+                        Detay_Icin_Tabloya_Dagit(dersHucresi, 6)
+                        dersHucresi = dersHucresi.Replace("                ", " ")
+                        excelUygulamam.Cells(ciktiSatiri, sira + 1).Value = dersHucresi
                         cumartesiSaati = cumartesiSaati + 1
                         If sira = 14 Then
                             Saat14DersiVar = True
@@ -552,23 +552,23 @@ Partial Public Class Form11
                         End If
 
                     End If
-                    cikanSatir = cikanSatir + 1
+                    kaynakSutun = kaynakSutun + 1
                 Next i
 
             End If
 
-            ayButonSayisi = ayButonSayisi + 1
+            ciktiSatiri = ciktiSatiri + 1
 
             If PAZAR.Rows.Count > 0 Then
 
                 For i = 0 To PAZAR.Rows.Count - 1
 
                     sira = PAZAR.Rows(i).Cells(0).Value
-                    tabs = Trim(excelDosyam.Cells(topSatir, cikanSatir).Value)
-                    If Len(tabs) > 0 Then
-                        Detay_Icin_Tabloya_Dagit(tabs, 7)
-                        tabs = tabs.Replace("                ", " ")
-                        excelUygulamam.Cells(ayButonSayisi, sira + 1).Value = tabs
+                    dersHucresi = Trim(excelDosyam.Cells(kaynakSatir, kaynakSutun).Value)
+                    If Len(dersHucresi) > 0 Then
+                        Detay_Icin_Tabloya_Dagit(dersHucresi, 7)
+                        dersHucresi = dersHucresi.Replace("                ", " ")
+                        excelUygulamam.Cells(ciktiSatiri, sira + 1).Value = dersHucresi
                         pazarSaati = pazarSaati + 1
                         If sira = 14 Then
                             Saat14DersiVar = True
@@ -581,43 +581,43 @@ Partial Public Class Form11
                         End If
 
                     End If
-                    cikanSatir = cikanSatir + 1
+                    kaynakSutun = kaynakSutun + 1
                 Next i
 
             End If
 
             ' After the Sunday row the cursor sits just below the 10-row grid, at
             ' programSatiri+10.
-            ayButonSayisi = ayButonSayisi + 1
+            ciktiSatiri = ciktiSatiri + 1
 
-            excelUygulamam.Cells(ayButonSayisi, 1).Value = "Ogretmenin Verdiği Haftalık Ders Saati Sayısı : " & Trim(DataGridView1.Rows(satir).Cells(1).Value)
-            excelUygulamam.Cells(ayButonSayisi + 2, 1).Value = "Aslını Aldım"
+            excelUygulamam.Cells(ciktiSatiri, 1).Value = "Ogretmenin Verdiği Haftalık Ders Saati Sayısı : " & Trim(DataGridView1.Rows(satir).Cells(1).Value)
+            excelUygulamam.Cells(ciktiSatiri + 2, 1).Value = "Aslını Aldım"
 
             ' Signature labels go in A:D on the left and K:N on the right. These are merged and
             ' centred through the selection.
-            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi + 2, 1), excelUygulamam.Cells(ayButonSayisi + 2, 4)).Select()
+            excelUygulamam.Range(excelUygulamam.Cells(ciktiSatiri + 2, 1), excelUygulamam.Cells(ciktiSatiri + 2, 4)).Select()
             excelUygulamam.Selection.Merge()
             excelUygulamam.Selection.horizontalAlignment = 3
-            excelUygulamam.Cells(ayButonSayisi + 3, 1).Value = "..... / ..... / ....."
-            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi + 3, 1), excelUygulamam.Cells(ayButonSayisi + 3, 4)).Select()
+            excelUygulamam.Cells(ciktiSatiri + 3, 1).Value = "..... / ..... / ....."
+            excelUygulamam.Range(excelUygulamam.Cells(ciktiSatiri + 3, 1), excelUygulamam.Cells(ciktiSatiri + 3, 4)).Select()
             excelUygulamam.Selection.Merge()
             excelUygulamam.Selection.horizontalAlignment = 3
-            excelUygulamam.Cells(ayButonSayisi + 2, 11).Value = adress
-            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi + 2, 11), excelUygulamam.Cells(ayButonSayisi + 2, 14)).Select()
+            excelUygulamam.Cells(ciktiSatiri + 2, 11).Value = mudur
+            excelUygulamam.Range(excelUygulamam.Cells(ciktiSatiri + 2, 11), excelUygulamam.Cells(ciktiSatiri + 2, 14)).Select()
             excelUygulamam.Selection.Merge()
             excelUygulamam.Selection.horizontalAlignment = 3
-            excelUygulamam.Cells(ayButonSayisi + 3, 11).Value = "Okul Müdürü"
-            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi + 3, 11), excelUygulamam.Cells(ayButonSayisi + 3, 14)).Select()
+            excelUygulamam.Cells(ciktiSatiri + 3, 11).Value = "Okul Müdürü"
+            excelUygulamam.Range(excelUygulamam.Cells(ciktiSatiri + 3, 11), excelUygulamam.Cells(ciktiSatiri + 3, 14)).Select()
             excelUygulamam.Selection.Merge()
             excelUygulamam.Selection.horizontalAlignment = 3
 
             ' Grid formatting: black borders on all 10 rows, height 27 for the seven day rows and
             ' 26 for the two time rows. The font is 7-point with wrap for lessons and 9-point for
             ' the times.
-            excelUygulamam.Range(excelUygulamam.Cells(programSatiri, 1), excelUygulamam.Cells(ayButonSayisi - 1, 17)).Borders.Color = 0L
-            excelUygulamam.Range(excelUygulamam.Cells(programSatiri + 3, 2), excelUygulamam.Cells(ayButonSayisi - 1, 17)).rowheight = 27
+            excelUygulamam.Range(excelUygulamam.Cells(programSatiri, 1), excelUygulamam.Cells(ciktiSatiri - 1, 17)).Borders.Color = 0L
+            excelUygulamam.Range(excelUygulamam.Cells(programSatiri + 3, 2), excelUygulamam.Cells(ciktiSatiri - 1, 17)).rowheight = 27
             excelUygulamam.Range(excelUygulamam.Cells(programSatiri + 1, 2), excelUygulamam.Cells(programSatiri + 2, 17)).rowheight = 26
-            excelUygulamam.Range(excelUygulamam.Cells(programSatiri + 1, 2), excelUygulamam.Cells(ayButonSayisi - 1, 17)).Select()
+            excelUygulamam.Range(excelUygulamam.Cells(programSatiri + 1, 2), excelUygulamam.Cells(ciktiSatiri - 1, 17)).Select()
             excelUygulamam.Selection.horizontalAlignment = 3
             excelUygulamam.Selection.Font.Size = 7
             excelUygulamam.Selection.WrapText = True
@@ -625,109 +625,109 @@ Partial Public Class Form11
 
             ' Moves past the two signature rows and leaves blank rows before the per-class hour
             ' table.
-            ayButonSayisi = ayButonSayisi + 6
+            ciktiSatiri = ciktiSatiri + 6
 
             ' Summary table header: class, lesson code, lesson name, one column per weekday, and
             ' HS for the row total.
-            excelUygulamam.Cells(ayButonSayisi, 1).Value = "SINIF"
-            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi, 2), excelUygulamam.Cells(ayButonSayisi, 3)).Merge()
-            excelUygulamam.Cells(ayButonSayisi, 2).Value = "DERS"
-            excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi, 4), excelUygulamam.Cells(ayButonSayisi, 6)).Merge()
-            excelUygulamam.Cells(ayButonSayisi, 4).Value = "DERS ADI"
-            excelUygulamam.Cells(ayButonSayisi, 7).Value = "PZT"
-            excelUygulamam.Cells(ayButonSayisi, 8).Value = "SALI"
-            excelUygulamam.Cells(ayButonSayisi, 9).Value = "ÇAR"
-            excelUygulamam.Cells(ayButonSayisi, 10).Value = "PRŞ"
-            excelUygulamam.Cells(ayButonSayisi, 11).Value = "CUMA"
-            excelUygulamam.Cells(ayButonSayisi, 12).Value = "CTESİ"
-            excelUygulamam.Cells(ayButonSayisi, 13).Value = "PZR"
-            excelUygulamam.Cells(ayButonSayisi, 14).Value = "HS"
+            excelUygulamam.Cells(ciktiSatiri, 1).Value = "SINIF"
+            excelUygulamam.Range(excelUygulamam.Cells(ciktiSatiri, 2), excelUygulamam.Cells(ciktiSatiri, 3)).Merge()
+            excelUygulamam.Cells(ciktiSatiri, 2).Value = "DERS"
+            excelUygulamam.Range(excelUygulamam.Cells(ciktiSatiri, 4), excelUygulamam.Cells(ciktiSatiri, 6)).Merge()
+            excelUygulamam.Cells(ciktiSatiri, 4).Value = "DERS ADI"
+            excelUygulamam.Cells(ciktiSatiri, 7).Value = "PZT"
+            excelUygulamam.Cells(ciktiSatiri, 8).Value = "SALI"
+            excelUygulamam.Cells(ciktiSatiri, 9).Value = "ÇAR"
+            excelUygulamam.Cells(ciktiSatiri, 10).Value = "PRŞ"
+            excelUygulamam.Cells(ciktiSatiri, 11).Value = "CUMA"
+            excelUygulamam.Cells(ciktiSatiri, 12).Value = "CTESİ"
+            excelUygulamam.Cells(ciktiSatiri, 13).Value = "PZR"
+            excelUygulamam.Cells(ciktiSatiri, 14).Value = "HS"
 
             If Cesitler.Rows.Count > 0 Then
 
-                ayButonSayisi = ayButonSayisi + 1
+                ciktiSatiri = ciktiSatiri + 1
 
-                kaciSatir = ayButonSayisi
+                tabloIlkSatiri = ciktiSatiri
                 xtoplam = 0
                 For i = 0 To Cesitler.Rows.Count - 1
-                    udersgunu = Cesitler.Rows(i).Cells(1).Value
-                    udersadi2 = Cesitler.Rows(i).Cells(2).Value
-                    udersadi = Cesitler.Rows(i).Cells(3).Value
+                    satirPzt = Cesitler.Rows(i).Cells(1).Value
+                    satirSali = Cesitler.Rows(i).Cells(2).Value
+                    satirCar = Cesitler.Rows(i).Cells(3).Value
                     derssaati = Cesitler.Rows(i).Cells(4).Value
-                    sinif = Cesitler.Rows(i).Cells(5).Value
-                    tabdrone = Cesitler.Rows(i).Cells(6).Value
-                    tabone = Cesitler.Rows(i).Cells(7).Value
+                    satirCuma = Cesitler.Rows(i).Cells(5).Value
+                    satirCtesi = Cesitler.Rows(i).Cells(6).Value
+                    satirPzr = Cesitler.Rows(i).Cells(7).Value
 
                     ' Val reads the leading number of each day cell and returns 0 for empty or
                     ' non-numeric text. For example, "2", "", "1" and four blanks give x = 3.
                     ' xtoplam sums x over all rows.
-                    x = Val(udersgunu) + Val(udersadi2) + Val(udersadi) + Val(derssaati) + Val(sinif) + Val(tabdrone) + Val(tabone)
+                    x = Val(satirPzt) + Val(satirSali) + Val(satirCar) + Val(derssaati) + Val(satirCuma) + Val(satirCtesi) + Val(satirPzr)
 
                     xtoplam = xtoplam + x
 
                     ' Zero counts are turned into blank strings so the table shows empty cells
                     ' instead of 0. This happens after x has already been computed.
-                    If Val(udersgunu) = 0 Then
-                        udersgunu = ""
+                    If Val(satirPzt) = 0 Then
+                        satirPzt = ""
                     End If
-                    If Val(udersadi2) = 0 Then
-                        udersadi2 = ""
+                    If Val(satirSali) = 0 Then
+                        satirSali = ""
                     End If
-                    If Val(udersadi) = 0 Then
-                        udersadi = ""
+                    If Val(satirCar) = 0 Then
+                        satirCar = ""
                     End If
                     If Val(derssaati) = 0 Then
                         derssaati = ""
                     End If
-                    If Val(sinif) = 0 Then
-                        sinif = ""
+                    If Val(satirCuma) = 0 Then
+                        satirCuma = ""
                     End If
-                    If Val(tabdrone) = 0 Then
-                        tabdrone = ""
+                    If Val(satirCtesi) = 0 Then
+                        satirCtesi = ""
                     End If
-                    If Val(tabone) = 0 Then
-                        tabone = ""
+                    If Val(satirPzr) = 0 Then
+                        satirPzr = ""
                     End If
 
                     ' The key in cell 0 must contain the 16-space separator. Part 0 is printed
                     ' under DERS and passed to Ders_Adi_Bul for the name, and part 1 is printed
                     ' under SINIF.
-                    udersadis11 = Split(Trim(Cesitler.Rows(i).Cells(0).Value), "                ")
-                    excelUygulamam.Cells(ayButonSayisi, 1).Value = udersadis11(1)
-                    excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi, 2), excelUygulamam.Cells(ayButonSayisi, 3)).Merge()
-                    excelUygulamam.Cells(ayButonSayisi, 2).Value = udersadis11(0)
-                    excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi, 4), excelUygulamam.Cells(ayButonSayisi, 6)).Merge()
-                    excelUygulamam.Cells(ayButonSayisi, 4).Value = Ders_Adi_Bul(Trim(udersadis11(0)))
-                    excelUygulamam.Cells(ayButonSayisi, 7).Value = udersgunu
-                    excelUygulamam.Cells(ayButonSayisi, 8).Value = udersadi2
-                    excelUygulamam.Cells(ayButonSayisi, 9).Value = udersadi
-                    excelUygulamam.Cells(ayButonSayisi, 10).Value = derssaati
-                    excelUygulamam.Cells(ayButonSayisi, 11).Value = sinif
-                    excelUygulamam.Cells(ayButonSayisi, 12).Value = tabdrone
-                    excelUygulamam.Cells(ayButonSayisi, 13).Value = tabone
-                    excelUygulamam.Cells(ayButonSayisi, 14).Value = x
+                    dersVeSinif = Split(Trim(Cesitler.Rows(i).Cells(0).Value), "                ")
+                    excelUygulamam.Cells(ciktiSatiri, 1).Value = dersVeSinif(1)
+                    excelUygulamam.Range(excelUygulamam.Cells(ciktiSatiri, 2), excelUygulamam.Cells(ciktiSatiri, 3)).Merge()
+                    excelUygulamam.Cells(ciktiSatiri, 2).Value = dersVeSinif(0)
+                    excelUygulamam.Range(excelUygulamam.Cells(ciktiSatiri, 4), excelUygulamam.Cells(ciktiSatiri, 6)).Merge()
+                    excelUygulamam.Cells(ciktiSatiri, 4).Value = Ders_Adi_Bul(Trim(dersVeSinif(0)))
+                    excelUygulamam.Cells(ciktiSatiri, 7).Value = satirPzt
+                    excelUygulamam.Cells(ciktiSatiri, 8).Value = satirSali
+                    excelUygulamam.Cells(ciktiSatiri, 9).Value = satirCar
+                    excelUygulamam.Cells(ciktiSatiri, 10).Value = derssaati
+                    excelUygulamam.Cells(ciktiSatiri, 11).Value = satirCuma
+                    excelUygulamam.Cells(ciktiSatiri, 12).Value = satirCtesi
+                    excelUygulamam.Cells(ciktiSatiri, 13).Value = satirPzr
+                    excelUygulamam.Cells(ciktiSatiri, 14).Value = x
 
-                    ayButonSayisi = ayButonSayisi + 1
+                    ciktiSatiri = ciktiSatiri + 1
 
                 Next i
 
                 ' Per-day totals on the TOPLAM row come from the lesson-cell counters, while HS
                 ' comes from the Cesitler sums. With no Cesitler rows, only the header row is
                 ' written.
-                excelUygulamam.Range(excelUygulamam.Cells(ayButonSayisi, 1), excelUygulamam.Cells(ayButonSayisi, 6)).Merge()
-                excelUygulamam.Cells(ayButonSayisi, 1).Value = "TOPLAM"
-                excelUygulamam.Cells(ayButonSayisi, 7).Value = pazartesiSaati
-                excelUygulamam.Cells(ayButonSayisi, 8).Value = saliSaati
-                excelUygulamam.Cells(ayButonSayisi, 9).Value = carsambaSaati
-                excelUygulamam.Cells(ayButonSayisi, 10).Value = persembeSaati
-                excelUygulamam.Cells(ayButonSayisi, 11).Value = cumaSaati
-                excelUygulamam.Cells(ayButonSayisi, 12).Value = cumartesiSaati
-                excelUygulamam.Cells(ayButonSayisi, 13).Value = pazarSaati
-                excelUygulamam.Cells(ayButonSayisi, 14).Value = xtoplam
+                excelUygulamam.Range(excelUygulamam.Cells(ciktiSatiri, 1), excelUygulamam.Cells(ciktiSatiri, 6)).Merge()
+                excelUygulamam.Cells(ciktiSatiri, 1).Value = "TOPLAM"
+                excelUygulamam.Cells(ciktiSatiri, 7).Value = pazartesiSaati
+                excelUygulamam.Cells(ciktiSatiri, 8).Value = saliSaati
+                excelUygulamam.Cells(ciktiSatiri, 9).Value = carsambaSaati
+                excelUygulamam.Cells(ciktiSatiri, 10).Value = persembeSaati
+                excelUygulamam.Cells(ciktiSatiri, 11).Value = cumaSaati
+                excelUygulamam.Cells(ciktiSatiri, 12).Value = cumartesiSaati
+                excelUygulamam.Cells(ciktiSatiri, 13).Value = pazarSaati
+                excelUygulamam.Cells(ciktiSatiri, 14).Value = xtoplam
 
                 ' Borders and 9-point font cover the rows from the first class row through TOPLAM.
                 ' The header row is outside this range.
-                excelUygulamam.Range(excelUygulamam.Cells(kaciSatir, 1), excelUygulamam.Cells(ayButonSayisi, 14)).Select()
+                excelUygulamam.Range(excelUygulamam.Cells(tabloIlkSatiri, 1), excelUygulamam.Cells(ciktiSatiri, 14)).Select()
 
                 excelUygulamam.Selection.Borders.Color = 0L
                 excelUygulamam.Selection.Font.Size = 9
@@ -736,9 +736,9 @@ Partial Public Class Form11
 
             ' Leaves a gap after the table. The manual page break (-4135) is placed above this
             ' row, so the next teacher's letter, which starts here, begins on a new page.
-            ayButonSayisi = ayButonSayisi + 2
+            ciktiSatiri = ciktiSatiri + 2
 
-            sayfalarim.Rows(ayButonSayisi).PageBreak = -4135
+            ciktiSayfasi.Rows(ciktiSatiri).PageBreak = -4135
             ' Maps teacher progress onto 10–100%. For example, with 3 teachers, finishing the
             ' first gives Int(90·1/3 + 10) = 40. An empty teacher list never enters the loop, so
             ' there is no division by zero.
