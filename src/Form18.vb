@@ -65,8 +65,8 @@ Public Class Form18
         ' The image source only exists once the login page has loaded, so this read must follow
         ' BEKLE.
         imgpath = WebBrowser1.Document.GetElementById("image1").GetAttribute("src")
-        Dim aVariable As String = "<img src='" & imgpath & " '> "
-        WebBrowser2.Document.GetElementById("resim").InnerHtml = (aVariable)
+        Dim imgtag As String = "<img src='" & imgpath & " '> "
+        WebBrowser2.Document.GetElementById("resim").InnerHtml = imgtag
         WebBrowser1.Document.GetElementById("txtKullaniciAd").SetAttribute("value", Kadi)
         WebBrowser1.Document.GetElementById("txtSifre").SetAttribute("value", Sifre)
 

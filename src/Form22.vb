@@ -43,11 +43,9 @@ Public Class Form22
         Do While WebBrowser2.ReadyState <> WebBrowserReadyState.Complete
             Application.DoEvents()
         Loop
-        Dim sonuc As String
         Dim resimyolu As String
         Dim resimprint As String
-        sonuc = WebBrowser1.Document.GetElementById("image1").GetAttribute("src")
-        resimyolu = sonuc
+        resimyolu = WebBrowser1.Document.GetElementById("image1").GetAttribute("src")
         resimprint = "<img src='" + resimyolu + " '> "
 
         WebBrowser2.Document.GetElementById("resim").InnerHtml = resimprint

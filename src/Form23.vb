@@ -205,16 +205,16 @@ Public Class Form23
             ExcelBekle.Refresh()
             ' Enumerable.First throws if the page has no input with className "submitButton".
             Dim Sinif_Sec_Butonu As HtmlElement = WebBrowser1.Document.GetElementsByTagName("input").Cast(Of HtmlElement).First(Function(el) el.GetAttribute("className") = "submitButton")
-            Dim dik As HtmlDocument = WebBrowser1.Document
-            Dim sip As HtmlElement
-            Dim hop As HtmlElement
-            sip = dik.All("ddlSinifiSubesi")
+            Dim belge As HtmlDocument = WebBrowser1.Document
+            Dim liste As HtmlElement
+            Dim secenek As HtmlElement
+            liste = belge.All("ddlSinifiSubesi")
 
-            For Each hop In sip.Children()
+            For Each secenek In liste.Children()
                 ' Matches the option by its exact text against the trimmed grid cell, then marks
                 ' that option as selected.
-                If hop.InnerText = Trim(DataGridView1.Rows(sta).Cells(0).Value) Then
-                    hop.SetAttribute("selected", True)
+                If secenek.InnerText = Trim(DataGridView1.Rows(sta).Cells(0).Value) Then
+                    secenek.SetAttribute("selected", True)
                 End If
             Next
 
