@@ -13,9 +13,9 @@ Partial Public Class Form11
         Dim oneZ As Boolean
         Dim gunadi As String
         Dim dersadi As String
-        Dim kurumId As String
-        Dim adres As String
-        Dim menu As String
+        Dim ilce As String
+        Dim kurumAdi As String
+        Dim mudur As String
         Dim nobet As String
         Dim ii, j, col, bas_sat, ogr_sat, ilk_sat As Integer
         Dim tmp, saat As String
@@ -166,9 +166,9 @@ Partial Public Class Form11
 
         ' Only row 0 of the institution grid is used; its cells 0, 5 and 6 feed the letter header
         ' and the signature block.
-        adres = Trim(KurumBilgiDataGridView.Rows(0).Cells(0).Value)
-        kurumId = Trim(KurumBilgiDataGridView.Rows(0).Cells(5).Value)
-        menu = Trim(KurumBilgiDataGridView.Rows(0).Cells(6).Value)
+        kurumAdi = Trim(KurumBilgiDataGridView.Rows(0).Cells(0).Value)
+        ilce = Trim(KurumBilgiDataGridView.Rows(0).Cells(5).Value)
+        mudur = Trim(KurumBilgiDataGridView.Rows(0).Cells(6).Value)
 
         ' The output goes to a second instance, which is made visible at the end and left open for
         ' the user.
@@ -276,10 +276,10 @@ Partial Public Class Form11
             bas_sat = bas_sat + 1
             oExcel2.Range(oExcel2.Cells(bas_sat, 1), oExcel2.Cells(bas_sat, 14)).Merge
             oExcel2.Cells(bas_sat, 1).horizontalAlignment = 3
-            oExcel2.Cells(bas_sat, 1).Value() = UCase(kurumId) & " KAYMAKAMLIĞI"
+            oExcel2.Cells(bas_sat, 1).Value() = UCase(ilce) & " KAYMAKAMLIĞI"
             oExcel2.Range(oExcel2.Cells(bas_sat + 1, 1), oExcel2.Cells(bas_sat + 1, 14)).Merge
             oExcel2.Cells(bas_sat + 1, 1).horizontalAlignment = 3
-            oExcel2.Cells(bas_sat + 1, 1).Value() = UCase(adres)
+            oExcel2.Cells(bas_sat + 1, 1).Value() = UCase(kurumAdi)
             bas_sat = bas_sat + 2
             oExcel2.Cells(bas_sat, 1).Value() = "Sayı : " + Trim(TextBox1.Text)
             oExcel2.Cells(bas_sat, 6).Value() = "Sınıf Öğretmenliği : " + sinifogretmenligi
@@ -580,7 +580,7 @@ Partial Public Class Form11
             oExcel2.Range(oExcel2.Cells(bas_sat + 3, 1), oExcel2.Cells(bas_sat + 3, 4)).Select
             oExcel2.Selection.Merge
             oExcel2.Selection.horizontalAlignment = 3
-            oExcel2.Cells(bas_sat + 2, 11).Value() = menu
+            oExcel2.Cells(bas_sat + 2, 11).Value() = mudur
             oExcel2.Range(oExcel2.Cells(bas_sat + 2, 11), oExcel2.Cells(bas_sat + 2, 14)).Select
             oExcel2.Selection.Merge
             oExcel2.Selection.horizontalAlignment = 3
