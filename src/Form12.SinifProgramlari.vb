@@ -16,7 +16,7 @@ Partial Public Class Form12
 
         Dim uzman As String
         Dim sira, sira7, artis1, sira3 As Integer
-        Dim Kurumadi, Ilce_Adi, Genel_mudurluk, Kod, ogretmen, Kodu, aa As String
+        Dim Mudur_Adi, Kurum_Adi, Ilce_Adi, Kod, ogretmen, Kodu, aa As String
         Dim ii, sonsatir, ogretmen_say1, baslangic As Integer
         Dim ogretmen_say, son_idari_mudur, DEGER, ayraci As Integer
         Dim Cells4, gun, saat As String
@@ -89,9 +89,9 @@ Partial Public Class Form12
         uzman_farki4 = False
         dizi_ogretmenleri(0) = "-"
 
-        Ilce_Adi = Trim(KurumBilgiDataGridView.Rows(0).Cells(0).Value)
-        Genel_mudurluk = Trim(KurumBilgiDataGridView.Rows(0).Cells(5).Value)
-        Kurumadi = Trim(KurumBilgiDataGridView.Rows(0).Cells(6).Value)
+        Kurum_Adi = Trim(KurumBilgiDataGridView.Rows(0).Cells(0).Value)
+        Ilce_Adi = Trim(KurumBilgiDataGridView.Rows(0).Cells(5).Value)
+        Mudur_Adi = Trim(KurumBilgiDataGridView.Rows(0).Cells(6).Value)
 
         ' A second Excel instance holds the output, separate from the hidden source instance,
         ' which is quit at the end.
@@ -191,13 +191,13 @@ Partial Public Class Form12
 
             'TABLO1
             'BURASI OGRETMEN BILGI
-            oApp.Cells(artis1, 1).Value = "T.C." : oApp.Cells(artis1 + 1, 1).Value = UCase(Genel_mudurluk) & " KAYMAKAMLIĞI"
+            oApp.Cells(artis1, 1).Value = "T.C." : oApp.Cells(artis1 + 1, 1).Value = UCase(Ilce_Adi) & " KAYMAKAMLIĞI"
             ' The three header lines are each merged across A:N and centred.
             oApp.Range(oApp.Cells(artis1, 1), oApp.Cells(artis1, 14)).Merge()
             oApp.Cells(artis1, 1).horizontalAlignment = 3
             oApp.Range(oApp.Cells(artis1 + 1, 1), oApp.Cells(artis1 + 1, 14)).Merge()
             oApp.Cells(artis1 + 1, 1).horizontalAlignment = 3
-            oApp.Cells(artis1 + 2, 1).Value = UCase(Ilce_Adi)
+            oApp.Cells(artis1 + 2, 1).Value = UCase(Kurum_Adi)
             oApp.Range(oApp.Cells(artis1 + 2, 1), oApp.Cells(artis1 + 2, 14)).Merge()
             oApp.Cells(artis1 + 2, 1).horizontalAlignment = 3
             artis1 = artis1 + 3
@@ -351,7 +351,7 @@ Partial Public Class Form12
             ' name and the principal's title are each merged across K:N and centred as the
             ' signature block.
             oApp.Cells(artis1, 1).Value = "Kaşif ders programı"
-            oApp.Cells(artis1 + 2, 11).Value = Kurumadi
+            oApp.Cells(artis1 + 2, 11).Value = Mudur_Adi
             oApp.Range(oApp.Cells(artis1 + 2, 11), oApp.Cells(artis1 + 2, 14)).Select()
             oApp.Selection.Merge()
             oApp.Selection.horizontalAlignment = 3
