@@ -56,17 +56,17 @@ Public Class Form13
             ExcelBekle.Refresh()
             Dim Nobetcileri As String
             Dim i As Integer
-            Dim Aranacak_Kelime As String
+            Dim Mudur As String
             Dim Yeni_Nobet_Yeri As String
             Dim Yer_Sayisi As Integer
+            Dim SonSatir As Integer
             Dim Satir As Integer
-            Dim Sutun As Integer
-            ' Sutun holds the current worksheet row, not a column; it starts at 3 because row 1 is
-            ' the title and row 2 the weekday header.
-            Sutun = 3
+            ' Satir holds the current worksheet row; it starts at 3 because row 1 is the title and
+            ' row 2 the weekday header.
+            Satir = 3
             ' Cell 3 of the first KurumBilgi row is the Muduru column; at least one such row must
             ' exist, and its value is written under the date near the end.
-            Aranacak_Kelime = Trim(KurumBilgiDataGridView.Rows(0).Cells(3).Value)
+            Mudur = Trim(KurumBilgiDataGridView.Rows(0).Cells(3).Value)
             Dim xlsay, xlKitap, xlSayfa As Object
             ' Late-bound COM automation, so Excel must be installed. Cells, Columns and Range
             ' called on the application act on the active sheet, which is the new workbook's first
@@ -98,68 +98,68 @@ Public Class Form13
             Yer_Sayisi = Nobet_yerleriDataGridView.Rows.Count
             For i = 0 To Yer_Sayisi - 1
                 Yeni_Nobet_Yeri = Trim(Nobet_yerleriDataGridView.Rows(i).Cells(1).Value)
-                xlsay.Cells(Sutun, 1).Value = Yeni_Nobet_Yeri
+                xlsay.Cells(Satir, 1).Value = Yeni_Nobet_Yeri
                 ' The lookup keys use unaccented day names such as "Sali" and "Carsamba", while
                 ' the header uses Turkish letters. For a location "Bahce", the Tuesday key is
                 ' "Sali (Bahce)".
                 Nobetcileri = "Pazartesi (" & Yeni_Nobet_Yeri & ")"
-                xlsay.Cells(Sutun, 2).Value = Nobetcileri_Bul(Nobetcileri)
+                xlsay.Cells(Satir, 2).Value = Nobetcileri_Bul(Nobetcileri)
                 Nobetcileri = "Sali (" & Yeni_Nobet_Yeri & ")"
-                xlsay.Cells(Sutun, 3).Value = Nobetcileri_Bul(Nobetcileri)
+                xlsay.Cells(Satir, 3).Value = Nobetcileri_Bul(Nobetcileri)
                 Nobetcileri = "Carsamba (" & Yeni_Nobet_Yeri & ")"
-                xlsay.Cells(Sutun, 4).Value = Nobetcileri_Bul(Nobetcileri)
+                xlsay.Cells(Satir, 4).Value = Nobetcileri_Bul(Nobetcileri)
                 Nobetcileri = "Persembe (" & Yeni_Nobet_Yeri & ")"
-                xlsay.Cells(Sutun, 5).Value = Nobetcileri_Bul(Nobetcileri)
+                xlsay.Cells(Satir, 5).Value = Nobetcileri_Bul(Nobetcileri)
                 Nobetcileri = "Cuma (" & Yeni_Nobet_Yeri & ")"
-                xlsay.Cells(Sutun, 6).Value = Nobetcileri_Bul(Nobetcileri)
+                xlsay.Cells(Satir, 6).Value = Nobetcileri_Bul(Nobetcileri)
 
-                Sutun = Sutun + 1
+                Satir = Satir + 1
                 ' With three locations, the label shows 33, then 66, then 100, because Int
                 ' truncates 33.33 and 66.67.
                 ExcelBekle.Text = "Isleminiz Gerceklestiriliyor." & _
                         Chr(13) & "Lutfen Bekleyiniz..." & Chr(13) & "% " & Int(100 * (i + 1) / Yer_Sayisi)
                 ExcelBekle.Refresh()
             Next
-            ' Satir is the last table row; with four locations Sutun ends at 7, so Satir is 6.
-            Satir = Sutun - 1
-            xlsay.Range(xlsay.Cells(2, 1), xlsay.Cells(Satir, 6)).Borders.Color = 0L
-            xlsay.Range(xlsay.Cells(3, 1), xlsay.Cells(Satir, 6)).Select()
+            ' SonSatir is the last table row; with four locations Satir ends at 7, so SonSatir is 6.
+            SonSatir = Satir - 1
+            xlsay.Range(xlsay.Cells(2, 1), xlsay.Cells(SonSatir, 6)).Borders.Color = 0L
+            xlsay.Range(xlsay.Cells(3, 1), xlsay.Cells(SonSatir, 6)).Select()
             xlsay.Selection.verticalAlignment = 3
             xlsay.Selection.WrapText = True
             xlsay.Selection.Font.Size = 10
             xlsay.Selection.rowheight = 30
-            ' The rules occupy the nine rows from Sutun to Sutun+8, with rule 3 split across two
+            ' The rules occupy the nine rows from Satir to Satir+8, with rule 3 split across two
             ' rows.
-            xlsay.Cells(Sutun, 1).Value = "NÖBETÇİ ÖĞRETMENLERİN GÖREVLERİ"
-            xlsay.Cells(Sutun + 1, 1).Value = "1- Günlük vakit çizelgesini uygulamak."
-            xlsay.Cells(Sutun + 2, 1).Value = "2- Öğretmenlerin derslere zamanında girip girmediğini izlemek, öğretmeni gelmeyen sınıfları okul yönetimine bildirmek."
-            xlsay.Cells(Sutun + 3, 1).Value = "3- Isıtma, elektrik ve sıhhi tesislerin çalışıp çalışmadığının, okul içi temizliğin yapılıp yapılmadığının, okul bina ve tesislerinin yangından korunma"
-            xlsay.Cells(Sutun + 4, 1).Value = "önlemlerinin alınıp alınmadığının günlük kontrollerini yapmak, giderebildiği eksiklikleri gidermek ve gerekli olanları ilgililere duyurmak."
-            xlsay.Cells(Sutun + 5, 1).Value = "4- Bahçedeki, koridorlardaki ve sınıflardaki öğrencileri gözetlemek."
-            xlsay.Cells(Sutun + 6, 1).Value = "5- Beklenmedi olaylar karşısında gerekli tedbirleri almak ve bu durumu ilgililere bildirmek."
-            xlsay.Cells(Sutun + 7, 1).Value = "6- Nöbet süresince okulun eğitim, öğretim, disiplin gibi çeşitli işlerini izlemek ve bu hususlarda günlük tedbirleri almak."
-            xlsay.Cells(Sutun + 8, 1).Value = "7- Nöbet sonunda, okul nöbet defterine nöbet süresi içerisindeki önemli olayları ve aldığı tedbirleri belirten raporu yazmak."
-            xlsay.Range(xlsay.Cells(Sutun, 1), xlsay.Cells(Sutun + 8, 1)).Font.Size = 8
+            xlsay.Cells(Satir, 1).Value = "NÖBETÇİ ÖĞRETMENLERİN GÖREVLERİ"
+            xlsay.Cells(Satir + 1, 1).Value = "1- Günlük vakit çizelgesini uygulamak."
+            xlsay.Cells(Satir + 2, 1).Value = "2- Öğretmenlerin derslere zamanında girip girmediğini izlemek, öğretmeni gelmeyen sınıfları okul yönetimine bildirmek."
+            xlsay.Cells(Satir + 3, 1).Value = "3- Isıtma, elektrik ve sıhhi tesislerin çalışıp çalışmadığının, okul içi temizliğin yapılıp yapılmadığının, okul bina ve tesislerinin yangından korunma"
+            xlsay.Cells(Satir + 4, 1).Value = "önlemlerinin alınıp alınmadığının günlük kontrollerini yapmak, giderebildiği eksiklikleri gidermek ve gerekli olanları ilgililere duyurmak."
+            xlsay.Cells(Satir + 5, 1).Value = "4- Bahçedeki, koridorlardaki ve sınıflardaki öğrencileri gözetlemek."
+            xlsay.Cells(Satir + 6, 1).Value = "5- Beklenmedi olaylar karşısında gerekli tedbirleri almak ve bu durumu ilgililere bildirmek."
+            xlsay.Cells(Satir + 7, 1).Value = "6- Nöbet süresince okulun eğitim, öğretim, disiplin gibi çeşitli işlerini izlemek ve bu hususlarda günlük tedbirleri almak."
+            xlsay.Cells(Satir + 8, 1).Value = "7- Nöbet sonunda, okul nöbet defterine nöbet süresi içerisindeki önemli olayları ve aldığı tedbirleri belirten raporu yazmak."
+            xlsay.Range(xlsay.Cells(Satir, 1), xlsay.Cells(Satir + 8, 1)).Font.Size = 8
             ' Adding 10 leaves one blank row after the last rule line. The date, the principal's
             ' name and the title then go in merged E:F cells on three consecutive rows.
-            Sutun = Sutun + 10
-            xlsay.Range(xlsay.Cells(Sutun, 5), xlsay.Cells(Sutun, 6)).Select()
+            Satir = Satir + 10
+            xlsay.Range(xlsay.Cells(Satir, 5), xlsay.Cells(Satir, 6)).Select()
             xlsay.Selection.Merge()
             xlsay.Selection.horizontalAlignment = 3
-            xlsay.Cells(Sutun, 5).Value = CDate(DateTimePicker1.Text)
-            Sutun = Sutun + 1
-            xlsay.Range(xlsay.Cells(Sutun, 5), xlsay.Cells(Sutun, 6)).Select()
+            xlsay.Cells(Satir, 5).Value = CDate(DateTimePicker1.Text)
+            Satir = Satir + 1
+            xlsay.Range(xlsay.Cells(Satir, 5), xlsay.Cells(Satir, 6)).Select()
             xlsay.Selection.Merge()
             xlsay.Selection.horizontalAlignment = 3
-            xlsay.Cells(Sutun, 5).Value = Aranacak_Kelime
-            Sutun = Sutun + 1
-            xlsay.Range(xlsay.Cells(Sutun, 5), xlsay.Cells(Sutun, 6)).Select()
+            xlsay.Cells(Satir, 5).Value = Mudur
+            Satir = Satir + 1
+            xlsay.Range(xlsay.Cells(Satir, 5), xlsay.Cells(Satir, 6)).Select()
             xlsay.Selection.Merge()
             xlsay.Selection.horizontalAlignment = 3
-            xlsay.Cells(Sutun, 5).Value = "Okul Müdürü"
+            xlsay.Cells(Satir, 5).Value = "Okul Müdürü"
             ' Autofit runs after the fixed row height of 30, so table rows are resized to fit
             ' their wrapped lists of names.
-            xlsay.Rows("2:" & Satir).Autofit()
+            xlsay.Rows("2:" & SonSatir).Autofit()
             xlsay.Range(xlsay.Cells(1, 1), xlsay.Cells(1, 1)).Select()
             ExcelBekle.Visible = False
             ' Excel is made visible only after everything is written, leaving the new, unsaved
