@@ -263,16 +263,19 @@ Public Class ProgramTestleri
     ''' <summary>Adds a period 14 after Monday's periods to both imported lists: MAT 9-A for AYŞE YILMAZ, and ING for 9-A
     ''' by a teacher coded X.</summary>
     Private Sub OndorduncuSaatEkle()
-        For Each liste In {({"guncel.xlsx", "9", "MAT" & Space(16) & "9-A"}), ({"guncels.xlsx", "10", "X" & Space(9) & "ING"})}
-            Dim yol As String = IO.Path.Combine(IO.Directory.GetCurrentDirectory(), "Guncel", liste(0))
-            Using kitap As New XLWorkbook(yol)
-                Dim sayfa As IXLWorksheet = kitap.Worksheet(1)
-                sayfa.Column(CInt(liste(1))).InsertColumnsAfter(1)
-                sayfa.Cell(5, CInt(liste(1)) + 1).Value = "14 15:00"
-                sayfa.Cell(6, CInt(liste(1)) + 1).Value = liste(2)
-                kitap.Save()
-            End Using
-        Next
+        SaatEkle("guncel.xlsx", 9, "MAT" & Space(16) & "9-A")
+        SaatEkle("guncels.xlsx", 10, "X" & Space(9) & "ING")
+    End Sub
+
+    ''' <summary>Inserts period 14 after Monday's last column (sonSutun) of a list, with the first row's lesson.</summary>
+    Private Sub SaatEkle(ByVal dosya As String, ByVal sonSutun As Integer, ByVal ders As String)
+        Using kitap As New XLWorkbook(IO.Path.Combine(IO.Directory.GetCurrentDirectory(), "Guncel", dosya))
+            Dim sayfa As IXLWorksheet = kitap.Worksheet(1)
+            sayfa.Column(sonSutun).InsertColumnsAfter(1)
+            sayfa.Cell(5, sonSutun + 1).Value = "14 15:00"
+            sayfa.Cell(6, sonSutun + 1).Value = ders
+            kitap.Save()
+        End Using
     End Sub
 
     ''' <summary>Runs a job on a freshly prepared folder and returns the first sheet of the workbook it showed.</summary>
