@@ -30,7 +30,7 @@ Public Class Form16
         ' Username and password come from row 0 of the hidden grid bound to Eokul_Bilgi, column 0
         ' being kullanici_adi and column 1 sifre, trimmed of surrounding spaces.
         Dim Kadi As String = Trim(Eokul_BilgiDataGridView.Rows(0).Cells(0).Value)
-        Dim Sifre As String = Trim(Eokul_BilgiDataGridView.Rows(0).Cells(1).Value)
+        Dim Sifre As String = SifreCoz(Trim(Eokul_BilgiDataGridView.Rows(0).Cells(1).Value))
 
         ' "yok" marks credentials that were never entered; either one being "yok" stops the call
         ' before any dialog opens.
@@ -79,7 +79,7 @@ Public Class Form16
 
         Me.Eokul_BilgiTableAdapter.Fill(Me.AsistanDataSet.Eokul_Bilgi)
         Dim Kadi As String = Trim(Eokul_BilgiDataGridView.Rows(0).Cells(0).Value)
-        Dim Sifre As String = Trim(Eokul_BilgiDataGridView.Rows(0).Cells(1).Value)
+        Dim Sifre As String = SifreCoz(Trim(Eokul_BilgiDataGridView.Rows(0).Cells(1).Value))
 
         If Kadi = "yok" Or Sifre = "yok" Then
             MsgBox("          Programa E-Okul Yoneticisine (Mudur veya Mudur Yrd.) Ait Kullanici Adi veya Sifresi Girilmemis. Lutfen Yukaridaki (E-Okul Kullanici Bilgileri) Bolumune Girip, Kurumunuzun Mudur veya Mudur Yardimcisina Ait E-Okul Bilgilerini Kaydediniz.", 0, "Bilgi Bulunamadi")
@@ -136,7 +136,7 @@ Public Class Form16
 
         Me.Eokul_BilgiTableAdapter.Fill(Me.AsistanDataSet.Eokul_Bilgi)
         Dim Kadi As String = Trim(Eokul_BilgiDataGridView.Rows(0).Cells(0).Value)
-        Dim Sifre As String = Trim(Eokul_BilgiDataGridView.Rows(0).Cells(1).Value)
+        Dim Sifre As String = SifreCoz(Trim(Eokul_BilgiDataGridView.Rows(0).Cells(1).Value))
 
         If Kadi = "yok" Or Sifre = "yok" Then
             MsgBox("          Programa E-Okul Yoneticisine (Mudur veya Mudur Yrd.) Ait Kullanici Adi veya Sifresi Girilmemis. Lutfen Yukaridaki (E-Okul Kullanici Bilgileri) Bolumune Girip, Kurumunuzun Mudur veya Mudur Yardimcisina Ait E-Okul Bilgilerini Kaydediniz.", 0, "Bilgi Bulunamadi")
@@ -167,7 +167,7 @@ Public Class Form16
 
         Me.Eokul_BilgiTableAdapter.Fill(Me.AsistanDataSet.Eokul_Bilgi)
         Dim Kadi As String = Trim(Eokul_BilgiDataGridView.Rows(0).Cells(0).Value)
-        Dim Sifre As String = Trim(Eokul_BilgiDataGridView.Rows(0).Cells(1).Value)
+        Dim Sifre As String = SifreCoz(Trim(Eokul_BilgiDataGridView.Rows(0).Cells(1).Value))
 
         If Kadi = "yok" Or Sifre = "yok" Then
             MsgBox("          Programa E-Okul Yoneticisine (Mudur veya Mudur Yrd.) Ait Kullanici Adi veya Sifresi Girilmemis. Lutfen Yukaridaki (E-Okul Kullanici Bilgileri) Bolumune Girip, Kurumunuzun Mudur veya Mudur Yardimcisina Ait E-Okul Bilgilerini Kaydediniz.", 0, "Bilgi Bulunamadi")

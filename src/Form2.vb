@@ -189,7 +189,7 @@ Public Class Form2
         Me.Eokul_BilgiTableAdapter.Fill(Me.AsistanDataSet.Eokul_Bilgi)
         ' Cells 0 and 1 are the kullanici_adi and sifre columns of the first Eokul_Bilgi row.
         Kadi = Trim(Eokul_BilgiDataGridView.Rows(0).Cells(0).Value)
-        Sifre = Trim(Eokul_BilgiDataGridView.Rows(0).Cells(1).Value)
+        Sifre = SifreCoz(Trim(Eokul_BilgiDataGridView.Rows(0).Cells(1).Value))
         ' The literal "yok" in either field marks credentials that were never entered.
         If Kadi = "yok" Or Sifre = "yok" Then
             MsgBox("          Programa E-Okul Yoneticisine (Mudur veya Mudur Yrd.) Ait Kullanici Adi veya Sifresi Girilmemis. Lutfen Kurum Bilgileri ve Carsaf Listeler Bolumune Girip, Kurumunuzun Mudur veya Mudur Yardimcisina Ait E-Okul Bilgilerini Kaydediniz.", vbOKOnly, "Bilgi Bulunamadi")

@@ -41,7 +41,7 @@ Public Class Form6
         If Eokul_BilgiDataGridView.Rows(0).Cells(1).Value = "yok" Then
             TextBox6.Text = ""
         Else
-            TextBox6.Text = Eokul_BilgiDataGridView.Rows(0).Cells(1).Value
+            TextBox6.Text = SifreCoz(Eokul_BilgiDataGridView.Rows(0).Cells(1).Value)
         End If
 
         ' The wait label stays hidden until an import starts.
@@ -396,7 +396,7 @@ Public Class Form6
         ' Every row is removed before the insert, which keeps the table at a single row, the row
         ' that Load reads as Rows(0).
         Eokul_BilgiTableAdapter.TumunuSil()
-        Eokul_BilgiTableAdapter.Insert(Trim(TextBox5.Text), Trim(TextBox6.Text))
+        Eokul_BilgiTableAdapter.Insert(Trim(TextBox5.Text), SifreKoru(Trim(TextBox6.Text)))
         MsgBox("          Bilgileriniz Programa Basariyla Kaydedildi.", MsgBoxStyle.OkOnly, "Islem Basarili")
     End Sub
 End Class

@@ -1,5 +1,6 @@
 ''' <summary>
-''' Routines shared by the forms. Form33 imports this module; Form37 calls AdSoyadBul.
+''' Routines shared by the forms. Form33 imports this module; Form37 calls AdSoyadBul;
+''' Form6 keeps the e-Okul password through SifreKoru; Form6, Form16 and Form2 read it through SifreCoz.
 ''' </summary>
 Module Genel_Kodlar
 
@@ -30,5 +31,27 @@ Module Genel_Kodlar
             BulunanSoyad = Mid(AdSoyad, bosluk + 1)
         End If
     End Sub
+
+    ''' <summary>
+    ''' The e-Okul password as Form6 stores it in Eokul_Bilgi: encrypted for the current Windows user
+    ''' (DPAPI), in Base64, so the database file alone does not give it away.
+    ''' </summary>
+    Public Function SifreKoru(ByVal Sifre As String) As String
+        Return Convert.ToBase64String(Security.Cryptography.ProtectedData.Protect(Text.Encoding.UTF8.GetBytes(Sifre), Nothing, Security.Cryptography.DataProtectionScope.CurrentUser))
+    End Function
+
+    ''' <summary>
+    ''' The password that SifreKoru stored. A value it did not store (the "yok" of a new database, or
+    ''' a password saved in plain text before) comes back as it is.
+    ''' </summary>
+    Public Function SifreCoz(ByVal Kayit As String) As String
+        Try
+            Return Text.Encoding.UTF8.GetString(Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(Kayit), Nothing, Security.Cryptography.DataProtectionScope.CurrentUser))
+        Catch ex As FormatException
+            Return Kayit
+        Catch ex As Security.Cryptography.CryptographicException
+            Return Kayit
+        End Try
+    End Function
 
 End Module

@@ -127,7 +127,9 @@ Public Class Form6Testleri
         End Using
         Dim tablo As DataTable = Sorgu(Asistan(klasor), "SELECT kullanici_adi, sifre FROM Eokul_Bilgi")
         Assert.Equal(1, tablo.Rows.Count)
-        Assert.Equal({"12345678901", "gizli"}, tablo.Rows(0).ItemArray)
+        ' The password is kept encrypted, not in plain text.
+        Assert.Equal("12345678901", tablo.Rows(0)(0))
+        Assert.DoesNotContain("gizli", CStr(tablo.Rows(0)(1)))
         Form6Ac(Sub(ayarlar)
                           Assert.Equal("12345678901", ayarlar.TextBox5.Text)
                           Assert.Equal("gizli", ayarlar.TextBox6.Text)
