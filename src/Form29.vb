@@ -132,70 +132,81 @@ Public Class Form29
     ExcelBekle.Visible = True
     ExcelBekle.Refresh()
 
-    '*************** Once yeni versiyonun tum kayitlarini siliyoruz -----------------
+    ' The wipe and the copy below stand or fall together: the database file is saved first and put
+    ' back if any step throws, so a failure leaves the new version's records as they were.
+    Dim YeniVTDosyaYolu As String = VeriTabani.DosyaYolu(My.Settings.AsistanConnectionString)
+    My.Computer.FileSystem.CopyFile(YeniVTDosyaYolu, YeniVTDosyaYolu & ".yedek", True)
+    Try
+      '*************** Once yeni versiyonun tum kayitlarini siliyoruz -----------------
 
-    ' TUM KULUPLER KODLARI SILINIYOR----------- '
-    KuluplerTableAdapter.TumunuSil()
-    If KuluplerDataGridView1.Rows.Count > 0 Then
-      For j = 0 To KuluplerDataGridView1.Rows.Count - 1
-        KuluplerTableAdapter.Insert(Trim(KuluplerDataGridView1.Rows.Item(j).Cells(0).Value),
-                     Trim(KuluplerDataGridView1.Rows.Item(j).Cells(1).Value))
-      Next j
-    End If
-    '-------------------------------------
+      ' TUM KULUPLER KODLARI SILINIYOR----------- '
+      KuluplerTableAdapter.TumunuSil()
+      If KuluplerDataGridView1.Rows.Count > 0 Then
+        For j = 0 To KuluplerDataGridView1.Rows.Count - 1
+          KuluplerTableAdapter.Insert(Trim(Convert.ToString(KuluplerDataGridView1.Rows.Item(j).Cells(0).Value)),
+                       Trim(Convert.ToString(KuluplerDataGridView1.Rows.Item(j).Cells(1).Value)))
+        Next j
+      End If
+      '-------------------------------------
 
-    ' TUM KURUM BILGI KAYDI SILINIYOR -------------
-    KurumBilgiTableAdapter.TumunuSil()
-    If KurumBilgiDataGridView1.Rows.Count > 0 Then
-      ' Only the first institution row is copied, even when the old file holds more. Its seven
-      ' cells are passed in grid order: KurumAdi, MailAdresi, MailSifre, SMTPAdi, vt_yolu, Ilcesi,
-      ' Muduru.
-      KurumBilgiTableAdapter.Insert(Trim(KurumBilgiDataGridView1.Rows.Item(0).Cells(0).Value),
-                                   Trim(KurumBilgiDataGridView1.Rows.Item(0).Cells(1).Value),
-                                   Trim(KurumBilgiDataGridView1.Rows.Item(0).Cells(2).Value),
-                                   Trim(KurumBilgiDataGridView1.Rows.Item(0).Cells(3).Value),
-                                   Trim(KurumBilgiDataGridView1.Rows.Item(0).Cells(4).Value),
-                                   Trim(KurumBilgiDataGridView1.Rows.Item(0).Cells(5).Value),
-                                   Trim(KurumBilgiDataGridView1.Rows.Item(0).Cells(6).Value))
-    End If
-    '--------------------------------------------
+      ' TUM KURUM BILGI KAYDI SILINIYOR -------------
+      KurumBilgiTableAdapter.TumunuSil()
+      If KurumBilgiDataGridView1.Rows.Count > 0 Then
+        ' Only the first institution row is copied, even when the old file holds more. Its seven
+        ' cells are passed in grid order: KurumAdi, MailAdresi, MailSifre, SMTPAdi, vt_yolu, Ilcesi,
+        ' Muduru.
+        KurumBilgiTableAdapter.Insert(Trim(Convert.ToString(KurumBilgiDataGridView1.Rows.Item(0).Cells(0).Value)),
+                                     Trim(Convert.ToString(KurumBilgiDataGridView1.Rows.Item(0).Cells(1).Value)),
+                                     Trim(Convert.ToString(KurumBilgiDataGridView1.Rows.Item(0).Cells(2).Value)),
+                                     Trim(Convert.ToString(KurumBilgiDataGridView1.Rows.Item(0).Cells(3).Value)),
+                                     Trim(Convert.ToString(KurumBilgiDataGridView1.Rows.Item(0).Cells(4).Value)),
+                                     Trim(Convert.ToString(KurumBilgiDataGridView1.Rows.Item(0).Cells(5).Value)),
+                                     Trim(Convert.ToString(KurumBilgiDataGridView1.Rows.Item(0).Cells(6).Value)))
+      End If
+      '--------------------------------------------
 
-    'TUM NOBET YERLERI SILINIYOR --------------------- -
-    Nobet_yerleriTableAdapter.TumunuSil()
-    If Nobet_yerleriDataGridView1.Rows.Count > 0 Then
-      For j = 0 To Nobet_yerleriDataGridView1.Rows.Count - 1
-        Nobet_yerleriTableAdapter.Insert(Trim(Nobet_yerleriDataGridView1.Rows.Item(j).Cells(0).Value),
-                                         Trim(Nobet_yerleriDataGridView1.Rows.Item(j).Cells(1).Value))
-      Next j
-    End If
-    '-------------------------------------
+      'TUM NOBET YERLERI SILINIYOR --------------------- -
+      Nobet_yerleriTableAdapter.TumunuSil()
+      If Nobet_yerleriDataGridView1.Rows.Count > 0 Then
+        For j = 0 To Nobet_yerleriDataGridView1.Rows.Count - 1
+          Nobet_yerleriTableAdapter.Insert(Trim(Convert.ToString(Nobet_yerleriDataGridView1.Rows.Item(j).Cells(0).Value)),
+                                           Trim(Convert.ToString(Nobet_yerleriDataGridView1.Rows.Item(j).Cells(1).Value)))
+        Next j
+      End If
+      '-------------------------------------
 
-    'TUM SINIFLAR SILINIYOR ------------------------
-    SiniflarTableAdapter.TumunuSil()
-    If SiniflarDataGridView1.Rows.Count > 0 Then
-      For j = 0 To SiniflarDataGridView1.Rows.Count - 1
-        SiniflarTableAdapter.Insert(Trim(SiniflarDataGridView1.Rows.Item(j).Cells(0).Value),
-                                    Trim(SiniflarDataGridView1.Rows.Item(j).Cells(1).Value))
-      Next j
-    End If
-    '------------------------------------
+      'TUM SINIFLAR SILINIYOR ------------------------
+      SiniflarTableAdapter.TumunuSil()
+      If SiniflarDataGridView1.Rows.Count > 0 Then
+        For j = 0 To SiniflarDataGridView1.Rows.Count - 1
+          SiniflarTableAdapter.Insert(Trim(Convert.ToString(SiniflarDataGridView1.Rows.Item(j).Cells(0).Value)),
+                                      Trim(Convert.ToString(SiniflarDataGridView1.Rows.Item(j).Cells(1).Value)))
+        Next j
+      End If
+      '------------------------------------
 
-    'TUM OGRETMENLER SILINIYOR -------------------------
-    Ogretmen_bilgiTableAdapter.TumunuSil()
-    If Ogretmen_bilgiDataGridView1.Rows.Count > 0 Then
-      For j = 0 To Ogretmen_bilgiDataGridView1.Rows.Count - 1
-        ' All seven cells are inserted, including kayit_kodu and nobet_dagilimi, which the list
-        ' never showed. Reordering columns in DataGridView1 has no effect on what is written.
-        Ogretmen_bilgiTableAdapter.Insert(Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(0).Value)),
-                                          Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(1).Value)),
-                                          Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(2).Value)),
-                                          Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(3).Value)),
-                                          Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(4).Value)),
-                                          Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(5).Value)),
-                                          Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(6).Value)))
-      Next j
-    End If
-    '------------------------------------
+      'TUM OGRETMENLER SILINIYOR -------------------------
+      Ogretmen_bilgiTableAdapter.TumunuSil()
+      If Ogretmen_bilgiDataGridView1.Rows.Count > 0 Then
+        For j = 0 To Ogretmen_bilgiDataGridView1.Rows.Count - 1
+          ' All seven cells are inserted, including kayit_kodu and nobet_dagilimi, which the list
+          ' never showed. Reordering columns in DataGridView1 has no effect on what is written.
+          Ogretmen_bilgiTableAdapter.Insert(Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(0).Value)),
+                                            Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(1).Value)),
+                                            Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(2).Value)),
+                                            Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(3).Value)),
+                                            Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(4).Value)),
+                                            Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(5).Value)),
+                                            Trim(Convert.ToString(Ogretmen_bilgiDataGridView1.Rows.Item(j).Cells(6).Value)))
+        Next j
+      End If
+      '------------------------------------
+    Catch
+      My.Computer.FileSystem.CopyFile(YeniVTDosyaYolu & ".yedek", YeniVTDosyaYolu, True)
+      Throw
+    Finally
+      My.Computer.FileSystem.DeleteFile(YeniVTDosyaYolu & ".yedek")
+    End Try
 
     ExcelBekle.Visible = False
 

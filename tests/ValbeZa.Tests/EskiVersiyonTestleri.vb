@@ -37,6 +37,28 @@ Public Class EskiVersiyonTestleri
         Next
     End Sub
 
+    <Fact>
+    Public Sub Aktarma_yarida_kalirsa_yeni_versiyonun_kayitlari_yerinde_kalir()
+        Dim eski As String = EskiVeritabaniYap()
+        Dim klasor As String = YeniKlasor()
+        Call New kuluplerTableAdapter().Insert("K9", "Kalacak Kulup")
+        Call New ogretmen_bilgiTableAdapter().Insert("9", "YENİ ÖĞRETMEN", "", "", "", "", "")
+        Dim once As String()() = Tablolar.Select(Function(sql) Satirlar(Asistan(klasor), sql)).ToArray()
+        Dim hata As Exception = Nothing
+        Using mesajlar As New Mesajlar()
+            Form29Ac(Sub(f)
+                         f.VeriyoluTextBox.Text = eski
+                         Tikla(f, "Button9_Click")
+                         ' The last table's writes fail, after every other table has been replaced.
+                         f.Ogretmen_bilgiTableAdapter = New YazamayanOgretmenAdaptoru()
+                         hata = Record.Exception(Sub() Tikla(f, "Button1_Click"))
+                     End Sub)
+            Assert.DoesNotContain("Basariyla Alindi", mesajlar.Hepsi)
+        End Using
+        Assert.NotNull(hata)
+        Assert.Equal(once, Tablolar.Select(Function(sql) Satirlar(Asistan(klasor), sql)).ToArray())
+    End Sub
+
     ' ---- helpers ----
 
     ''' <summary>
@@ -47,16 +69,20 @@ Public Class EskiVersiyonTestleri
         Dim klasor As String = YeniKlasor()
         Dim kurum As New KurumBilgiTableAdapter()
         kurum.TumunuSil()
-        kurum.Insert("Eski Lise", "okul@gmail.com", "gizli", "smtp.gmail.com", "C:\Kasif\Data\peryod.mdb", "Merkez", "Ali Veli")
+        kurum.Insert("Eski Lise", "okul@gmail.com", Nothing, "smtp.gmail.com", "C:\Kasif\Data\peryod.mdb", "Merkez", "Ali Veli")
         Dim kulupler As New kuluplerTableAdapter()
         kulupler.Insert("K1", "Satranc")
         kulupler.Insert("K2", "Kizilay")
+        ' Empty (NULL) cells in every table, as the older version left them.
+        kulupler.Insert("K3", Nothing)
         Dim yerler As New nobet_yerleriTableAdapter()
         yerler.Insert("N1", "Bahce")
         yerler.Insert("N2", "Kantin")
+        yerler.Insert("N3", Nothing)
         Dim siniflar As New siniflarTableAdapter()
         siniflar.Insert("S1", "9-A")
         siniflar.Insert("S2", "10-A")
+        siniflar.Insert("S3", Nothing)
         Dim ogretmenler As New ogretmen_bilgiTableAdapter()
         ogretmenler.Insert("1", "AYŞE YILMAZ", "9-A", "Satranc", "Pazartesi", "Bahce", "Pazartesi (Bahce)")
         ogretmenler.Insert("2", "MEHMET KARA", "10-A", "Kizilay", "Sali Cuma", "Kantin", "Sali (Kantin) Cuma (Kantin)")
@@ -75,4 +101,13 @@ Public Class EskiVersiyonTestleri
     Private Sub Form29Ac(ByVal adimlar As Action(Of ValbeZa.Form29))
         MenudenAc("Label15_Click", adimlar)
     End Sub
+
+    ''' <summary>A teachers' table whose writes fail, as a full disk or a locked file makes them.</summary>
+    Private Class YazamayanOgretmenAdaptoru
+        Inherits ogretmen_bilgiTableAdapter
+
+        Public Overrides Function Insert(ByVal kayit_kodu As String, ByVal ogretmen As String, ByVal sinif_ogretmenligi As String, ByVal kulubu As String, ByVal nobet_gunu As String, ByVal nobet_yeri As String, ByVal nobet_dagilimi As String) As Integer
+            Throw New IO.IOException("Disk dolu")
+        End Function
+    End Class
 End Class
