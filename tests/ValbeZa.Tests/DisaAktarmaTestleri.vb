@@ -75,6 +75,23 @@ Public Class DisaAktarmaTestleri
     End Sub
 
     <Fact>
+    Public Sub Disa_aktarma_baslangic_ve_bitis_saatleri_uymazsa_ekran_kapanir()
+        Dim klasor As String = YeniKlasor()
+        Dim peryod As String = PeryodYap(IO.Path.Combine(klasor, "Tampon", "peryod.mdb"))
+        ' Period 1 keeps its start time but has no end time.
+        Sorgu(peryod, "UPDATE TABLO_SAAT SET SAAT_ADI = '00:00' WHERE [INDEX] = 17")
+        Using mesajlar As New Mesajlar()
+            ' The screen closes itself from its Load, so the menu's click returns with no one closing it.
+            Dim menu As ValbeZa.Form2 = MenuAc()
+            Tikla(menu, "Label24_Click")
+            menu.Close()
+            Assert.Equal(1, mesajlar.Metinler.Count)
+            Assert.Contains("Ders Bitis Saatlerinin Miktari Birbirine Uymuyor", mesajlar.Metinler(0))
+        End Using
+        Assert.Empty(Application.OpenForms.OfType(Of ValbeZa.Form37)())
+    End Sub
+
+    <Fact>
     Public Sub Ice_aktarma_ekrani_veritabani_yolunu_kaydeder()
         Dim klasor As String = YeniKlasor()
         Dim peryod As String = PeryodYap(IO.Path.Combine(klasor, "Kasif", "Data", "peryod.mdb"))
