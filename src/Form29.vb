@@ -134,7 +134,9 @@ Public Class Form29
 
     ' The wipe and the copy below stand or fall together: the database file is saved first and put
     ' back if any step throws, so a failure leaves the new version's records as they were.
+    ' On a new install the file is not there yet: Baglan makes it from the schema, as the adapters would.
     Dim YeniVTDosyaYolu As String = VeriTabani.DosyaYolu(My.Settings.AsistanConnectionString)
+    VeriTabani.Baglan(My.Settings.AsistanConnectionString).Dispose()
     My.Computer.FileSystem.CopyFile(YeniVTDosyaYolu, YeniVTDosyaYolu & ".yedek", True)
     Try
       '*************** Once yeni versiyonun tum kayitlarini siliyoruz -----------------

@@ -38,6 +38,24 @@ Public Class EskiVersiyonTestleri
     End Sub
 
     <Fact>
+    Public Sub Yeni_kurulumda_henuz_veritabani_yokken_de_aktarilir()
+        Dim eski As String = EskiVeritabaniYap()
+        Dim klasor As String = YeniKlasor()
+        Using mesajlar As New Mesajlar()
+            Form29Ac(Sub(f)
+                         f.VeriyoluTextBox.Text = eski
+                         Tikla(f, "Button9_Click")
+                         Assert.False(IO.File.Exists(Asistan(klasor)))
+                         Tikla(f, "Button1_Click")
+                     End Sub)
+            Assert.Contains("Eski Veritabaninizdaki Veriler, Basariyla Alindi", mesajlar.Hepsi)
+        End Using
+        For Each sql As String In Tablolar
+            Assert.Equal(Satirlar(eski, sql), Satirlar(Asistan(klasor), sql))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub Aktarma_yarida_kalirsa_yeni_versiyonun_kayitlari_yerinde_kalir()
         Dim eski As String = EskiVeritabaniYap()
         Dim klasor As String = YeniKlasor()
